@@ -1,0 +1,10 @@
+Option Strict On
+Option Explicit On
+
+
+
+Partial Public Class MainServiceSoapClient
+    Inherits System.ServiceModel.ClientBase(Of VoiceBoxService.MainService.MainServiceSoap)
+    Implements VoiceBoxService.MainService.MainServiceSoap
+    
+End Class
