@@ -471,7 +471,7 @@ Partial Public Class MainServiceSoapClient
     End Function
     
     <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
-    Function BeginTaxiCallMsgAdd(ByVal request As VoiceBoxService.MainService.TaxiCallMsgAddRequest, ByVal callback As System.AsyncCallback, ByVal asyncState As Object) As System.IAsyncResult Implements VoiceBoxService.MainService.MainServiceSoap.BeginTaxiCallMsgAdd
+    Overloads Function BeginTaxiCallMsgAdd(ByVal request As VoiceBoxService.MainService.TaxiCallMsgAddRequest, ByVal callback As System.AsyncCallback, ByVal asyncState As Object) As System.IAsyncResult Implements VoiceBoxService.MainService.MainServiceSoap.BeginTaxiCallMsgAdd
         Return MyBase.Channel.BeginTaxiCallMsgAdd(request, callback, asyncState)
     End Function
     

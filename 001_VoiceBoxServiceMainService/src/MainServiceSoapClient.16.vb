@@ -13,7 +13,7 @@ Partial Public Class MainServiceSoapClient
     ''' endTime, tid, and the begin step reads them back by index, so this order must match that
     ''' reader.
     ''' </summary>
-    Public Sub GetTaxiVoiceCallRecordByDateTidAsync(ByVal csn As Integer, ByVal startTime As ULong, ByVal endTime As ULong, ByVal tid As String, ByVal userState As Object)
+    Public Overloads Sub GetTaxiVoiceCallRecordByDateTidAsync(ByVal csn As Integer, ByVal startTime As ULong, ByVal endTime As ULong, ByVal tid As String, ByVal userState As Object)
         ' Each of the three delegates is created on first use and then kept on this client
         ' instance, so repeated calls reuse the same delegate objects.
         If (Me.onBeginGetTaxiVoiceCallRecordByDateTidDelegate Is Nothing) Then

@@ -107,7 +107,7 @@ Partial Public Class MainServiceSoapClient
     ''' IAsyncResult must be ended with the matching End method of this client.
     ''' </summary>
     <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
-    Public Function BeginVehicleRegInfoInsert(ByVal request As VoiceBoxService.MainService.VehicleRegInfoInsertRequest, ByVal callback As System.AsyncCallback, ByVal asyncState As Object) As System.IAsyncResult
+    Public Function BeginVehicleRegInfoInsert(ByVal request As VoiceBoxService.MainService.VehicleRegInfoInsertRequest, ByVal callback As System.AsyncCallback, ByVal asyncState As Object) As System.IAsyncResult Implements VoiceBoxService.MainService.MainServiceSoap.BeginVehicleRegInfoInsert
         Return MyBase.Channel.BeginVehicleRegInfoInsert(request, callback, asyncState)
     End Function
     
@@ -216,7 +216,7 @@ Partial Public Class MainServiceSoapClient
     End Function
     
     <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
-    Public Function BeginVehicleRegInfoUpdate(ByVal request As VoiceBoxService.MainService.VehicleRegInfoUpdateRequest, ByVal callback As System.AsyncCallback, ByVal asyncState As Object) As System.IAsyncResult
+    Public Function BeginVehicleRegInfoUpdate(ByVal request As VoiceBoxService.MainService.VehicleRegInfoUpdateRequest, ByVal callback As System.AsyncCallback, ByVal asyncState As Object) As System.IAsyncResult Implements VoiceBoxService.MainService.MainServiceSoap.BeginVehicleRegInfoUpdate
         Return MyBase.Channel.BeginVehicleRegInfoUpdate(request, callback, asyncState)
     End Function
     
@@ -306,7 +306,7 @@ Partial Public Class MainServiceSoapClient
     End Function
     
     <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
-    Public Function BeginVehicleRegInfoDelete(ByVal request As VoiceBoxService.MainService.VehicleRegInfoDeleteRequest, ByVal callback As System.AsyncCallback, ByVal asyncState As Object) As System.IAsyncResult
+    Public Function BeginVehicleRegInfoDelete(ByVal request As VoiceBoxService.MainService.VehicleRegInfoDeleteRequest, ByVal callback As System.AsyncCallback, ByVal asyncState As Object) As System.IAsyncResult Implements VoiceBoxService.MainService.MainServiceSoap.BeginVehicleRegInfoDelete
         Return MyBase.Channel.BeginVehicleRegInfoDelete(request, callback, asyncState)
     End Function
     
@@ -396,7 +396,7 @@ Partial Public Class MainServiceSoapClient
     End Function
     
     <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
-    Public Function BeginGetAccAlertSetByTerminalid(ByVal request As VoiceBoxService.MainService.GetAccAlertSetByTerminalidRequest, ByVal callback As System.AsyncCallback, ByVal asyncState As Object) As System.IAsyncResult
+    Public Function BeginGetAccAlertSetByTerminalid(ByVal request As VoiceBoxService.MainService.GetAccAlertSetByTerminalidRequest, ByVal callback As System.AsyncCallback, ByVal asyncState As Object) As System.IAsyncResult Implements VoiceBoxService.MainService.MainServiceSoap.BeginGetAccAlertSetByTerminalid
         Return MyBase.Channel.BeginGetAccAlertSetByTerminalid(request, callback, asyncState)
     End Function
     
@@ -487,7 +487,7 @@ Partial Public Class MainServiceSoapClient
     End Function
     
     <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
-    Public Function BeginAddFiveDataWithDetail(ByVal request As VoiceBoxService.MainService.AddFiveDataWithDetailRequest, ByVal callback As System.AsyncCallback, ByVal asyncState As Object) As System.IAsyncResult
+    Public Function BeginAddFiveDataWithDetail(ByVal request As VoiceBoxService.MainService.AddFiveDataWithDetailRequest, ByVal callback As System.AsyncCallback, ByVal asyncState As Object) As System.IAsyncResult Implements VoiceBoxService.MainService.MainServiceSoap.BeginAddFiveDataWithDetail
         Return MyBase.Channel.BeginAddFiveDataWithDetail(request, callback, asyncState)
     End Function
     

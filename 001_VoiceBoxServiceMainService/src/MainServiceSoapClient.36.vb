@@ -498,7 +498,7 @@ Partial Public Class MainServiceSoapClient
         End If
     End Sub
     
-    Public Sub MoveUsersToOtherAsync(ByVal csn As Integer, ByVal centersnSrcStrList As String, ByVal dstCsn As Integer)
+    Public Overloads Sub MoveUsersToOtherAsync(ByVal csn As Integer, ByVal centersnSrcStrList As String, ByVal dstCsn As Integer)
         ' Passes Nothing as the user state, so the completed event cannot tell this call apart
         ' from others running at the same time.
         Me.MoveUsersToOtherAsync(csn, centersnSrcStrList, dstCsn, CType(Nothing,Object))

@@ -7,7 +7,7 @@ Partial Public Class MainServiceSoapClient
     ''' as DeleteGroupByCenterSnGroupSnAsync. The array order must stay in step with what the
     ''' begin handler expects.
     ''' </summary>
-    Public Sub AddGroupByCenterSnGroupSnAsync(ByVal centerSn As Integer, ByVal newGroupStr As String, ByVal isTidLogin As Boolean, ByVal userState As Object)
+    Public Overloads Sub AddGroupByCenterSnGroupSnAsync(ByVal centerSn As Integer, ByVal newGroupStr As String, ByVal isTidLogin As Boolean, ByVal userState As Object)
         If (Me.onBeginAddGroupByCenterSnGroupSnDelegate Is Nothing) Then
             Me.onBeginAddGroupByCenterSnGroupSnDelegate = AddressOf Me.OnBeginAddGroupByCenterSnGroupSn
         End If

@@ -17,7 +17,7 @@ Partial Public Class MainServiceSoapClient
     ''' passing the IAsyncResult returned here.
     ''' </summary>
     <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
-    Public Function BeginCmdDailyReport(ByVal centersn As Integer, ByVal startTime As ULong, ByVal endTime As ULong, ByVal vsnStrList As String, ByVal isTidLogin As Boolean, ByVal callback As System.AsyncCallback, ByVal asyncState As Object) As System.IAsyncResult
+    Public Overloads Function BeginCmdDailyReport(ByVal centersn As Integer, ByVal startTime As ULong, ByVal endTime As ULong, ByVal vsnStrList As String, ByVal isTidLogin As Boolean, ByVal callback As System.AsyncCallback, ByVal asyncState As Object) As System.IAsyncResult
         ' Packs the separate arguments into the message contract the channel expects.
         ' vsnStrList is sent exactly as given, with no splitting or checking on this side.
         Dim inValue As VoiceBoxService.MainService.CmdDailyReportRequest = New VoiceBoxService.MainService.CmdDailyReportRequest()

@@ -12,7 +12,7 @@ Partial Public Class MainServiceSoapClient
     ''' isContainsInvalid. Reading them back relies on exactly that order, so keep it when
     ''' adding a flag.
     ''' </summary>
-    Public Sub GetAllLastPlanetDataByCenterSNAsync(ByVal centersn As Integer, ByVal isReal As Boolean, ByVal isTidLogin As Boolean, ByVal isContainsInvalid As Boolean, ByVal userState As Object)
+    Public Overloads Sub GetAllLastPlanetDataByCenterSNAsync(ByVal centersn As Integer, ByVal isReal As Boolean, ByVal isTidLogin As Boolean, ByVal isContainsInvalid As Boolean, ByVal userState As Object)
         ' The three delegates are created on first use and then kept on the instance, so
         ' repeated async calls reuse the same delegate objects instead of allocating new ones.
         ' Each check is independent, so a partly set group is completed rather than replaced.

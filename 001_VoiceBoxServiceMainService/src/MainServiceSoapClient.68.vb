@@ -14,7 +14,7 @@ Partial Public Class MainServiceSoapClient
     ''' the request-message overload does the send. Only the result string from the response body is
     ''' returned; the rest of the response is dropped.
     ''' </summary>
-    Public Function CmdUpdate(ByVal csn As Integer, ByVal tidList As String, ByVal cmdSrc As VoiceBoxService.EnumUserLoginMode) As String
+    Public Overloads Function CmdUpdate(ByVal csn As Integer, ByVal tidList As String, ByVal cmdSrc As VoiceBoxService.MainService.EnumUserLoginMode) As String
         Dim inValue As VoiceBoxService.MainService.CmdUpdateRequest = New VoiceBoxService.MainService.CmdUpdateRequest()
         inValue.Body = New VoiceBoxService.MainService.CmdUpdateRequestBody()
         inValue.Body.csn = csn
@@ -36,7 +36,7 @@ Partial Public Class MainServiceSoapClient
     End Function
     
     <System.ComponentModel.EditorBrowsableAttribute(EditorBrowsableState.Advanced)>  _
-    Public Function BeginCmdUpdate(ByVal csn As Integer, ByVal tidList As String, ByVal cmdSrc As VoiceBoxService.EnumUserLoginMode, ByVal callback As System.AsyncCallback, ByVal asyncState As Object) As System.IAsyncResult
+    Public Function BeginCmdUpdate(ByVal csn As Integer, ByVal tidList As String, ByVal cmdSrc As VoiceBoxService.MainService.EnumUserLoginMode, ByVal callback As System.AsyncCallback, ByVal asyncState As Object) As System.IAsyncResult
         Dim inValue As VoiceBoxService.MainService.CmdUpdateRequest = New VoiceBoxService.MainService.CmdUpdateRequest()
         inValue.Body = New VoiceBoxService.MainService.CmdUpdateRequestBody()
         inValue.Body.csn = csn
@@ -72,7 +72,7 @@ Partial Public Class MainServiceSoapClient
     Private Function OnBeginCmdUpdate(ByVal inValues() As Object, ByVal callback As System.AsyncCallback, ByVal asyncState As Object) As System.IAsyncResult
         Dim csn As Integer = CType(inValues(0),Integer)
         Dim tidList As String = CType(inValues(1),String)
-        Dim cmdSrc As VoiceBoxService.EnumUserLoginMode = CType(inValues(2),VoiceBoxService.EnumUserLoginMode)
+        Dim cmdSrc As VoiceBoxService.MainService.EnumUserLoginMode = CType(inValues(2),VoiceBoxService.MainService.EnumUserLoginMode)
         Return Me.BeginCmdUpdate(csn, tidList, cmdSrc, callback, asyncState)
     End Function
     
@@ -102,7 +102,7 @@ Partial Public Class MainServiceSoapClient
     ''' <summary>
     ''' Sends Nothing as userState, so handlers cannot tell concurrent calls apart by UserState.
     ''' </summary>
-    Public Overloads Sub CmdUpdateAsync(ByVal csn As Integer, ByVal tidList As String, ByVal cmdSrc As VoiceBoxService.EnumUserLoginMode)
+    Public Overloads Sub CmdUpdateAsync(ByVal csn As Integer, ByVal tidList As String, ByVal cmdSrc As VoiceBoxService.MainService.EnumUserLoginMode)
         Me.CmdUpdateAsync(csn, tidList, cmdSrc, CType(Nothing,Object))
     End Sub
     
@@ -111,7 +111,7 @@ Partial Public Class MainServiceSoapClient
     ''' cancellation arrive only through CmdUpdateCompleted, with userState handed back as
     ''' UserState.
     ''' </summary>
-    Public Overloads Sub CmdUpdateAsync(ByVal csn As Integer, ByVal tidList As String, ByVal cmdSrc As VoiceBoxService.EnumUserLoginMode, ByVal userState As Object)
+    Public Overloads Sub CmdUpdateAsync(ByVal csn As Integer, ByVal tidList As String, ByVal cmdSrc As VoiceBoxService.MainService.EnumUserLoginMode, ByVal userState As Object)
         If (Me.onBeginCmdUpdateDelegate Is Nothing) Then
             Me.onBeginCmdUpdateDelegate = AddressOf Me.OnBeginCmdUpdate
         End If
@@ -133,7 +133,7 @@ Partial Public Class MainServiceSoapClient
     ''' <summary>
     ''' Same pattern as CmdUpdate, with angle as a fourth body field.
     ''' </summary>
-    Public Function CmdGuaiDian(ByVal csn As Integer, ByVal tidList As String, ByVal cmdSrc As VoiceBoxService.EnumUserLoginMode, ByVal angle As Integer) As String
+    Public Function CmdGuaiDian(ByVal csn As Integer, ByVal tidList As String, ByVal cmdSrc As VoiceBoxService.MainService.EnumUserLoginMode, ByVal angle As Integer) As String
         Dim inValue As VoiceBoxService.MainService.CmdGuaiDianRequest = New VoiceBoxService.MainService.CmdGuaiDianRequest()
         inValue.Body = New VoiceBoxService.MainService.CmdGuaiDianRequestBody()
         inValue.Body.csn = csn
@@ -152,7 +152,7 @@ Partial Public Class MainServiceSoapClient
     End Function
     
     <System.ComponentModel.EditorBrowsableAttribute(EditorBrowsableState.Advanced)>  _
-    Public Function BeginCmdGuaiDian(ByVal csn As Integer, ByVal tidList As String, ByVal cmdSrc As VoiceBoxService.EnumUserLoginMode, ByVal angle As Integer, ByVal callback As System.AsyncCallback, ByVal asyncState As Object) As System.IAsyncResult
+    Public Function BeginCmdGuaiDian(ByVal csn As Integer, ByVal tidList As String, ByVal cmdSrc As VoiceBoxService.MainService.EnumUserLoginMode, ByVal angle As Integer, ByVal callback As System.AsyncCallback, ByVal asyncState As Object) As System.IAsyncResult
         Dim inValue As VoiceBoxService.MainService.CmdGuaiDianRequest = New VoiceBoxService.MainService.CmdGuaiDianRequest()
         inValue.Body = New VoiceBoxService.MainService.CmdGuaiDianRequestBody()
         inValue.Body.csn = csn
@@ -183,7 +183,7 @@ Partial Public Class MainServiceSoapClient
     Private Function OnBeginCmdGuaiDian(ByVal inValues() As Object, ByVal callback As System.AsyncCallback, ByVal asyncState As Object) As System.IAsyncResult
         Dim csn As Integer = CType(inValues(0),Integer)
         Dim tidList As String = CType(inValues(1),String)
-        Dim cmdSrc As VoiceBoxService.EnumUserLoginMode = CType(inValues(2),VoiceBoxService.EnumUserLoginMode)
+        Dim cmdSrc As VoiceBoxService.MainService.EnumUserLoginMode = CType(inValues(2),VoiceBoxService.MainService.EnumUserLoginMode)
         Dim angle As Integer = CType(inValues(3),Integer)
         Return Me.BeginCmdGuaiDian(csn, tidList, cmdSrc, angle, callback, asyncState)
     End Function
@@ -200,7 +200,7 @@ Partial Public Class MainServiceSoapClient
         End If
     End Sub
     
-    Public Overloads Sub CmdGuaiDianAsync(ByVal csn As Integer, ByVal tidList As String, ByVal cmdSrc As VoiceBoxService.EnumUserLoginMode, ByVal angle As Integer)
+    Public Overloads Sub CmdGuaiDianAsync(ByVal csn As Integer, ByVal tidList As String, ByVal cmdSrc As VoiceBoxService.MainService.EnumUserLoginMode, ByVal angle As Integer)
         Me.CmdGuaiDianAsync(csn, tidList, cmdSrc, angle, CType(Nothing,Object))
     End Sub
     
@@ -208,7 +208,7 @@ Partial Public Class MainServiceSoapClient
     ''' Same lazy delegate setup as CmdUpdateAsync. Completion arrives only through
     ''' CmdGuaiDianCompleted.
     ''' </summary>
-    Public Overloads Sub CmdGuaiDianAsync(ByVal csn As Integer, ByVal tidList As String, ByVal cmdSrc As VoiceBoxService.EnumUserLoginMode, ByVal angle As Integer, ByVal userState As Object)
+    Public Overloads Sub CmdGuaiDianAsync(ByVal csn As Integer, ByVal tidList As String, ByVal cmdSrc As VoiceBoxService.MainService.EnumUserLoginMode, ByVal angle As Integer, ByVal userState As Object)
         If (Me.onBeginCmdGuaiDianDelegate Is Nothing) Then
             Me.onBeginCmdGuaiDianDelegate = AddressOf Me.OnBeginCmdGuaiDian
         End If
@@ -231,7 +231,7 @@ Partial Public Class MainServiceSoapClient
     ''' and sends each value under the wrong field, so keep argument order matched to the body field
     ''' names.
     ''' </summary>
-    Public Function CmdDistanceInterval(ByVal csn As Integer, ByVal tidList As String, ByVal cmdSrc As VoiceBoxService.EnumUserLoginMode, ByVal distance As Integer, ByVal DistanceDriverNotLogin As Integer, ByVal DistanceSleep As Integer, ByVal DistanceEmergency As Integer) As String
+    Public Function CmdDistanceInterval(ByVal csn As Integer, ByVal tidList As String, ByVal cmdSrc As VoiceBoxService.MainService.EnumUserLoginMode, ByVal distance As Integer, ByVal DistanceDriverNotLogin As Integer, ByVal DistanceSleep As Integer, ByVal DistanceEmergency As Integer) As String
         Dim inValue As VoiceBoxService.MainService.CmdDistanceIntervalRequest = New VoiceBoxService.MainService.CmdDistanceIntervalRequest()
         inValue.Body = New VoiceBoxService.MainService.CmdDistanceIntervalRequestBody()
         inValue.Body.csn = csn
@@ -253,7 +253,7 @@ Partial Public Class MainServiceSoapClient
     End Function
     
     <System.ComponentModel.EditorBrowsableAttribute(EditorBrowsableState.Advanced)>  _
-    Public Function BeginCmdDistanceInterval(ByVal csn As Integer, ByVal tidList As String, ByVal cmdSrc As VoiceBoxService.EnumUserLoginMode, ByVal distance As Integer, ByVal DistanceDriverNotLogin As Integer, ByVal DistanceSleep As Integer, ByVal DistanceEmergency As Integer, ByVal callback As System.AsyncCallback, ByVal asyncState As Object) As System.IAsyncResult
+    Public Function BeginCmdDistanceInterval(ByVal csn As Integer, ByVal tidList As String, ByVal cmdSrc As VoiceBoxService.MainService.EnumUserLoginMode, ByVal distance As Integer, ByVal DistanceDriverNotLogin As Integer, ByVal DistanceSleep As Integer, ByVal DistanceEmergency As Integer, ByVal callback As System.AsyncCallback, ByVal asyncState As Object) As System.IAsyncResult
         Dim inValue As VoiceBoxService.MainService.CmdDistanceIntervalRequest = New VoiceBoxService.MainService.CmdDistanceIntervalRequest()
         inValue.Body = New VoiceBoxService.MainService.CmdDistanceIntervalRequestBody()
         inValue.Body.csn = csn
@@ -289,7 +289,7 @@ Partial Public Class MainServiceSoapClient
     Private Function OnBeginCmdDistanceInterval(ByVal inValues() As Object, ByVal callback As System.AsyncCallback, ByVal asyncState As Object) As System.IAsyncResult
         Dim csn As Integer = CType(inValues(0),Integer)
         Dim tidList As String = CType(inValues(1),String)
-        Dim cmdSrc As VoiceBoxService.EnumUserLoginMode = CType(inValues(2),VoiceBoxService.EnumUserLoginMode)
+        Dim cmdSrc As VoiceBoxService.MainService.EnumUserLoginMode = CType(inValues(2),VoiceBoxService.MainService.EnumUserLoginMode)
         Dim distance As Integer = CType(inValues(3),Integer)
         Dim DistanceDriverNotLogin As Integer = CType(inValues(4),Integer)
         Dim DistanceSleep As Integer = CType(inValues(5),Integer)
@@ -309,7 +309,7 @@ Partial Public Class MainServiceSoapClient
         End If
     End Sub
     
-    Public Overloads Sub CmdDistanceIntervalAsync(ByVal csn As Integer, ByVal tidList As String, ByVal cmdSrc As VoiceBoxService.EnumUserLoginMode, ByVal distance As Integer, ByVal DistanceDriverNotLogin As Integer, ByVal DistanceSleep As Integer, ByVal DistanceEmergency As Integer)
+    Public Overloads Sub CmdDistanceIntervalAsync(ByVal csn As Integer, ByVal tidList As String, ByVal cmdSrc As VoiceBoxService.MainService.EnumUserLoginMode, ByVal distance As Integer, ByVal DistanceDriverNotLogin As Integer, ByVal DistanceSleep As Integer, ByVal DistanceEmergency As Integer)
         Me.CmdDistanceIntervalAsync(csn, tidList, cmdSrc, distance, DistanceDriverNotLogin, DistanceSleep, DistanceEmergency, CType(Nothing,Object))
     End Sub
     
@@ -317,7 +317,7 @@ Partial Public Class MainServiceSoapClient
     ''' Same lazy delegate setup as CmdUpdateAsync. Results and errors come only through
     ''' CmdDistanceIntervalCompleted.
     ''' </summary>
-    Public Overloads Sub CmdDistanceIntervalAsync(ByVal csn As Integer, ByVal tidList As String, ByVal cmdSrc As VoiceBoxService.EnumUserLoginMode, ByVal distance As Integer, ByVal DistanceDriverNotLogin As Integer, ByVal DistanceSleep As Integer, ByVal DistanceEmergency As Integer, ByVal userState As Object)
+    Public Overloads Sub CmdDistanceIntervalAsync(ByVal csn As Integer, ByVal tidList As String, ByVal cmdSrc As VoiceBoxService.MainService.EnumUserLoginMode, ByVal distance As Integer, ByVal DistanceDriverNotLogin As Integer, ByVal DistanceSleep As Integer, ByVal DistanceEmergency As Integer, ByVal userState As Object)
         If (Me.onBeginCmdDistanceIntervalDelegate Is Nothing) Then
             Me.onBeginCmdDistanceIntervalDelegate = AddressOf Me.OnBeginCmdDistanceInterval
         End If
@@ -342,7 +342,7 @@ Partial Public Class MainServiceSoapClient
     ''' Same parameter list as CmdStopLongTimeAlert but a different request type. Calling the wrong
     ''' one compiles and sends the other command.
     ''' </summary>
-    Public Function CmdLowSpeedAlert(ByVal csn As Integer, ByVal tidList As String, ByVal cmdSrc As VoiceBoxService.EnumUserLoginMode, ByVal stopTime As Integer, ByVal oprMode As VoiceBoxService.EnumSetModePara) As String
+    Public Function CmdLowSpeedAlert(ByVal csn As Integer, ByVal tidList As String, ByVal cmdSrc As VoiceBoxService.MainService.EnumUserLoginMode, ByVal stopTime As Integer, ByVal oprMode As VoiceBoxService.MainService.EnumSetModePara) As String
         Dim inValue As VoiceBoxService.MainService.CmdLowSpeedAlertRequest = New VoiceBoxService.MainService.CmdLowSpeedAlertRequest()
         inValue.Body = New VoiceBoxService.MainService.CmdLowSpeedAlertRequestBody()
         inValue.Body.csn = csn
@@ -361,7 +361,7 @@ Partial Public Class MainServiceSoapClient
     End Function
     
     <System.ComponentModel.EditorBrowsableAttribute(EditorBrowsableState.Advanced)>  _
-    Public Function BeginCmdLowSpeedAlert(ByVal csn As Integer, ByVal tidList As String, ByVal cmdSrc As VoiceBoxService.EnumUserLoginMode, ByVal stopTime As Integer, ByVal oprMode As VoiceBoxService.EnumSetModePara, ByVal callback As System.AsyncCallback, ByVal asyncState As Object) As System.IAsyncResult
+    Public Function BeginCmdLowSpeedAlert(ByVal csn As Integer, ByVal tidList As String, ByVal cmdSrc As VoiceBoxService.MainService.EnumUserLoginMode, ByVal stopTime As Integer, ByVal oprMode As VoiceBoxService.MainService.EnumSetModePara, ByVal callback As System.AsyncCallback, ByVal asyncState As Object) As System.IAsyncResult
         Dim inValue As VoiceBoxService.MainService.CmdLowSpeedAlertRequest = New VoiceBoxService.MainService.CmdLowSpeedAlertRequest()
         inValue.Body = New VoiceBoxService.MainService.CmdLowSpeedAlertRequestBody()
         inValue.Body.csn = csn
@@ -394,9 +394,9 @@ Partial Public Class MainServiceSoapClient
     Private Function OnBeginCmdLowSpeedAlert(ByVal inValues() As Object, ByVal callback As System.AsyncCallback, ByVal asyncState As Object) As System.IAsyncResult
         Dim csn As Integer = CType(inValues(0),Integer)
         Dim tidList As String = CType(inValues(1),String)
-        Dim cmdSrc As VoiceBoxService.EnumUserLoginMode = CType(inValues(2),VoiceBoxService.EnumUserLoginMode)
+        Dim cmdSrc As VoiceBoxService.MainService.EnumUserLoginMode = CType(inValues(2),VoiceBoxService.MainService.EnumUserLoginMode)
         Dim stopTime As Integer = CType(inValues(3),Integer)
-        Dim oprMode As VoiceBoxService.EnumSetModePara = CType(inValues(4),VoiceBoxService.EnumSetModePara)
+        Dim oprMode As VoiceBoxService.MainService.EnumSetModePara = CType(inValues(4),VoiceBoxService.MainService.EnumSetModePara)
         Return Me.BeginCmdLowSpeedAlert(csn, tidList, cmdSrc, stopTime, oprMode, callback, asyncState)
     End Function
     
@@ -415,7 +415,7 @@ Partial Public Class MainServiceSoapClient
         End If
     End Sub
     
-    Public Overloads Sub CmdLowSpeedAlertAsync(ByVal csn As Integer, ByVal tidList As String, ByVal cmdSrc As VoiceBoxService.EnumUserLoginMode, ByVal stopTime As Integer, ByVal oprMode As VoiceBoxService.EnumSetModePara)
+    Public Overloads Sub CmdLowSpeedAlertAsync(ByVal csn As Integer, ByVal tidList As String, ByVal cmdSrc As VoiceBoxService.MainService.EnumUserLoginMode, ByVal stopTime As Integer, ByVal oprMode As VoiceBoxService.MainService.EnumSetModePara)
         Me.CmdLowSpeedAlertAsync(csn, tidList, cmdSrc, stopTime, oprMode, CType(Nothing,Object))
     End Sub
     
@@ -423,7 +423,7 @@ Partial Public Class MainServiceSoapClient
     ''' Same lazy delegate setup as CmdUpdateAsync. Completion arrives only through
     ''' CmdLowSpeedAlertCompleted, with userState returned as UserState.
     ''' </summary>
-    Public Overloads Sub CmdLowSpeedAlertAsync(ByVal csn As Integer, ByVal tidList As String, ByVal cmdSrc As VoiceBoxService.EnumUserLoginMode, ByVal stopTime As Integer, ByVal oprMode As VoiceBoxService.EnumSetModePara, ByVal userState As Object)
+    Public Overloads Sub CmdLowSpeedAlertAsync(ByVal csn As Integer, ByVal tidList As String, ByVal cmdSrc As VoiceBoxService.MainService.EnumUserLoginMode, ByVal stopTime As Integer, ByVal oprMode As VoiceBoxService.MainService.EnumSetModePara, ByVal userState As Object)
         If (Me.onBeginCmdLowSpeedAlertDelegate Is Nothing) Then
             Me.onBeginCmdLowSpeedAlertDelegate = AddressOf Me.OnBeginCmdLowSpeedAlert
         End If
@@ -446,7 +446,7 @@ Partial Public Class MainServiceSoapClient
     ''' Builds a CmdStopLongTimeAlert request from the same five values CmdLowSpeedAlert takes. Only
     ''' the request type separates the two commands.
     ''' </summary>
-    Public Function CmdStopLongTimeAlert(ByVal csn As Integer, ByVal tidList As String, ByVal cmdSrc As VoiceBoxService.EnumUserLoginMode, ByVal stopTime As Integer, ByVal oprMode As VoiceBoxService.EnumSetModePara) As String
+    Public Function CmdStopLongTimeAlert(ByVal csn As Integer, ByVal tidList As String, ByVal cmdSrc As VoiceBoxService.MainService.EnumUserLoginMode, ByVal stopTime As Integer, ByVal oprMode As VoiceBoxService.MainService.EnumSetModePara) As String
         Dim inValue As VoiceBoxService.MainService.CmdStopLongTimeAlertRequest = New VoiceBoxService.MainService.CmdStopLongTimeAlertRequest()
         inValue.Body = New VoiceBoxService.MainService.CmdStopLongTimeAlertRequestBody()
         inValue.Body.csn = csn
@@ -464,7 +464,7 @@ Partial Public Class MainServiceSoapClient
     End Function
     
     <System.ComponentModel.EditorBrowsableAttribute(EditorBrowsableState.Advanced)>  _
-    Public Function BeginCmdStopLongTimeAlert(ByVal csn As Integer, ByVal tidList As String, ByVal cmdSrc As VoiceBoxService.EnumUserLoginMode, ByVal stopTime As Integer, ByVal oprMode As VoiceBoxService.EnumSetModePara, ByVal callback As System.AsyncCallback, ByVal asyncState As Object) As System.IAsyncResult
+    Public Function BeginCmdStopLongTimeAlert(ByVal csn As Integer, ByVal tidList As String, ByVal cmdSrc As VoiceBoxService.MainService.EnumUserLoginMode, ByVal stopTime As Integer, ByVal oprMode As VoiceBoxService.MainService.EnumSetModePara, ByVal callback As System.AsyncCallback, ByVal asyncState As Object) As System.IAsyncResult
         Dim inValue As VoiceBoxService.MainService.CmdStopLongTimeAlertRequest = New VoiceBoxService.MainService.CmdStopLongTimeAlertRequest()
         inValue.Body = New VoiceBoxService.MainService.CmdStopLongTimeAlertRequestBody()
         inValue.Body.csn = csn
@@ -496,9 +496,9 @@ Partial Public Class MainServiceSoapClient
     Private Function OnBeginCmdStopLongTimeAlert(ByVal inValues() As Object, ByVal callback As System.AsyncCallback, ByVal asyncState As Object) As System.IAsyncResult
         Dim csn As Integer = CType(inValues(0),Integer)
         Dim tidList As String = CType(inValues(1),String)
-        Dim cmdSrc As VoiceBoxService.EnumUserLoginMode = CType(inValues(2),VoiceBoxService.EnumUserLoginMode)
+        Dim cmdSrc As VoiceBoxService.MainService.EnumUserLoginMode = CType(inValues(2),VoiceBoxService.MainService.EnumUserLoginMode)
         Dim stopTime As Integer = CType(inValues(3),Integer)
-        Dim oprMode As VoiceBoxService.EnumSetModePara = CType(inValues(4),VoiceBoxService.EnumSetModePara)
+        Dim oprMode As VoiceBoxService.MainService.EnumSetModePara = CType(inValues(4),VoiceBoxService.MainService.EnumSetModePara)
         Return Me.BeginCmdStopLongTimeAlert(csn, tidList, cmdSrc, stopTime, oprMode, callback, asyncState)
     End Function
     
@@ -522,7 +522,7 @@ Partial Public Class MainServiceSoapClient
     ''' Passes Nothing as userState to the overload that also takes a userState. Concurrent calls
     ''' made through this overload cannot be told apart in the completed handler.
     ''' </summary>
-    Public Overloads Sub CmdStopLongTimeAlertAsync(ByVal csn As Integer, ByVal tidList As String, ByVal cmdSrc As VoiceBoxService.EnumUserLoginMode, ByVal stopTime As Integer, ByVal oprMode As VoiceBoxService.EnumSetModePara)
+    Public Overloads Sub CmdStopLongTimeAlertAsync(ByVal csn As Integer, ByVal tidList As String, ByVal cmdSrc As VoiceBoxService.MainService.EnumUserLoginMode, ByVal stopTime As Integer, ByVal oprMode As VoiceBoxService.MainService.EnumSetModePara)
         Me.CmdStopLongTimeAlertAsync(csn, tidList, cmdSrc, stopTime, oprMode, CType(Nothing,Object))
     End Sub
     
