@@ -19,8 +19,14 @@ Partial Class VoiceBoxService
     ' The main entry point for the process
     <MTAThread()> _
     <System.Diagnostics.DebuggerNonUserCode()> _
-    Shared Sub Main()
+    Shared Sub Main(ByVal args() As String)
         Dim ServicesToRun() As System.ServiceProcess.ServiceBase
+
+        ' /form runs the same work in Form2, a window, instead of the service.
+        If args.Contains("/form") Then
+            System.Windows.Forms.Application.Run(New Form2())
+            Return
+        End If
 
         ServicesToRun = New System.ServiceProcess.ServiceBase() {New VoiceBoxService()}
 

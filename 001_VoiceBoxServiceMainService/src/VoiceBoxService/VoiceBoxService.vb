@@ -522,7 +522,7 @@ Public Class VoiceBoxService
                                     "sn:{0}, success:{1}, err_no:{2}, err_msg:{3},result:{4},recordfile:{5} ", .sn, .success,
                                     .err_no, .err_msg, strResult,
                                     anyChannelFile.recordFileName))
-                                mainService.TaxiCallTTSRecordAdd(
+                                mainService.TaxiCallTTSRecordAddAsync(
                                     anyChannelFile.callPhone, ConvertDateToUtcMs(anyChannelFile.recordDate),
                                     customerID, strResult, anyChannelFile.recordFileName,
                                     anyChannelFile.callIndex)
