@@ -227,3 +227,38 @@ Public Class UpdateDriverRequestBody
         Me.cdStr = cdStr
     End Sub
 End Class
+
+''' <summary>
+''' Server side of the nine terminal commands that WCFService answers. Same contract namespace,
+''' SOAP actions and message contracts as MainServiceSoap, so MainServiceSoapClient reaches it.
+''' </summary>
+<System.ServiceModel.ServiceContractAttribute([Namespace]:="http://tempuri.org/")> _
+Public Interface IMainService
+
+    <System.ServiceModel.OperationContractAttribute(Action:="http://tempuri.org/CmdListen", ReplyAction:="*")> _
+    Function CmdListen(ByVal request As CmdListenRequest) As CmdListenResponse
+
+    <System.ServiceModel.OperationContractAttribute(Action:="http://tempuri.org/CmdSetShakeAlert", ReplyAction:="*")> _
+    Function CmdSetShakeAlert(ByVal request As CmdSetShakeAlertRequest) As CmdSetShakeAlertResponse
+
+    <System.ServiceModel.OperationContractAttribute(Action:="http://tempuri.org/CmdCancelAlert", ReplyAction:="*")> _
+    Function CmdCancelAlert(ByVal request As CmdCancelAlertRequest) As CmdCancelAlertResponse
+
+    <System.ServiceModel.OperationContractAttribute(Action:="http://tempuri.org/CmdCtrlEquipmentForZALNOTOR", ReplyAction:="*")> _
+    Function CmdCtrlEquipmentForZALNOTOR(ByVal request As CmdCtrlEquipmentForZALNOTORRequest) As CmdCtrlEquipmentForZALNOTORResponse
+
+    <System.ServiceModel.OperationContractAttribute(Action:="http://tempuri.org/CmdVoiceOpenClose", ReplyAction:="*")> _
+    Function CmdVoiceOpenClose(ByVal request As CmdVoiceOpenCloseRequest) As CmdVoiceOpenCloseResponse
+
+    <System.ServiceModel.OperationContractAttribute(Action:="http://tempuri.org/CmdVoiceAdv", ReplyAction:="*")> _
+    Function CmdVoiceAdv(ByVal request As CmdVoiceAdvRequest) As CmdVoiceAdvResponse
+
+    <System.ServiceModel.OperationContractAttribute(Action:="http://tempuri.org/CmdReset", ReplyAction:="*")> _
+    Function CmdReset(ByVal request As CmdResetRequest) As CmdResetResponse
+
+    <System.ServiceModel.OperationContractAttribute(Action:="http://tempuri.org/CmdVoiceModifyLockStatus", ReplyAction:="*")> _
+    Function CmdVoiceModifyLockStatus(ByVal request As CmdVoiceModifyLockStatusRequest) As CmdVoiceModifyLockStatusResponse
+
+    <System.ServiceModel.OperationContractAttribute(Action:="http://tempuri.org/CmdVoiceMoidfySpkChannel", ReplyAction:="*")> _
+    Function CmdVoiceMoidfySpkChannel(ByVal request As CmdVoiceMoidfySpkChannelRequest) As CmdVoiceMoidfySpkChannelResponse
+End Interface

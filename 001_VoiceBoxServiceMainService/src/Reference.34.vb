@@ -113,6 +113,7 @@ Public Enum EnumListenType
     
     <System.Runtime.Serialization.EnumMemberAttribute()>  _
     直接通话 = 3
+    <System.Runtime.Serialization.EnumMemberAttribute()> [Stop] = 4
 End Enum
 
 ''' <summary>

@@ -63,6 +63,7 @@ Public Class VoiceBoxService
     Private tipFile As String
 
     WithEvents mainService As New MainService.MainServiceSoapClient()
+    Private wcfHost As ServiceModel.ServiceHost
 
     ''' <summary>
     ''' Kept in a field so the delegate handed to native code stays reachable for the life of the
@@ -258,6 +259,10 @@ Public Class VoiceBoxService
                 .Delimiter = "---"
                 .TraceOutputOptions = TraceOptions.DateTime
             End With
+
+            ' Endpoint of WCFService from app.config (system.serviceModel/services).
+            wcfHost = New ServiceModel.ServiceHost(GetType(WCFService))
+            wcfHost.Open()
 
             With batchSendReqTimer
                 ' Not started here. It starts on hang-up or on an agree ack.
