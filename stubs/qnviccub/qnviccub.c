@@ -144,20 +144,22 @@ static short *read_wav_8k(const char *path, size_t *count)
     frames = data_len / (nch * bits / 8);
     n = (size_t)((double)frames * 8000 / rate);
     out = malloc((n ? n : 1) * sizeof(short));
+    /* Down to 8 kHz by averaging the source frames each output sample spans (a plain low-pass
+       against aliasing), up to 8 kHz by linear interpolation. */
     for (i = 0; i < n; i++) {
-        double t = (double)i * rate / 8000, v[2];
-        size_t f = (size_t)t, k;
-        unsigned c;
-        for (k = 0; k < 2; k++) {
-            size_t fk = f + k < frames ? f + k : frames - 1;
-            v[k] = 0;
+        double t = (double)i * rate / 8000, sum = 0;
+        size_t first = (size_t)t, last = rate > 8000 ? (size_t)((double)(i + 1) * rate / 8000) : first + 2, f;
+        for (f = first; f < last; f++) {
+            size_t fk = f < frames ? f : frames - 1;
+            double v = 0, w = rate > 8000 ? 1 : (f == first ? 1 - (t - first) : t - first);
+            unsigned c;
             for (c = 0; c < nch; c++) {
                 const unsigned char *s = data + (fk * nch + c) * (bits / 8);
-                v[k] += bits == 16 ? (short)rd16(s) : (s[0] - 128) * 256;
+                v += bits == 16 ? (short)rd16(s) : (s[0] - 128) * 256;
             }
-            v[k] /= nch;
+            sum += w * v / nch;
         }
-        out[i] = (short)(v[0] + (v[1] - v[0]) * (t - f));
+        out[i] = (short)(rate > 8000 ? sum / (last - first) : sum);
     }
     free(buf);
     *count = n;
