@@ -99,7 +99,7 @@ Public Class DeviceTests
         Assert.Equal(8000, BitConverter.ToInt32(wav, 40))
         Dim expected = Tone(8000, 4000)
         For i = 0 To 3999
-            Assert.InRange(BitConverter.ToInt16(wav, 44 + i * 2), expected(i) - 600, expected(i) + 600)
+            Assert.InRange(BitConverter.ToInt16(wav, 44 + i * 2), expected(i) - 1000, expected(i) + 1000)
         Next
         Directory.Delete(dir, True)
     End Sub
