@@ -70,7 +70,7 @@ Public Class LcqxtSmsStub
             remainPoints -= mobiles.Length
             Dim content = form("content").Replace(vbCrLf, "\n").Replace(vbLf, "\n").Replace(vbCr, "\n")
             File.AppendAllText(outboxFile, String.Join(ControlChars.Tab, {taskCount.ToString(), DateTime.Now.ToString("yyyy-MM-dd HH:mm:ss"),
-                form("userid"), form("account"), String.Join(",", mobiles), content}) & vbLf, Encoding.UTF8)
+                form("userid"), form("account"), String.Join(",", mobiles), content}) & vbLf, New UTF8Encoding(False))
             Return Reply("Success", "ok", taskCount, mobiles.Length)
         End SyncLock
     End Function
