@@ -58,7 +58,7 @@ Namespace Voice
                             .AddWithValue("@distance", info.distance)
                             .AddWithValue("@duration", info.duration)
                             .AddWithValue("@roadName", info.roadName)
-                            .Add("@roadPoints", SqlDbType.VarBinary, -1).Value = info.roadPoints
+                            .AddWithValue("@roadPoints", info.roadPoints)
                             .AddWithValue("@terminalid", info.terminalid)
                             .AddWithValue("@vehicleno", info.vehicleno)
                             .AddWithValue("@details", info.details)

@@ -121,7 +121,7 @@ CREATE TABLE HistoryRoadInfo (
     distance FLOAT,
     duration INT,
     roadName NVARCHAR(50),
-    roadPoints VARBINARY(MAX),
+    roadPoints VARBINARY(8000),
     terminalid NVARCHAR(50),
     vehicleno NVARCHAR(50),
     details NVARCHAR(200),
