@@ -181,15 +181,15 @@ Namespace Voice
                 Dim emptyData As Byte() = New Byte(0) {}
                 Array.Resize(emptyData, 0)
 
-                If recBytes.Length < 21 Then
-                    RaiseEvent RecErrPacket(recBytes, recBytes, emptyData)
-                    Return
+                If remainData.Length > 0 Then
+                    recBytes = remainData.Concat(recBytes).ToArray()
+                    ReDim Preserve remainData(-1)
                 End If
 
-                If remainData.Length > 0 Then
-                    Array.Copy(recBytes, 0, remainData, remainData.Length, recBytes.Length)
-                    recBytes = remainData
-                    ReDim Preserve remainData(-1)
+                If recBytes.Length < 21 Then
+                    remainData = recBytes
+                    RaiseEvent RecErrPacket(recBytes, recBytes, remainData)
+                    Return
                 End If
 
                 Dim startIndex As Integer = Array.IndexOf(recBytes, headFlag)
@@ -217,6 +217,10 @@ Namespace Voice
                     Dim dataLen As UInt16 = GetShortFromByteArray(recBytes, index)
                     index += 2
 
+                    If recBytes.Length < index + dataLen + 1 Then
+                        remainData = recBytes
+                        Return
+                    End If
                     Dim data As Byte() = New Byte(dataLen - 1) {}
                     Array.Copy(recBytes, index, data, 0, dataLen)
                     index += dataLen
@@ -234,11 +238,11 @@ Namespace Voice
                             BatchRec(tmpBytes, itcp, isSingleTest, writeFile, remainData, smsCustomerId, smsUserName, smsPwd, gaoDeKey, dbStr)
                         End If
                     Else
-                        Array.Copy(recBytes, 0, remainData, remainData.Length, recBytes.Length)
+                        remainData = recBytes.Skip(startIndex + 1).ToArray()
                         RaiseEvent RecErrPacket(recBytes, recBytes, remainData)
                     End If
                 Else
-                    Array.Copy(recBytes, 0, remainData, remainData.Length, recBytes.Length)
+                    remainData = recBytes
                     RaiseEvent RecErrPacket(recBytes, recBytes, remainData)
                 End If
 
