@@ -1,0 +1,93 @@
+Imports System.Net
+Imports System.Net.Sockets
+Imports System.Threading
+Imports WindowsControlLibrary.GaoDe
+Imports WindowsControlLibrary.LcqxtSms
+Imports WindowsControlLibrary.Voice
+
+''' <summary>
+''' The host's part of the voice server: the voice manager with its database, and the TCP listener whose
+''' connections each get a TITCP and pass what they receive to BatchRec.
+''' </summary>
+Public Class VoiceServerHost
+    Private ReadOnly settings As ExampleSettings
+    Private listener As TcpListener
+    Private ReadOnly clients As New List(Of TcpClient)
+
+    Public ReadOnly Property Manager As New ClassTaxiVoiceManager(False)
+    Public ReadOnly Property ConnectionString As String
+    Public ReadOnly Property ListenEndPoint As IPEndPoint
+
+    Public Sub New(ByVal settings As ExampleSettings)
+        Me.settings = settings
+        ConnectionString = settings.GetConnectionString()
+        If settings.GaoDeRegeoUrl.Length > 0 Then ClassGetGaoDeAddrSync.RegeoUrl = settings.GaoDeRegeoUrl
+        If settings.LcqxtSmsUrl.Length > 0 Then ClassLcqxtSmsManager.SmsUrl = settings.LcqxtSmsUrl
+    End Sub
+
+    Public Sub Start()
+        Manager.INitZipCode(ConnectionString)
+        Manager.ReadVoiceHash()
+
+        listener = New TcpListener(IPAddress.Parse(settings.Gate.appCommAddr), settings.Gate.AppCommPort)
+        listener.Start()
+        _ListenEndPoint = CType(listener.LocalEndpoint, IPEndPoint)
+        Dim acceptThread As New Thread(AddressOf AcceptLoop) With {.IsBackground = True}
+        acceptThread.Start()
+
+        ' The Android apps' UDP side (ClassAndroidUdpClient on settings.Gate.appLocalListenPort) joins here.
+    End Sub
+
+    Private Sub AcceptLoop()
+        Try
+            Do
+                Dim client As TcpClient = listener.AcceptTcpClient()
+                SyncLock clients
+                    clients.Add(client)
+                End SyncLock
+                Dim receiveThread As New Thread(AddressOf ReceiveLoop) With {.IsBackground = True}
+                receiveThread.Start(client)
+            Loop
+        Catch ex As SocketException
+            ' The listener was stopped.
+        Catch ex As ObjectDisposedException
+        End Try
+    End Sub
+
+    Private Sub ReceiveLoop(ByVal o As Object)
+        Dim client As TcpClient = CType(o, TcpClient)
+        Dim itcp As New TITCP(client)
+        Dim remainData As Byte() = New Byte() {}
+        Dim buffer As Byte() = New Byte(8191) {}
+        Try
+            Dim stream As NetworkStream = client.GetStream()
+            Do
+                Dim count As Integer = stream.Read(buffer, 0, buffer.Length)
+                If count <= 0 Then Exit Do
+                Dim recBytes As Byte() = New Byte(count - 1) {}
+                Array.Copy(buffer, recBytes, count)
+                ' The manager's tables are not guarded against two connections at once: one frame at a time.
+                SyncLock Manager
+                    Manager.BatchRec(recBytes, itcp, False, False, remainData, settings.SmsCustomerId, settings.SmsUserName, settings.SmsPassword, settings.GaoDeKey, ConnectionString)
+                End SyncLock
+            Loop
+        Catch ex As Exception
+            ' The terminal went away or the host stopped.
+        Finally
+            client.Close()
+            SyncLock clients
+                clients.Remove(client)
+            End SyncLock
+        End Try
+    End Sub
+
+    Public Sub [Stop]()
+        Manager.SaveVoiceHash()
+        listener.Stop()
+        SyncLock clients
+            For Each client As TcpClient In clients
+                client.Close()
+            Next
+        End SyncLock
+    End Sub
+End Class
