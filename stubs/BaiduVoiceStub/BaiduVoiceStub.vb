@@ -69,7 +69,14 @@ Public Class BaiduVoiceStub
     End Sub
 
     Private Function Token(body As String, ByRef status As Integer) As JObject
-        Dim form = Web.HttpUtility.ParseQueryString(body)
+        ' Parsed here, not with System.Web's HttpUtility: on Mono that puts System.Web's configuration
+        ' system in place for the whole process, and a host's own app.config sections (WCF clients)
+        ' then read as empty.
+        Dim form As New Dictionary(Of String, String) From {{"grant_type", ""}, {"client_id", ""}, {"client_secret", ""}}
+        For Each pair In body.Split("&"c)
+            Dim kv = pair.Split({"="c}, 2)
+            form(Uri.UnescapeDataString(kv(0).Replace("+", " "))) = If(kv.Length > 1, Uri.UnescapeDataString(kv(1).Replace("+", " ")), "")
+        Next
         If form("grant_type") = "client_credentials" AndAlso form("client_id") = apiKey AndAlso form("client_secret") = secretKey Then
             Dim newToken = Guid.NewGuid().ToString("N")
             SyncLock tokens

@@ -45,7 +45,13 @@ Public Class LcqxtSmsStub
                 Dim form = context.Request.QueryString
                 If context.Request.HttpMethod = "POST" Then
                     Using reader As New StreamReader(context.Request.InputStream, Encoding.UTF8)
-                        form = Web.HttpUtility.ParseQueryString(reader.ReadToEnd(), Encoding.UTF8)
+                        ' Not System.Web's HttpUtility: on Mono it puts System.Web's configuration system in
+                        ' place for the whole process, and a host's own app.config sections then read as empty.
+                        form = New Specialized.NameValueCollection()
+                        For Each pair In reader.ReadToEnd().Split("&"c)
+                            Dim kv = pair.Split({"="c}, 2)
+                            form.Add(Uri.UnescapeDataString(kv(0).Replace("+", " ")), If(kv.Length > 1, Uri.UnescapeDataString(kv(1).Replace("+", " ")), ""))
+                        Next
                     End Using
                 End If
                 Dim bytes = Encoding.UTF8.GetBytes(Send(form))

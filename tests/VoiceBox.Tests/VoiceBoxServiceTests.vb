@@ -1,0 +1,273 @@
+Imports System.IO
+Imports System.Net
+Imports System.Net.Sockets
+Imports System.Reflection
+Imports System.ServiceModel
+Imports System.Threading
+Imports System.Windows.Forms
+Imports System.Xml.Serialization
+Imports MainServiceStub
+Imports SqlServerStub
+Imports VoiceServerExample
+Imports WindowsControlLibrary
+Imports WindowsControlLibrary.Voice
+
+''' <summary>
+''' What the voice box (the service or Form2) works against in a test: the library's example host as
+''' voice server on the SQL Server stand-in, the Baidu and MainService stand-ins, Voice.ini pointing at
+''' them, and the qnviccub stand-in playing the given call script. Each on a free port of 127.0.0.1.
+''' </summary>
+Public Class VoiceBoxRig
+    Implements IDisposable
+
+    Public ReadOnly CustomerID As String = (3700000000L + New Random().Next(0, 99999999)).ToString()
+    Public ReadOnly Host As VoiceServerHost
+    Public ReadOnly RecordsFile As String
+    Public ReadOnly MainServiceAddress As String
+    Public ReadOnly Dir As String = Path.Combine(Path.GetTempPath(), "voicebox-" & Guid.NewGuid().ToString("N"))
+    ' TaxiCallVoiceRcvEnd as the server raised it: phone, bytes received.
+    Public ReadOnly Received As New List(Of KeyValuePair(Of String, Byte()))
+    Private ReadOnly db As TdsServer
+    Private ReadOnly speech As BaiduVoiceStub.BaiduVoiceStub
+    Private ReadOnly mainService As ServiceHost
+    Private ReadOnly logStart As Long
+
+    Public Const ApiKey As String = "voicebox-key"
+    Public Const SecretKey As String = "voicebox-secret"
+
+    Public Sub New(ByVal port As String, ByVal ParamArray calls As String())
+        Directory.CreateDirectory(Dir)
+        Dim log As String = LogFile()
+        If log IsNot Nothing Then logStart = New FileInfo(log).Length
+
+        db = New TdsServer(0, Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "TaxiSchema.sql"))
+        db.Start()
+        Dim s As New ExampleSettings
+        With s.Gate
+            .appCommAddr = "127.0.0.1"
+            .AppCommPort = 0
+            .appDatabaseServerAddr = "127.0.0.1"
+            .appDatabaseServerPort = db.Port
+            .appDatabaseServerUsername = "sa"
+            .appDatabaseServerPass = "sa"
+        End With
+        Dim settingsFile As String = Path.Combine(Dir, "VoiceServerExample.settings.xml")
+        Using fs As New FileStream(settingsFile, FileMode.Create)
+            Call New XmlSerializer(GetType(ExampleSettings)).Serialize(fs, s)
+        End Using
+        Host = New VoiceServerHost(ExampleSettings.Load(settingsFile))
+        Host.Start()
+        AddHandler Host.Manager.TaxiCallVoiceRcvEnd,
+            Sub(o, phone, src, ch, res, id, comp, data, sn)
+                SyncLock Received
+                    Received.Add(New KeyValuePair(Of String, Byte())(phone, data))
+                End SyncLock
+            End Sub
+
+        Dim speechPort As Integer = FreePort()
+        speech = New BaiduVoiceStub.BaiduVoiceStub(speechPort, ApiKey, SecretKey)
+        speech.Start()
+        BaiduApi.ClassBaiduVoiceInterfaceManager.TokenUrl = String.Format("http://127.0.0.1:{0}/oauth/2.0/token", speechPort)
+        BaiduApi.ClassBaiduVoiceInterfaceManager.VoiceUrl = String.Format("http://127.0.0.1:{0}/server_api", speechPort)
+
+        RecordsFile = Path.Combine(Dir, "records.txt")
+        MainServiceAddress = String.Format("http://127.0.0.1:{0}/MainService.asmx", FreePort())
+        mainService = StubMainService.Open(MainServiceAddress, RecordsFile)
+
+        If port Is Nothing Then port = Host.ListenEndPoint.Port.ToString()
+        Dim tip As String = Path.Combine(Dir, "tip.wav")
+        File.Copy(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "tip.wav"), tip)
+        File.WriteAllLines(IniFile(), {"[Voice]", "ServerPort=" & port, "serverIp=127.0.0.1", "customerID=" & CustomerID,
+                                       "baiDuVoiceApiKey=" & ApiKey, "baiDuVoiceSecretKey=" & SecretKey, "tipFile=" & tip})
+
+        ' Each call: ring, the number, the tip ends, the caller speaks the sentence, hangs up; the first
+        ' rings once the box has had time to start (its speech token included).
+        Dim speechFile As String = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "data", "good-morning-8k.wav")
+        Dim script As New List(Of String) From {"sleep 3000"}
+        For i As Integer = 0 To calls.Length - 1
+            script.AddRange({"ring " & i, "cid " & i & " " & calls(i), "played " & i, "speak " & i & " " & speechFile, "hangup " & i, "sleep 1000"})
+        Next
+        File.WriteAllLines(Path.Combine(Dir, "calls.txt"), script)
+        Environment.SetEnvironmentVariable("QNV_SCRIPT", Path.Combine(Dir, "calls.txt"))
+    End Sub
+
+    ''' <summary>Voice.ini where ClassIniOpr reads it: the entry program's folder, or under a test runner the library's.</summary>
+    Public Shared Function IniFile() As String
+        Dim app As Assembly = If(Assembly.GetEntryAssembly(), GetType(ClassIniOpr).Assembly)
+        Return Path.Combine(Path.GetDirectoryName(app.Location), "Voice.ini")
+    End Function
+
+    ''' <summary>The box's log, VoiceServicelog in its start folder.</summary>
+    Private Shared Function LogFile() As String
+        Return Directory.GetFiles(Application.StartupPath, "VoiceServicelog*.log").OrderBy(Function(f) File.GetLastWriteTimeUtc(f)).LastOrDefault()
+    End Function
+
+    ''' <summary>What the box logged since this rig was made.</summary>
+    Public Function LogText() As String
+        Dim log As String = LogFile()
+        If log Is Nothing Then Return ""
+        Using fs As New FileStream(log, FileMode.Open, FileAccess.Read, FileShare.ReadWrite)
+            If fs.Length <= logStart Then Return ""
+            fs.Seek(logStart, SeekOrigin.Begin)
+            Using r As New StreamReader(fs, Text.Encoding.UTF8)
+                Return r.ReadToEnd()
+            End Using
+        End Using
+    End Function
+
+    Public Function Logged(ByVal text As String, Optional ByVal timeoutMs As Integer = 10000) As Boolean
+        Return SpinWait.SpinUntil(Function() LogText().Contains(text), timeoutMs)
+    End Function
+
+    ''' <summary>The records the MainService stand-in stored: number, time, callPhone, callDateMs, call time, companyId, ttsTxt, recordFile, boxCallIndex.</summary>
+    Public Function Records() As String()()
+        If Not File.Exists(RecordsFile) Then Return New String()() {}
+        Using fs As New FileStream(RecordsFile, FileMode.Open, FileAccess.Read, FileShare.ReadWrite)
+            Using r As New StreamReader(fs)
+                Return r.ReadToEnd().Split({vbLf}, StringSplitOptions.RemoveEmptyEntries).Select(Function(l) l.Split(CChar(vbTab))).ToArray()
+            End Using
+        End Using
+    End Function
+
+    ''' <summary>Terminals the voice server has in the box's channel 255.</summary>
+    Public Function BoxLoggedIn() As Boolean
+        SyncLock Host.Manager
+            Return Host.Manager.GetDetailsInfo().Contains("频道:255,终端数:1")
+        End SyncLock
+    End Function
+
+    Public Shared Function FreePort() As Integer
+        Dim l As New TcpListener(IPAddress.Loopback, 0)
+        l.Start()
+        Dim port As Integer = CType(l.LocalEndpoint, IPEndPoint).Port
+        l.Stop()
+        Return port
+    End Function
+
+    ''' <summary>Ends what the box left running: its TCP client, its timers and the service's WCF host.</summary>
+    Public Shared Sub StopBox(ByVal box As Object)
+        Dim wcfHost As FieldInfo = box.GetType().GetField("wcfHost", BindingFlags.NonPublic Or BindingFlags.Instance)
+        If wcfHost IsNot Nothing AndAlso wcfHost.GetValue(box) IsNot Nothing Then CType(wcfHost.GetValue(box), ServiceHost).Abort()
+        For Each name As String In {"tcpClientToVoiceServer", "batchSendHeart", "batchSendReqTimer"}
+            Dim member As Object = box.GetType().GetProperty(name, BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(box)
+            If TypeOf member Is ClassTcpClientAsync Then
+                CType(member, ClassTcpClientAsync).Close()
+            Else
+                CType(member, Timers.Timer).Stop()
+            End If
+        Next
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        Try
+            Host.Stop()
+        Catch ex As Exception
+        End Try
+        mainService.Close()
+        speech.Dispose()
+        db.Stop()
+        For Each record In Records()
+            File.Delete(record(7))
+        Next
+        Directory.Delete(Dir, True)
+    End Sub
+End Class
+
+''' <summary>
+''' The voice-box service through its own OnStart and OnStop, as mono-service runs it, with VoiceBoxRig's
+''' voice server, stand-ins and call script.
+''' </summary>
+<Collection("PhoneBox")>
+Public Class VoiceBoxServiceTests
+    Implements IDisposable
+
+    Private rig As VoiceBoxRig
+    Private ReadOnly service As New VoiceBoxService.VoiceBoxService()
+
+    Private Sub Start(ByVal port As String, ByVal ParamArray calls As String())
+        rig = New VoiceBoxRig(port, calls)
+        ' The service's MainService client, at the stand-in's address of this run.
+        Dim client = CType(GetType(VoiceBoxService.VoiceBoxService).GetProperty("mainService", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(service), VoiceBoxService.MainService.MainServiceSoapClient)
+        client.Endpoint.Address = New EndpointAddress(rig.MainServiceAddress)
+        GetType(VoiceBoxService.VoiceBoxService).GetMethod("OnStart", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(service, {New String() {}})
+    End Sub
+
+    Private Sub [Stop]()
+        GetType(VoiceBoxService.VoiceBoxService).GetMethod("OnStop", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(service, Nothing)
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        [Stop]()
+        VoiceBoxRig.StopBox(service)
+        rig.Dispose()
+    End Sub
+
+    <Fact>
+    Public Sub StartOpensTheBoxAndLogsIn()
+        Start(Nothing)
+        Assert.True(rig.Logged("收到服务器发来的命令:登陆确认,结果:成功"), rig.LogText())
+        Assert.Contains("打开设备成功", rig.LogText())
+        Assert.True(rig.BoxLoggedIn())
+    End Sub
+
+    <Fact>
+    Public Sub MissingPortIsLoggedAndTheServiceKeepsRunning()
+        Start("")
+        Assert.True(rig.Logged("Form1_Load"), rig.LogText())
+        Assert.Contains("打开设备成功", rig.LogText())
+        Assert.False(rig.BoxLoggedIn())
+    End Sub
+
+    <Fact>
+    Public Sub HeartbeatIsAnswered()
+        Start(Nothing)
+        Assert.True(rig.Logged("登陆确认,结果:成功"))
+        GetType(VoiceBoxService.VoiceBoxService).GetMethod("batchSendHeart_Elapsed", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(service, {Nothing, Nothing})
+        Assert.True(rig.Logged("收到服务器发来的命令:心跳包确认,结果:成功"), rig.LogText())
+    End Sub
+
+    <Fact>
+    Public Sub CallIsAnsweredRecordedAndItsTextStored()
+        Dim before As Long = ConvertDateToUtcMs(Now)
+        Start(Nothing, "13800138001")
+        Assert.True(SpinWait.SpinUntil(Function() rig.Records().Length = 1, 15000), rig.LogText())
+        Dim record As String() = rig.Records()(0)
+        Assert.Equal("13800138001", record(2))
+        Assert.InRange(CLng(record(3)), before, ConvertDateToUtcMs(Now))
+        Assert.Equal(rig.CustomerID, record(5))
+        Assert.Contains("good morning", record(6))
+        Assert.StartsWith(Path.Combine(Application.StartupPath, "recordFile"), record(7).Replace("\", "/"))
+        Assert.True(File.Exists(record(7)))
+        Assert.True(rig.Logged(".Cancelled:False, .Error:, .Result:1" & vbTab), rig.LogText())
+    End Sub
+
+    <Fact>
+    Public Sub RecordingsAreUploadedChunkByChunkOneAfterTheOther()
+        Start(Nothing, "13800138001", "13900139002")
+        Assert.True(SpinWait.SpinUntil(Function() rig.Received.Count = 2, 20000), rig.LogText())
+        Dim records As String()() = rig.Records()
+        For i As Integer = 0 To 1
+            Dim phone As String = rig.Received(i).Key
+            Assert.Equal({"13800138001", "13900139002"}(i), phone)
+            ' What the service made of its recording: AMBE, cut by 3000 bytes, compacted.
+            Dim ambe As Byte() = BatchEncodeWav2AMBE(records.Single(Function(r) r(2) = phone)(7), EnumAMBERate.BCMR_58bps)
+            Array.Resize(ambe, ambe.Length - 3000)
+            Assert.Equal(BatchAMBECompact(ambe), rig.Received(i).Value)
+        Next
+        Dim log As String = rig.LogText()
+        Assert.Equal(2, Split(log, "VoiceCmdEndSendCallVoiceAck,结果:成功").Length - 1)
+        Assert.Equal(2, Split(log, "ReqEndCallVoice,结果:成功_正在转发语音中").Length - 1)
+        Assert.Equal(rig.Received.Sum(Function(r) (r.Value.Length + 509) \ 510), Split(log, "VoiceCmdSendCallVoiceAck,结果:成功").Length - 1)
+    End Sub
+
+    <Fact>
+    Public Sub StopLogsOutAndClosesTheBox()
+        Start(Nothing)
+        Assert.True(rig.Logged("登陆确认,结果:成功"))
+        [Stop]()
+        Assert.True(SpinWait.SpinUntil(Function() Not rig.BoxLoggedIn(), 5000))
+        Assert.True(rig.Logged("收到服务器发来的命令:LogOut,结果:成功"), rig.LogText())
+        Assert.Contains("关闭设备成功", rig.LogText())
+    End Sub
+
+End Class
