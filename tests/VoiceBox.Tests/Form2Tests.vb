@@ -1,0 +1,51 @@
+Imports System.IO
+Imports System.Threading
+Imports System.Windows.Forms
+Imports WindowsControlLibrary
+
+''' <summary>
+''' Form2, the voice box in a window, through its own Load and FormClosing, with VoiceBoxRig's voice
+''' server, stand-ins and call script (under Xvfb).
+''' </summary>
+<Collection("PhoneBox")>
+Public Class Form2Tests
+
+    ' Form2 plays e:\聊城高唐.wav; the phone-box stand-in drops the drive letter, as MONO_IOMAP does.
+    Private Const tipFile As String = "/聊城高唐.wav"
+
+    <Fact>
+    Public Sub CallsAreRecordedAndUploadedAndClosingLogsOut()
+        Dim madeTip As Boolean = Not File.Exists(tipFile)
+        If madeTip Then File.Copy(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "tip.wav"), tipFile)
+        Dim before As String() = Directory.GetFiles(Application.StartupPath, "*.wav")
+        Dim rig As New VoiceBoxRig(Nothing, "13800138001", "13900139002")
+        Dim form As New VoiceBoxService.Form2()
+        Try
+            form.Show()
+            Assert.True(SpinWait.SpinUntil(Function() rig.BoxLoggedIn(), 10000), rig.LogText())
+            Assert.True(SpinWait.SpinUntil(Function() rig.Received.Count = 2, 25000), rig.LogText())
+            ' Form2 records into its start folder, one file per channel; the upload is that recording
+            ' in AMBE, compacted, whole.
+            Dim recordings As String() = Directory.GetFiles(Application.StartupPath, "*.wav").Except(before).OrderBy(Function(f) f.Substring(f.Length - 6)).ToArray()
+            Assert.Equal(2, recordings.Length)
+            For i As Integer = 0 To 1
+                Assert.Equal({"13800138001", "13900139002"}(i), rig.Received(i).Key)
+                Assert.EndsWith("-" & i & ".wav", recordings(i))
+                Assert.Equal(BatchAMBECompact(BatchEncodeWav2AMBE(recordings(i), EnumAMBERate.BCMR_58bps)), rig.Received(i).Value)
+            Next
+
+            form.Close()
+            Assert.True(SpinWait.SpinUntil(Function() Not rig.BoxLoggedIn(), 5000))
+            Assert.True(rig.Logged("关闭设备成功"), rig.LogText())
+        Finally
+            VoiceBoxRig.StopBox(form)
+            form.Dispose()
+            rig.Dispose()
+            For Each f As String In Directory.GetFiles(Application.StartupPath, "*.wav").Except(before)
+                File.Delete(f)
+            Next
+            If madeTip Then File.Delete(tipFile)
+        End Try
+    End Sub
+
+End Class
