@@ -7,7 +7,7 @@ Imports WindowsControlLibrary
 ''' The phone box through BriSdkLib, on the stand-in libqnviccub.so (built by make -C stubs/qnviccub
 ''' and copied beside the tests), and the AMBE upload data made from a recording.
 ''' </summary>
-<Collection("PhoneBox")>
+<Collection("VoiceBox")>
 Public Class DeviceTests
 
     <UnmanagedFunctionPointer(CallingConvention.StdCall, CharSet:=CharSet.Ansi)> _

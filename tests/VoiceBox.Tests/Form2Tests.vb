@@ -7,7 +7,7 @@ Imports WindowsControlLibrary
 ''' Form2, the voice box in a window, through its own Load and FormClosing, with VoiceBoxRig's voice
 ''' server, stand-ins and call script (under Xvfb).
 ''' </summary>
-<Collection("PhoneBox")>
+<Collection("VoiceBox")>
 Public Class Form2Tests
 
     ' Form2 plays e:\聊城高唐.wav; the phone-box stand-in drops the drive letter, as MONO_IOMAP does.
@@ -18,7 +18,7 @@ Public Class Form2Tests
         Dim madeTip As Boolean = Not File.Exists(tipFile)
         If madeTip Then File.Copy(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "tip.wav"), tipFile)
         Dim before As String() = Directory.GetFiles(Application.StartupPath, "*.wav")
-        Dim rig As New VoiceBoxRig(Nothing, "13800138001", "13900139002")
+        Dim rig As VoiceBoxRig = VoiceBoxRig.Create(Nothing, "13800138001", "13900139002")
         Dim form As New VoiceBoxService.Form2()
         Try
             form.Show()

@@ -35,7 +35,32 @@ Public Class VoiceBoxRig
     Public Const ApiKey As String = "voicebox-key"
     Public Const SecretKey As String = "voicebox-secret"
 
-    Public Sub New(ByVal port As String, ByVal ParamArray calls As String())
+    ''' <summary>
+    ''' Made (and ended) on a thread of its own: a test before it in the collection can leave a completed
+    ''' ambient transaction on the test thread (seen after WCFServiceTests on Mono), on which the SQL
+    ''' stand-in's connections throw.
+    ''' </summary>
+    Public Shared Function Create(ByVal port As String, ByVal ParamArray calls As String()) As VoiceBoxRig
+        Dim rig As VoiceBoxRig = Nothing
+        OnOwnThread(Sub() rig = New VoiceBoxRig(port, calls))
+        Return rig
+    End Function
+
+    Private Shared Sub OnOwnThread(ByVal work As Action)
+        Dim err As Exception = Nothing
+        Dim t As New Thread(Sub()
+                                Try
+                                    work()
+                                Catch ex As Exception
+                                    err = ex
+                                End Try
+                            End Sub)
+        t.Start()
+        t.Join()
+        If err IsNot Nothing Then Throw New Exception(err.Message, err)
+    End Sub
+
+    Private Sub New(ByVal port As String, ByVal calls As String())
         Directory.CreateDirectory(Dir)
         Dim log As String = LogFile()
         If log IsNot Nothing Then logStart = New FileInfo(log).Length
@@ -159,13 +184,15 @@ Public Class VoiceBoxRig
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
-        Try
-            Host.Stop()
-        Catch ex As Exception
-        End Try
-        mainService.Close()
-        speech.Dispose()
-        db.Stop()
+        OnOwnThread(Sub()
+                        Try
+                            Host.Stop()
+                        Catch ex As Exception
+                        End Try
+                        mainService.Close()
+                        speech.Dispose()
+                        db.Stop()
+                    End Sub)
         For Each record In Records()
             File.Delete(record(7))
         Next
@@ -174,10 +201,18 @@ Public Class VoiceBoxRig
 End Class
 
 ''' <summary>
+''' One at a time, the tests that share the process's phone box (the qnviccub stand-in), Voice.ini, the
+''' box's log and WCFService's endpoint from App.config.
+''' </summary>
+<CollectionDefinition("VoiceBox")>
+Public Class VoiceBoxCollection
+End Class
+
+''' <summary>
 ''' The voice-box service through its own OnStart and OnStop, as mono-service runs it, with VoiceBoxRig's
 ''' voice server, stand-ins and call script.
 ''' </summary>
-<Collection("PhoneBox")>
+<Collection("VoiceBox")>
 Public Class VoiceBoxServiceTests
     Implements IDisposable
 
@@ -185,7 +220,7 @@ Public Class VoiceBoxServiceTests
     Private ReadOnly service As New VoiceBoxService.VoiceBoxService()
 
     Private Sub Start(ByVal port As String, ByVal ParamArray calls As String())
-        rig = New VoiceBoxRig(port, calls)
+        rig = VoiceBoxRig.Create(port, calls)
         ' The service's MainService client, at the stand-in's address of this run.
         Dim client = CType(GetType(VoiceBoxService.VoiceBoxService).GetProperty("mainService", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(service), VoiceBoxService.MainService.MainServiceSoapClient)
         client.Endpoint.Address = New EndpointAddress(rig.MainServiceAddress)
@@ -197,6 +232,7 @@ Public Class VoiceBoxServiceTests
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
+        If rig Is Nothing Then Return
         [Stop]()
         VoiceBoxRig.StopBox(service)
         rig.Dispose()

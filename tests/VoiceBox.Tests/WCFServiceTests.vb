@@ -44,6 +44,7 @@ Public Class WCFServiceHostFixture
     End Sub
 End Class
 
+<Collection("VoiceBox")>
 Public Class WCFServiceTests
     Implements IClassFixture(Of WCFServiceHostFixture)
 
