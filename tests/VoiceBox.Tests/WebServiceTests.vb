@@ -5,8 +5,13 @@ Imports WindowsControlLibrary.BaiduApi
 Imports WindowsControlLibrary.GaoDe
 Imports WindowsControlLibrary.LcqxtSms
 
+' The services' addresses are shared settings: the tests that point them at a stand-in run in this
+' collection, and it runs alone, so that no other test meets a stand-in it did not start.
+<CollectionDefinition("WebServices", DisableParallelization:=True)>
+Public Class WebServicesCollection
+End Class
+
 ' The library's wrappers of the outside web services, each against its stand-in on 127.0.0.1.
-' The services' addresses are shared settings, so the tests that change them run in one collection.
 <Collection("WebServices")>
 Public Class WebServiceTests
 
