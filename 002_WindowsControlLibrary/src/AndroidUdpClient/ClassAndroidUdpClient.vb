@@ -234,7 +234,7 @@ Public Class ClassAndroidUdpClient
                     i += 1
                     Dim groupFlag As String = GetStringFromByteArray(entirePacket, CInt(groupFlagLen), i)
                     RaiseEvent RecMultimediaGroup(Me, recPacket2, mediaPath, mediaType, groupFlag, tmpClass)
-                    SendCommandMultiMediaAckToTer(EnumAndroidUdpCmd.上传多媒体信息到分组应答, ip, port, tidImei, CType(CType(serialNO, Byte), EnumAccessDeviceType), deviceType, callType, 1, CStr(serialNO))
+                    SendCommandMultiMediaAckToTer(EnumAndroidUdpCmd.上传多媒体信息到分组应答, ip, port, tidImei, deviceType, callType, 1, serialNO, mediaPath)
 
                 Case EnumAndroidUdpCmd.上传多媒体信息到用户
                     '上传多媒体信息到用户 , 00 05 0D 01 EA 0B 4C 00 00 00 10 37 44 59 39 30 39 30 00 6D 85 02 FB E8 04 4C 5D 0D 00 00 4E 00 00 00 00 00 00 00 01 EC B4 00 08 33 31 31 30 31 31 31 30 31 36 34 31 32 38 30 30 37 38 2E 33 67 70 05 63 69 6E 67 71 01 00  , 00   
@@ -249,7 +249,7 @@ Public Class ClassAndroidUdpClient
                     i += 1
                     Dim userFlag As String = GetStringFromByteArray(entirePacket, CInt(userFlagLen), i)
                     RaiseEvent RecMultimediaUser(Me, recPacket2, mediaPath, mediaType, userFlag, tmpClass)
-                    SendCommandMultiMediaAckToTer(EnumAndroidUdpCmd.上传多媒体信息到用户应答, ip, port, tidImei, CType(CType(serialNO, Byte), EnumAccessDeviceType), deviceType, callType, 1, CStr(serialNO))
+                    SendCommandMultiMediaAckToTer(EnumAndroidUdpCmd.上传多媒体信息到用户应答, ip, port, tidImei, deviceType, callType, 1, serialNO, mediaPath)
 
                 Case EnumAndroidUdpCmd.终端登录
                     SendCommandAckToTer(CType(EnumAndroidUdpCmd.终端登录应答, EnumAndroidUdpCmd), ip, port, tidImei, deviceType, callType, EnumTaxiCallAckResult.已应答_成功确认, serialNO)
@@ -520,7 +520,7 @@ Public Class ClassAndroidUdpClient
                         taxiRunningInfoManager.Insert(_databaseStr, tmpThri)
                         '给乘客发信息
                         Dim sendbytes As Byte() = GetDDOverAckBytes(callIndex, distance, fee)
-                        SendCommandToTer(EnumAndroidUdpCmd.通知乘客订单结束并提示付款, sendbytes, tidImei, deviceType, callType)
+                        SendCommandToTer(EnumAndroidUdpCmd.通知乘客订单结束并提示付款, sendbytes, tmpACUCM.passengerTid, deviceType, callType)
                         '写入历史线路信息
 
 
