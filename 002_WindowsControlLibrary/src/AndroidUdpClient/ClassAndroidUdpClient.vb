@@ -551,7 +551,7 @@ Public Class ClassAndroidUdpClient
 
                 Case EnumAndroidUdpCmd.用户评价
                     Try
-                        Dim callIndex As UInt16 = GetUInt32FromByteArray(entirePacket, i)
+                        Dim callIndex As UInt16 = GetShortFromByteArray(entirePacket, i)
                         i += 2
                         Dim pingJia As EnumPingJiaQi = CType(entirePacket(i), EnumPingJiaQi)
                         i += 1
