@@ -30,11 +30,13 @@ Namespace AndroidUdpClient
 
         Public Sub ReadHash()
             ' If reading gives Nothing, the table in memory is kept. Otherwise the loaded
-            ' companies replace all current ones, and handlers are attached only to companies
-            ' created in GetAndroidUdpComany.
+            ' companies replace all current ones.
             Dim lHash As Hashtable = ReadMemFile2Hashtable(companyHashFile)
             If lHash IsNot Nothing Then
                 comanyHash = lHash
+                For Each lc As ClassAndroidUdpCompany In comanyHash.Values
+                    AddHandler lc.NeedSendTimeOut, AddressOf NeedSendTimeOut
+                Next
             End If
         End Sub
 
@@ -45,7 +47,7 @@ Namespace AndroidUdpClient
         Public Sub NeedSendTimeOut(ByVal sender As Object, ByVal cm As ClassAndroidUdpClientCallMsg, ByVal companyID As String)
             RaiseEvent NeedSendTimeOutEvent(sender, cm, companyID)
         End Sub
-        Public Event NeedSendTimeOutEvent(ByVal sender As Object, ByVal cm As ClassAndroidUdpClientCallMsg, ByVal companyID As String)
+        <NonSerialized()> Public Event NeedSendTimeOutEvent(ByVal sender As Object, ByVal cm As ClassAndroidUdpClientCallMsg, ByVal companyID As String)
 
 
         Public Function GetAndroidUdpComany(ByVal companyID As String) As ClassAndroidUdpCompany
@@ -84,7 +86,7 @@ Namespace AndroidUdpClient
         ''' </summary>
         <NonSerialized()> _
         Private WithEvents checkTimer As New Timers.Timer
-        Public Event NeedSendTimeOut(ByVal sender As Object, ByVal cm As ClassAndroidUdpClientCallMsg, ByVal companyID As String)
+        <NonSerialized()> Public Event NeedSendTimeOut(ByVal sender As Object, ByVal cm As ClassAndroidUdpClientCallMsg, ByVal companyID As String)
 
         Private companyIDValue As String
 
@@ -93,7 +95,7 @@ Namespace AndroidUdpClient
         ''' <summary>
         ''' Guards _callIndex so that two concurrent callers never get the same index between wraps.
         ''' </summary>
-        Private callIndexSync As New Object
+        Private callIndexSync As Object = New Object() {} ' an array, as System.Object is not serializable
 
         Private driverClientHash As Hashtable = Hashtable.Synchronized(New Hashtable)
         Private callIndexHash As Hashtable = Hashtable.Synchronized(New Hashtable)
@@ -253,6 +255,7 @@ Namespace AndroidUdpClient
                 My.Application.Log.WriteEntry("添加到HASH:" + CStr(callID))
                 ' Setting Interval on a running timer restarts its countdown. AutoReset is on by
                 ' default, so once started the check repeats every 3 seconds.
+                If checkTimer Is Nothing Then checkTimer = New Timers.Timer
                 checkTimer.Interval = 3000
                 checkTimer.Start()
             Catch ex As Exception
@@ -344,7 +347,7 @@ Namespace AndroidUdpClient
 
         Private endTimeValue As DateTime = Nothing
         Private startTimeValue As DateTime = Nothing
-        Private ackLockedObject As New Object
+        Private ackLockedObject As Object = New Object() {} ' an array, as System.Object is not serializable
         Public Sub SetAcked(ByVal b As EnumTaxiCallAckResult)
             SyncLock ackLockedObject
                 isAcked = b

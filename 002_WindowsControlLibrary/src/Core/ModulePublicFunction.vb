@@ -1,5 +1,6 @@
 Imports System.IO
 Imports System.Reflection
+Imports System.Runtime.Serialization
 Imports System.Runtime.Serialization.Formatters.Binary
 
 ''' <summary>.mem files (a binary-serialized Hashtable), copying values between classes and the GPS track filters.</summary>
@@ -7,7 +8,9 @@ Partial Public Module ModulePublicFunction
     Public Sub SaveMemFileFromHashtable(ByVal fileName As String, ByVal table As Hashtable, ByVal logTag As String, ByVal mode As FileMode)
         Try
             Using fs As New FileStream(fileName, mode)
-                Dim bf As New BinaryFormatter()
+                Dim selector As New SurrogateSelector
+                selector.AddSurrogate(Hashtable.Synchronized(New Hashtable).GetType(), New StreamingContext(StreamingContextStates.All), New SyncHashtableSurrogate)
+                Dim bf As New BinaryFormatter() With {.SurrogateSelector = selector}
                 '同步包装的Hashtable不能序列化,保存其内容的副本
                 Dim copy As Hashtable
                 SyncLock table.SyncRoot
@@ -19,6 +22,26 @@ Partial Public Module ModulePublicFunction
             My.Application.Log.WriteException(ex, TraceEventType.Critical, logTag)
         End Try
     End Sub
+
+    ''' <summary>
+    ''' Writes a synchronized Hashtable (one inside the saved objects) as the plain Hashtable of its
+    ''' contents: Mono cannot serialize the wrapper itself (PlatformNotSupportedException).
+    ''' </summary>
+    Private Class SyncHashtableSurrogate
+        Implements ISerializationSurrogate
+
+        Public Sub GetObjectData(ByVal obj As Object, ByVal info As SerializationInfo, ByVal context As StreamingContext) Implements ISerializationSurrogate.GetObjectData
+            Dim table As Hashtable = CType(obj, Hashtable)
+            SyncLock table.SyncRoot
+                CType(New Hashtable(table), ISerializable).GetObjectData(info, context)
+            End SyncLock
+            info.SetType(GetType(Hashtable))
+        End Sub
+
+        Public Function SetObjectData(ByVal obj As Object, ByVal info As SerializationInfo, ByVal context As StreamingContext, ByVal selector As ISurrogateSelector) As Object Implements ISerializationSurrogate.SetObjectData
+            Return Nothing
+        End Function
+    End Class
 
     ''' <summary>The Hashtable saved in fileName, or Nothing when there is none or it cannot be read.</summary>
     Public Function ReadMemFile2Hashtable(ByVal fileName As String) As Hashtable
