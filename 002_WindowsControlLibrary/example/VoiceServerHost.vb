@@ -1,13 +1,15 @@
 Imports System.Net
 Imports System.Net.Sockets
 Imports System.Threading
+Imports WindowsControlLibrary.AndroidUdpClient
 Imports WindowsControlLibrary.GaoDe
 Imports WindowsControlLibrary.LcqxtSms
 Imports WindowsControlLibrary.Voice
 
 ''' <summary>
 ''' The host's part of the voice server: the voice manager with its database, and the TCP listener whose
-''' connections each get a TITCP and pass what they receive to BatchRec.
+''' connections each get a TITCP and pass what they receive to BatchRec; and the Android apps' UDP server,
+''' whose datagrams go to ClassAndroidUdpClient.BatchRec and whose replies go out from the same socket.
 ''' </summary>
 Public Class VoiceServerHost
     Private ReadOnly settings As ExampleSettings
@@ -17,12 +19,17 @@ Public Class VoiceServerHost
     Public ReadOnly Property Manager As New ClassTaxiVoiceManager(False)
     Public ReadOnly Property ConnectionString As String
     Public ReadOnly Property ListenEndPoint As IPEndPoint
+    Public WithEvents AndroidUdp As ClassAndroidUdpClient
+    Private udpListener As UdpClient
+    Public ReadOnly Property UdpEndPoint As IPEndPoint
 
     Public Sub New(ByVal settings As ExampleSettings)
         Me.settings = settings
         ConnectionString = settings.GetConnectionString()
         If settings.GaoDeRegeoUrl.Length > 0 Then ClassGetGaoDeAddrSync.RegeoUrl = settings.GaoDeRegeoUrl
         If settings.LcqxtSmsUrl.Length > 0 Then ClassLcqxtSmsManager.SmsUrl = settings.LcqxtSmsUrl
+        AndroidUdp = New ClassAndroidUdpClient(False, ConnectionString)
+        AddHandler Manager.DBInitOk, AddressOf Manager_DBInitOk
     End Sub
 
     Public Sub Start()
@@ -35,7 +42,40 @@ Public Class VoiceServerHost
         Dim acceptThread As New Thread(AddressOf AcceptLoop) With {.IsBackground = True}
         acceptThread.Start()
 
-        ' The Android apps' UDP side (ClassAndroidUdpClient on settings.Gate.appLocalListenPort) joins here.
+        AndroidUdp.ReadCompanyHash()
+        AndroidUdp.ReadCmdHash()
+        udpListener = New UdpClient(New IPEndPoint(IPAddress.Parse(settings.Gate.appCommAddr), CInt(settings.Gate.appLocalListenPort)))
+        _UdpEndPoint = CType(udpListener.Client.LocalEndPoint, IPEndPoint)
+        udpListener.BeginReceive(AddressOf UdpReceived, Nothing)
+    End Sub
+
+    ''' <summary>The apps' server gets the voice manager's zip codes and companies, and the registered drivers.</summary>
+    Private Sub Manager_DBInitOk(ByVal sender As Object, ByVal zipCodeManager As ClassZipCodeManager, ByVal tci As ClassTaxiCompanyInfoManager)
+        Dim userInfoManager As New ClassTaxiCallUserinfoManager
+        userInfoManager.Init(ConnectionString)
+        AndroidUdp.SetZipCodeManager(zipCodeManager, tci, userInfoManager)
+    End Sub
+
+    Private Sub UdpReceived(ByVal ar As IAsyncResult)
+        Try
+            Dim remote As New IPEndPoint(IPAddress.Any, 0)
+            Dim recBytes As Byte() = udpListener.EndReceive(ar, remote)
+            AndroidUdp.BatchRec(recBytes, New UdpClientStateObject With {.RemoteIp = remote.Address.ToString(), .RemotePort = remote.Port})
+        Catch ex As ObjectDisposedException
+            Return ' The listener was stopped.
+        Catch ex As Exception
+            My.Application.Log.WriteException(ex, TraceEventType.Warning, "UdpReceived")
+        End Try
+        udpListener.BeginReceive(AddressOf UdpReceived, Nothing)
+    End Sub
+
+    Private Sub AndroidUdp_NeedSendToTerminal(ByVal sender As Object, ByVal ip As String, ByVal port As Integer, ByVal sendBytes() As Byte) Handles AndroidUdp.NeedSendToTerminal
+        udpListener.Send(sendBytes, sendBytes.Length, ip, port)
+    End Sub
+
+    ''' <summary>The app has the command: it is no longer sent again.</summary>
+    Private Sub AndroidUdp_RecClientAck(ByVal sender As Object, ByVal cmd As EnumAndroidUdpCmd, ByVal ackSerialNo As UInt16, ByVal recAUB As ClassAndroidUdpBasic) Handles AndroidUdp.RecClientAck
+        AndroidUdp.RemoveCmdBySerialNo(recAUB.tidImei, ackSerialNo)
     End Sub
 
     Private Sub AcceptLoop()
@@ -83,6 +123,9 @@ Public Class VoiceServerHost
 
     Public Sub [Stop]()
         Manager.SaveVoiceHash()
+        AndroidUdp.SaveCompanyHash()
+        AndroidUdp.SaveCmdHash()
+        udpListener.Close()
         listener.Stop()
         SyncLock clients
             For Each client As TcpClient In clients

@@ -1,15 +1,16 @@
 Imports System.Data.SqlClient
 Imports System.IO
-Imports System.Net
-Imports System.Net.Sockets
 Imports SqlServerStub
+Imports VoiceServerExample
 Imports WindowsControlLibrary.AndroidUdpClient
 Imports WindowsControlLibrary.Voice
 
 ''' <summary>
-''' The Android UDP server (ClassAndroidUdpClient) as the library's example hosts it, with UDP
-''' sockets standing in for the passenger and driver apps and the SQL Server stand-in in-process.
+''' The Android UDP server (ClassAndroidUdpClient) as the library's example hosts it (VoiceServerHost), with
+''' UDP sockets standing in for the passenger and driver apps and the SQL Server stand-in in-process. In the
+''' voice server's collection: both save and read the same .mem files.
 ''' </summary>
+<Collection("VoiceServerHost")>
 Public Class AndroidUdpTests
     Implements IDisposable
 
@@ -23,8 +24,8 @@ Public Class AndroidUdpTests
 
     Private ReadOnly server As TdsServer
     Private ReadOnly dbStr As String
-    Private ReadOnly udpPort As Integer
-    Private host As TmpUdpHost
+    Private udpPort As Integer
+    Private host As VoiceServerHost
     Private ReadOnly apps As New List(Of AndroidUdpApp)
 
     Public Sub New()
@@ -39,9 +40,6 @@ Public Class AndroidUdpTests
             Exec("INSERT INTO TaxiFeeSet (TId, nightStartTime, nightEndTime, nightPrice, nightStartPrice, dayPrice, dayStartPrice, startDistance) VALUES (@p0, @p1, @p2, @p3, @p4, @p5, @p6, @p7)", phone, "2300", "0600", 2D, 8D, 2D, 8D, 3D)
             vsn += 1
         Next
-        Using probe As New UdpClient(New IPEndPoint(IPAddress.Loopback, 0))
-            udpPort = CType(probe.Client.LocalEndPoint, IPEndPoint).Port
-        End Using
         DeleteMemFiles()
         StartHost()
     End Sub
@@ -55,9 +53,21 @@ Public Class AndroidUdpTests
         server.Stop()
     End Sub
 
+    ''' <summary>Starts the example's host on a free UDP port, or again on the same one.</summary>
     Private Sub StartHost()
-        host = New TmpUdpHost
-        host.Start(dbStr, udpPort)
+        Dim settings As New ExampleSettings
+        With settings.Gate
+            .appCommAddr = "127.0.0.1"
+            .AppCommPort = 0
+            .appLocalListenPort = CStr(udpPort)
+            .appDatabaseServerAddr = "127.0.0.1"
+            .appDatabaseServerPort = server.Port
+            .appDatabaseServerUsername = "sa"
+            .appDatabaseServerPass = "sa"
+        End With
+        host = New VoiceServerHost(settings)
+        host.Start()
+        udpPort = host.UdpEndPoint.Port
     End Sub
 
     Private Sub DeleteMemFiles()
@@ -141,24 +151,24 @@ Public Class AndroidUdpTests
     End Function
 
     Private Function CallOf(callIndex As Integer) As ClassAndroidUdpClientCallMsg
-        Return host.androidUdp.companyManager.GetAndroidUdpComany(company).GetCallHash(CUShort(callIndex))
+        Return host.AndroidUdp.companyManager.GetAndroidUdpComany(company).GetCallHash(CUShort(callIndex))
     End Function
 
     <Fact>
     Public Sub LoginAndPositionsAreAcknowledgedAndRegisterTheTerminal()
         Dim toGroup As String = Nothing, toUser As String = Nothing
-        AddHandler host.androidUdp.RecPositionToGroup, Sub(o, pos, aub, flag) toGroup = pos.MyTerminalID & "/" & flag
-        AddHandler host.androidUdp.RecPositionToUser, Sub(o, pos, aub, flag) toUser = pos.MyTerminalID & "/" & flag
+        AddHandler host.AndroidUdp.RecPositionToGroup, Sub(o, pos, aub, flag) toGroup = pos.MyTerminalID & "/" & flag
+        AddHandler host.AndroidUdp.RecPositionToUser, Sub(o, pos, aub, flag) toUser = pos.MyTerminalID & "/" & flag
         Dim d = App(driver1, EnumClientUserType.汇联出租车)
         Dim s = d.Send(EnumAndroidUdpCmd.终端登录, {})
         Dim ack = d.WaitFor(EnumAndroidUdpCmd.终端登录应答)
         Assert.Equal({CByte(0), CByte(s), CByte(EnumTaxiCallAckResult.已应答_成功确认)}, ack.content)
-        Assert.Contains(driver1 & ",", host.androidUdp.GetLoginTerminalList())
+        Assert.Contains(driver1 & ",", host.AndroidUdp.GetLoginTerminalList())
 
         s = d.SendWithPosition(EnumAndroidUdpCmd.终端上传定位信息)
         ack = d.WaitFor(EnumAndroidUdpCmd.定位信息上传应答, Function(f) Serial(f) = s)
         Assert.Equal(CByte(EnumTaxiCallAckResult.已应答_成功确认), ack.content(2))
-        Dim table = host.androidUdp.companyManager.GetAndroidUdpComany(company).GetCompanyPositionList()
+        Dim table = host.AndroidUdp.companyManager.GetAndroidUdpComany(company).GetCompanyPositionList()
         Assert.Equal(lat, table.Single(Function(x) x.MyTerminalID = driver1).MyRecLatitude, 5)
 
         s = d.SendWithPosition(EnumAndroidUdpCmd.上传定位信息到分组, AndroidUdpApp.Str("G7"))
@@ -172,15 +182,15 @@ Public Class AndroidUdpTests
         Dim p = App(passengerPhone, EnumClientUserType.汇联乘客)
         s = p.SendWithPosition(EnumAndroidUdpCmd.终端上传定位信息)
         Assert.NotNull(p.WaitFor(EnumAndroidUdpCmd.定位信息上传应答, Function(f) Serial(f) = s))
-        Assert.DoesNotContain(host.androidUdp.companyManager.GetAndroidUdpComany(company).GetCompanyPositionList(), Function(x) x.MyTerminalID = passengerPhone)
-        Assert.Contains(passengerPhone & ",", host.androidUdp.GetLoginTerminalList())
+        Assert.DoesNotContain(host.AndroidUdp.companyManager.GetAndroidUdpComany(company).GetCompanyPositionList(), Function(x) x.MyTerminalID = passengerPhone)
+        Assert.Contains(passengerPhone & ",", host.AndroidUdp.GetLoginTerminalList())
     End Sub
     <Fact>
     Public Sub PassengerCallReachesNearbyDriversAndTimesOutUnanswered()
         Dim d1 = Driver(driver1), d2 = Driver(driver2, lng + 0.003, lat - 0.002)
         Dim far = Driver(driverFar, lng + 0.5, lat)
         Dim raised As EnumTaxiCallAckResult = EnumTaxiCallAckResult.系统服务失败
-        AddHandler host.androidUdp.RecTaxiCallMsg, Sub(o, pos, tcm, bytes, result, idx, dev) raised = result
+        AddHandler host.AndroidUdp.RecTaxiCallMsg, Sub(o, pos, tcm, bytes, result, idx, dev) raised = result
         Dim p = App(passengerPhone, EnumClientUserType.汇联乘客)
         Dim callIndex = PlaceCall(p)
         Assert.Equal(1, callIndex)
@@ -202,7 +212,7 @@ Public Class AndroidUdpTests
     <Fact>
     Public Sub BlacklistedOrUnservedCallIsRefused()
         Dim d1 = Driver(driver1)
-        host.androidUdp.SetBlackPhoneList(New List(Of ClassTaxiCallPhoneBlack) From {New ClassTaxiCallPhoneBlack With {.tel = passengerPhone}})
+        host.AndroidUdp.SetBlackPhoneList(New List(Of ClassTaxiCallPhoneBlack) From {New ClassTaxiCallPhoneBlack With {.tel = passengerPhone}})
         Dim p = App(passengerPhone, EnumClientUserType.汇联乘客)
         Dim s = p.SendWithPosition(EnumAndroidUdpCmd.语音呼叫, CallInfo(company))
         Assert.Equal(CByte(EnumTaxiCallAckResult.叫车电话已禁止), p.WaitFor(EnumAndroidUdpCmd.语音呼叫应答, Function(f) Serial(f) = s).content(2))
@@ -220,7 +230,7 @@ Public Class AndroidUdpTests
         Dim p = App(passengerPhone, EnumClientUserType.汇联乘客)
         Dim callIndex = PlaceCall(p)
         Dim won As String = Nothing
-        AddHandler host.androidUdp.RecDriverAckOrder, Sub(o, pos, idx, r, vno, cm, dev) won = vno & "/" & r.ToString()
+        AddHandler host.AndroidUdp.RecDriverAckOrder, Sub(o, pos, idx, r, vno, cm, dev) won = vno & "/" & r.ToString()
 
         Dim s = d1.SendWithPosition(EnumAndroidUdpCmd.司机抢单, AndroidUdpApp.U16(callIndex))
         Dim ack = d1.WaitFor(EnumAndroidUdpCmd.司机抢单应答, Function(f) Serial(f) = s)
@@ -292,7 +302,7 @@ Public Class AndroidUdpTests
 
         ' The driver cancels: the passenger is told the reason.
         Dim cancelled As ClassAndroidUdpClientCallMsg = Nothing
-        AddHandler host.androidUdp.RecDriverCancelOrder, Sub(o, idx, reason, cid, cm, r, dev) cancelled = cm
+        AddHandler host.AndroidUdp.RecDriverCancelOrder, Sub(o, idx, reason, cid, cm, r, dev) cancelled = cm
         Dim third = PlaceCall(p)
         s = d2.Send(EnumAndroidUdpCmd.司机取消叫车, AndroidUdpApp.U16(third).Concat({CByte(EnumCancelReason.司机取消订单)}).ToArray())
         Assert.Equal(CByte(EnumTaxiCallAckResult.已应答_成功确认), d2.WaitFor(EnumAndroidUdpCmd.司机取消叫车应答, Function(f) Serial(f) = s).content(2))
@@ -307,14 +317,14 @@ Public Class AndroidUdpTests
         Dim d2 = App(driver2, EnumClientUserType.汇联出租车)
         d2.Send(EnumAndroidUdpCmd.终端登录, {})
         Assert.NotNull(d2.WaitFor(EnumAndroidUdpCmd.终端登录应答))
-        AddHandler host.androidUdp.RecDataTrans,
+        AddHandler host.AndroidUdp.RecDataTrans,
             Sub(o, t, dst, data, whole, dev, ut)
                 got.Add("trans:" & dst & ":" & Text.Encoding.ASCII.GetString(data))
-                host.androidUdp.SendTransData(dst, dev, ut, whole)
+                host.AndroidUdp.SendTransData(dst, dev, ut, whole)
             End Sub
-        AddHandler host.androidUdp.RecMultimedia, Sub(o, pos, path, mt, aub) got.Add("media:" & path & ":" & mt.ToString())
-        AddHandler host.androidUdp.RecMultimediaGroup, Sub(o, pos, path, mt, g, aub) got.Add("group:" & path & ":" & g)
-        AddHandler host.androidUdp.RecMultimediaUser, Sub(o, pos, path, mt, u, aub) got.Add("user:" & path & ":" & u)
+        AddHandler host.AndroidUdp.RecMultimedia, Sub(o, pos, path, mt, aub) got.Add("media:" & path & ":" & mt.ToString())
+        AddHandler host.AndroidUdp.RecMultimediaGroup, Sub(o, pos, path, mt, g, aub) got.Add("group:" & path & ":" & g)
+        AddHandler host.AndroidUdp.RecMultimediaUser, Sub(o, pos, path, mt, u, aub) got.Add("user:" & path & ":" & u)
 
         Dim relay = New Byte() {EnumDataTransType.透明传输}.Concat(AndroidUdpApp.Str(driver2)).Concat(AndroidUdpApp.U16(5)).Concat(Text.Encoding.ASCII.GetBytes("hello")).ToArray()
         Dim s = d1.Send(EnumAndroidUdpCmd.数据转发, relay)
@@ -343,7 +353,7 @@ Public Class AndroidUdpTests
         Assert.True(Eventually(Function() d1.Received(EnumAndroidUdpCmd.通知司机有乘客叫车).Count = 2))
 
         Dim acked As String = Nothing
-        AddHandler host.androidUdp.RecClientAck, Sub(o, cmd, ackSerial, aub) acked = aub.tidImei & ":" & ackSerial
+        AddHandler host.AndroidUdp.RecClientAck, Sub(o, cmd, ackSerial, aub) acked = aub.tidImei & ":" & ackSerial
         d1.Send(EnumAndroidUdpCmd.终端应答上次数据包, AndroidUdpApp.U16(notice.serial))
         Assert.True(Eventually(Function() acked = driver1 & ":" & notice.serial))
         Dim s = d1.SendWithPosition(EnumAndroidUdpCmd.终端上传定位信息)

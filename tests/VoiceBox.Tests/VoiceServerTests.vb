@@ -13,6 +13,7 @@ Imports WindowsControlLibrary.Voice
 ''' The voice server as the library's example hosts it (VoiceServerHost): terminals are TCP clients on
 ''' 127.0.0.1, the database is the SQL Server stand-in started for each test.
 ''' </summary>
+<Collection("VoiceServerHost")>
 Public Class VoiceServerTests
     Implements IDisposable
 
