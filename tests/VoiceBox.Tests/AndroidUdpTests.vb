@@ -19,6 +19,8 @@ Public Class AndroidUdpTests
     Private Const driver1 As String = "13800000001"
     Private Const driver2 As String = "13800000002"
     Private Const driverFar As String = "13800000003"
+    Private Const driverBusy As String = "13800000004"
+    Private Const driverUnreviewed As String = "13800000005"
     Private Const lng As Double = 118.78
     Private Const lat As Double = 32.04
 
@@ -34,8 +36,8 @@ Public Class AndroidUdpTests
         dbStr = String.Format("Data Source=127.0.0.1,{0};Initial Catalog=taxi;User ID=sa;Password=sa", server.Port)
         Exec("INSERT INTO TaxiCompanyInfo (companyID, companyName, addr, servicePhone, isSendSms) VALUES (@p0, @p1, @p2, @p3, @p4)", company, "Taxi One", "Main St", "96100", False)
         Dim vsn As Integer = 1
-        For Each phone In {driver1, driver2, driverFar}
-            Exec("INSERT INTO TaxiCallUserinfo (phone, companyID, reviewStatus) VALUES (@p0, @p1, @p2)", phone, company, CInt(EnumReviewStatus.审核通过))
+        For Each phone In {driver1, driver2, driverFar, driverBusy, driverUnreviewed}
+            Exec("INSERT INTO TaxiCallUserinfo (phone, companyID, reviewStatus) VALUES (@p0, @p1, @p2)", phone, company, CInt(If(phone = driverUnreviewed, EnumReviewStatus.未审核, EnumReviewStatus.审核通过)))
             Exec("INSERT INTO VehicleInfo (Vsn, VehicleNO, TId, OwnerMobileTelephone) VALUES (@p0, @p1, @p2, @p3)", vsn, "SU-A" & vsn, phone, phone)
             Exec("INSERT INTO TaxiFeeSet (TId, nightStartTime, nightEndTime, nightPrice, nightStartPrice, dayPrice, dayStartPrice, startDistance) VALUES (@p0, @p1, @p2, @p3, @p4, @p5, @p6, @p7)", phone, "2300", "0600", 2D, 8D, 2D, 8D, 3D)
             vsn += 1
@@ -110,8 +112,9 @@ Public Class AndroidUdpTests
     End Function
 
     ''' <summary>A driver app that has sent its position (free for hire), so it is in its company's driver table.</summary>
-    Private Function Driver(tid As String, Optional appLng As Double = lng, Optional appLat As Double = lat) As AndroidUdpApp
+    Private Function Driver(tid As String, Optional appLng As Double = lng, Optional appLat As Double = lat, Optional loadOn As EnumLoadOnState = EnumLoadOnState.反转) As AndroidUdpApp
         Dim a = App(tid, EnumClientUserType.汇联出租车, appLng, appLat)
+        a.loadOn = loadOn
         Dim s = a.SendWithPosition(EnumAndroidUdpCmd.终端上传定位信息)
         Assert.NotNull(a.WaitFor(EnumAndroidUdpCmd.定位信息上传应答, Function(f) Serial(f) = s))
         Return a
@@ -188,7 +191,7 @@ Public Class AndroidUdpTests
     <Fact>
     Public Sub PassengerCallReachesNearbyDriversAndTimesOutUnanswered()
         Dim d1 = Driver(driver1), d2 = Driver(driver2, lng + 0.003, lat - 0.002)
-        Dim far = Driver(driverFar, lng + 0.5, lat)
+        Dim others = {Driver(driverFar, lng + 0.5, lat), Driver(driverBusy, loadOn:=EnumLoadOnState.正转), Driver(driverUnreviewed)}
         Dim raised As EnumTaxiCallAckResult = EnumTaxiCallAckResult.系统服务失败
         AddHandler host.AndroidUdp.RecTaxiCallMsg, Sub(o, pos, tcm, bytes, result, idx, dev) raised = result
         Dim p = App(passengerPhone, EnumClientUserType.汇联乘客)
@@ -199,7 +202,9 @@ Public Class AndroidUdpTests
             Assert.Equal(callIndex, U16At(notice, notice.content.Length - 2))
             Assert.Equal(AndroidUdpApp.Coord(lng), AndroidUdpApp.FromBcd(notice.content, 0, 4).ToString("00000000"))
         Next
-        Assert.Null(far.WaitFor(EnumAndroidUdpCmd.通知司机有乘客叫车, timeoutMs:=300))
+        For Each d In others ' far away, carrying a fare, not yet reviewed
+            Assert.Null(d.WaitFor(EnumAndroidUdpCmd.通知司机有乘客叫车, timeoutMs:=300))
+        Next
         Assert.Equal(EnumTaxiCallAckResult.已应答_成功确认, raised)
 
         ' Nobody grabs it: 120 s after the call the passenger is told (the call is aged, not waited for).
