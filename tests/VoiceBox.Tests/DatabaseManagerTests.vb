@@ -123,33 +123,57 @@ Public Class DatabaseManagerTests
         Assert.Null(manager.GetClassByRoadNameTidVehicleno(dbStr, "7", "13900000001", "苏A99999"))
     End Sub
 
+    Private Sub InsertCompany(ByVal companyID As String, ByVal name As String, ByVal addr As String, ByVal servicePhone As String, ByVal isSendSms As Boolean)
+        Exec("INSERT INTO TaxiCompanyInfo (companyID, companyName, addr, servicePhone, isSendSms) VALUES (@p0, @p1, @p2, @p3, @p4)", companyID, name, addr, servicePhone, isSendSms)
+    End Sub
+
     <Fact>
-    Public Sub CompaniesZipCodesAndDriversAreLoadedAndLookedUp()
-        Exec("INSERT INTO TaxiCompanyInfo (companyID, companyName, addr, servicePhone, isSendSms) VALUES (@p0, @p1, @p2, @p3, @p4)", "C1", "鼓楼出租", "南京市鼓楼区", "025-1", True)
-        Exec("INSERT INTO TaxiCompanyInfo (companyID, companyName, addr, servicePhone, isSendSms) VALUES (@p0, @p1, @p2, @p3, @p4)", "C2", "苏州出租", "苏州市", "0512-1", False)
+    Public Sub INitZipCodeRaisesDBInitOkWithManagersThatFindTheRows()
+        InsertCompany("C1", "鼓楼出租", "南京市鼓楼区", "025-1", True)
+        InsertCompany("C2", "苏州出租", "苏州市", "0512-1", False)
         Exec("INSERT INTO ZipCode (regionName, cityName) VALUES (@p0, @p1)", "鼓楼区", "南京市")
+        Exec("INSERT INTO ZipCode (regionName, cityName) VALUES (@p0, @p1)", "玄武区", "南京市")
         Exec("INSERT INTO ZipCode (regionName, cityName) VALUES (@p0, @p1)", "姑苏区", "苏州市")
-        Exec("INSERT INTO TaxiCallUserinfo (phone, companyID, reviewStatus) VALUES (@p0, @p1, @p2)", "13800000001", "C1", CInt(EnumReviewStatus.审核通过))
 
-        Dim companies As New ClassTaxiCompanyInfoManager
-        companies.Init(dbStr)
-        Assert.Equal(2, companies.GetCompanyInfoList().Count)
-        Assert.True(companies.GetCompanyInfoByCompanyID("C1").isSendSms)
-        Assert.Equal("0512-1", companies.GetCompanyInfoByCompanyID("C2").servicePhone)
-        Assert.Null(companies.GetCompanyInfoByCompanyID("C3"))
-        Assert.Equal("苏州出租", New ClassTaxiCompanyInfoManager().GetClassByCompanyID(dbStr, "C2").companyName)
-        Assert.Null(companies.GetClassByCompanyID(dbStr, "C3"))
+        Dim vm As New ClassTaxiVoiceManager(False)
+        Dim raised As Integer = 0
+        Dim zip As ClassZipCodeManager = Nothing
+        Dim companies As ClassTaxiCompanyInfoManager = Nothing
+        AddHandler vm.DBInitOk, Sub(sender As Object, z As ClassZipCodeManager, t As ClassTaxiCompanyInfoManager)
+                                    raised += 1
+                                    zip = z
+                                    companies = t
+                                End Sub
+        vm.INitZipCode(dbStr)
 
-        Dim zip As New ClassZipCodeManager
-        zip.InitFromDB(dbStr)
+        Assert.Equal(1, raised)
+        Assert.Same(vm.GetZipCodeManager(), zip)
         Assert.Equal("鼓楼区", zip.GetServerZipCode("江苏省南京市鼓楼区中山路1号").regionName)
+        Assert.Equal("玄武区", zip.GetServerZipCode("南京市玄武区北京东路").regionName)
+        ' No district named: the city gives the first of its districts.
         Assert.Equal("姑苏区", zip.GetServerZipCode("江苏省苏州市观前街").regionName)
         Assert.Null(zip.GetServerZipCode("上海市黄浦区"))
         Assert.Equal("鼓楼区中山路1号", zip.CompactAddrXian("江苏省南京市鼓楼区中山路1号"))
 
+        Assert.Equal(2, companies.GetCompanyInfoList().Count)
+        Assert.True(companies.GetCompanyInfoByCompanyID("C1").isSendSms)
+        Assert.Equal("0512-1", companies.GetCompanyInfoByCompanyID("C2").servicePhone)
+        Assert.Null(companies.GetCompanyInfoByCompanyID("C3"))
+    End Sub
+
+    <Fact>
+    Public Sub CompanyByIdAndRegisteredDriversAreReadFromTheDatabase()
+        ' 语音呼叫 looks the company up in the database; the host fills the drivers for the apps' server.
+        InsertCompany("C2", "苏州出租", "苏州市", "0512-1", False)
+        Exec("INSERT INTO TaxiCallUserinfo (phone, companyID, reviewStatus) VALUES (@p0, @p1, @p2)", "13800000001", "C2", CInt(EnumReviewStatus.审核通过))
+
+        Dim companies As New ClassTaxiCompanyInfoManager
+        Assert.Equal("苏州出租", companies.GetClassByCompanyID(dbStr, "C2").companyName)
+        Assert.Null(companies.GetClassByCompanyID(dbStr, "C3"))
+
         Dim users As New ClassTaxiCallUserinfoManager
         users.Init(dbStr)
-        Assert.Equal("C1", users.GetDriverInfoByPhone("13800000001").companyID)
+        Assert.Equal("C2", users.GetDriverInfoByPhone("13800000001").companyID)
         Assert.Equal(EnumReviewStatus.审核通过, users.GetDriverInfoByPhone("13800000001").reviewStatus)
         Assert.Null(users.GetDriverInfoByPhone("13800000002"))
     End Sub
@@ -192,12 +216,13 @@ Public Class DatabaseManagerTests
         l.Stop()
         Dim deadDb As String = String.Format("Data Source=127.0.0.1,{0};Initial Catalog=taxi;User ID=sa;Password=sa;Connect Timeout=3", deadPort)
 
-        Dim zip As New ClassZipCodeManager
-        zip.InitFromDB(deadDb)
-        Assert.Null(zip.GetServerZipCode("江苏省南京市鼓楼区中山路1号"))
-        Dim companies As New ClassTaxiCompanyInfoManager
-        companies.Init(deadDb)
+        ' The voice server still starts: DBInitOk comes, with managers that find nothing.
+        Dim vm As New ClassTaxiVoiceManager(False)
+        Dim companies As ClassTaxiCompanyInfoManager = Nothing
+        AddHandler vm.DBInitOk, Sub(sender As Object, z As ClassZipCodeManager, t As ClassTaxiCompanyInfoManager) companies = t
+        vm.INitZipCode(deadDb)
         Assert.Empty(companies.GetCompanyInfoList())
+        Assert.Null(vm.GetZipCodeManager().GetServerZipCode("江苏省南京市鼓楼区中山路1号"))
         Assert.Equal(0, New ClassTaxiCallMsgManager().Update(deadDb, 7, 11, "x"))
         Assert.Null(New ClassVehicleInfoManager().GetVehicleInfoByTid("013800000001", deadDb, True, False, -1))
         Assert.Empty(New ClassPlanetDataManager().GetPlanetDataByVehicleSn(42UI, deadDb, callDate, callDate.AddMinutes(10), "", False, True, False))
