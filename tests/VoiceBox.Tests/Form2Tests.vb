@@ -41,6 +41,7 @@ Public Class Form2Tests
             VoiceBoxRig.StopBox(form)
             form.Dispose()
             rig.Dispose()
+            VoiceBoxServiceTests.BoxLog(GetType(VoiceBoxService.Form2).Assembly).DefaultFileLogWriter.Close()
             For Each f As String In Directory.GetFiles(Application.StartupPath, "*.wav").Except(before)
                 File.Delete(f)
             Next

@@ -1,3 +1,4 @@
+Imports System.Configuration
 Imports System.IO
 Imports System.Net
 Imports System.Net.Sockets
@@ -89,14 +90,20 @@ Public Class VoiceBoxRig
                 End SyncLock
             End Sub
 
-        Dim speechPort As Integer = FreePort()
+        ' The stand-ins at the addresses the box's config names (VoiceBoxServiceTests), else on free ports.
+        Dim speechPort As Integer
+        If ConfigurationManager.AppSettings("BaiduVoiceUrl") IsNot Nothing Then
+            speechPort = New Uri(ConfigurationManager.AppSettings("BaiduVoiceUrl")).Port
+        Else
+            speechPort = FreePort()
+            BaiduApi.ClassBaiduVoiceInterfaceManager.TokenUrl = String.Format("http://127.0.0.1:{0}/oauth/2.0/token", speechPort)
+            BaiduApi.ClassBaiduVoiceInterfaceManager.VoiceUrl = String.Format("http://127.0.0.1:{0}/server_api", speechPort)
+        End If
         speech = New BaiduVoiceStub.BaiduVoiceStub(speechPort, ApiKey, SecretKey)
         speech.Start()
-        BaiduApi.ClassBaiduVoiceInterfaceManager.TokenUrl = String.Format("http://127.0.0.1:{0}/oauth/2.0/token", speechPort)
-        BaiduApi.ClassBaiduVoiceInterfaceManager.VoiceUrl = String.Format("http://127.0.0.1:{0}/server_api", speechPort)
 
         RecordsFile = Path.Combine(Dir, "records.txt")
-        MainServiceAddress = String.Format("http://127.0.0.1:{0}/MainService.asmx", FreePort())
+        MainServiceAddress = If(ConfigurationManager.AppSettings("MainServiceAddress"), String.Format("http://127.0.0.1:{0}/MainService.asmx", FreePort()))
         mainService = StubMainService.Open(MainServiceAddress, RecordsFile)
 
         If port Is Nothing Then port = Host.ListenEndPoint.Port.ToString()
@@ -201,8 +208,8 @@ Public Class VoiceBoxRig
 End Class
 
 ''' <summary>
-''' One at a time, the tests that share the process's phone box (the qnviccub stand-in), Voice.ini, the
-''' box's log and WCFService's endpoint from App.config.
+''' One at a time, the tests that share the process's phone box (the qnviccub stand-in), Voice.ini and
+''' the box's log, and WCFService's tests (a ServiceHost of the same type).
 ''' </summary>
 <CollectionDefinition("VoiceBox")>
 Public Class VoiceBoxCollection
@@ -210,20 +217,78 @@ End Class
 
 ''' <summary>
 ''' The voice-box service through its own OnStart and OnStop, as mono-service runs it, with VoiceBoxRig's
-''' voice server, stand-ins and call script.
+''' voice server, stand-ins and call script. Each test runs in an AppDomain of its own whose config is
+''' the service's app.config for that run: its MainService client, the Baidu addresses and WCFService's
+''' endpoint on free ports of 127.0.0.1 (and what the service's WCF host leaves on its thread stays there).
 ''' </summary>
 <Collection("VoiceBox")>
 Public Class VoiceBoxServiceTests
-    Implements IDisposable
+    Inherits MarshalByRefObject
 
     Private rig As VoiceBoxRig
-    Private ReadOnly service As New VoiceBoxService.VoiceBoxService()
+    Private service As VoiceBoxService.VoiceBoxService
+
+    Private Shared Sub InOwnDomain(ByVal body As String)
+        Dim config As String = Path.Combine(Path.GetTempPath(), "VoiceBoxService-" & Guid.NewGuid().ToString("N") & ".config")
+        Dim speech As String = "http://127.0.0.1:" & VoiceBoxRig.FreePort()
+        Dim mainService As String = String.Format("http://127.0.0.1:{0}/MainService.asmx", VoiceBoxRig.FreePort())
+        File.WriteAllText(config,
+            "<?xml version=""1.0"" encoding=""utf-8""?><configuration><appSettings>" &
+            "<add key=""BaiduTokenUrl"" value=""" & speech & "/oauth/2.0/token"" />" &
+            "<add key=""BaiduVoiceUrl"" value=""" & speech & "/server_api"" />" &
+            "<add key=""MainServiceAddress"" value=""" & mainService & """ /></appSettings><system.serviceModel><client>" &
+            "<endpoint address=""" & mainService & """ binding=""basicHttpBinding"" contract=""MainService.MainServiceSoap"" name=""MainServiceSoap"" />" &
+            "</client><services><service name=""VoiceBoxService.WCFService"">" &
+            "<endpoint address=""http://127.0.0.1:" & VoiceBoxRig.FreePort() & "/WCFService"" binding=""basicHttpBinding"" contract=""VoiceBoxService.MainService.IMainService"" />" &
+            "</service></services><behaviors><serviceBehaviors><behavior /></serviceBehaviors></behaviors></system.serviceModel></configuration>")
+        Dim domain As AppDomain = AppDomain.CreateDomain(body, Nothing,
+            New AppDomainSetup With {.ApplicationBase = AppDomain.CurrentDomain.BaseDirectory, .ConfigurationFile = config})
+        Dim tests = CType(domain.CreateInstanceAndUnwrap(GetType(VoiceBoxServiceTests).Assembly.FullName, GetType(VoiceBoxServiceTests).FullName), VoiceBoxServiceTests)
+        Dim failure As String = tests.Run(body)
+        ' Not unloaded (on Mono that can take the process down); Run has closed its log files.
+        File.Delete(config)
+        If failure IsNot Nothing Then Throw New Xunit.Sdk.XunitException(failure)
+    End Sub
+
+    ''' <summary>In the test's domain: the body, then what it started is ended. Gives the failure, if any.</summary>
+    Public Function Run(ByVal body As String) As String
+        ' The library's log of this domain in a file of its own (the test run's own domain has its file open).
+        With BoxLog(GetType(ClassIniOpr).Assembly).DefaultFileLogWriter
+            .Location = Logging.LogFileLocation.Custom
+            .CustomLocation = Path.GetTempPath()
+            .BaseFileName = "VoiceBoxServiceTests-" & Guid.NewGuid().ToString("N")
+        End With
+        Try
+            GetType(VoiceBoxServiceTests).GetMethod(body, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(Me, Nothing)
+            Return Nothing
+        Catch ex As TargetInvocationException
+            Return ex.InnerException.ToString()
+        Finally
+            If rig IsNot Nothing Then
+                [Stop]()
+                VoiceBoxRig.StopBox(service)
+                rig.Dispose()
+            End If
+            BoxLog(GetType(VoiceBoxService.VoiceBoxService).Assembly).DefaultFileLogWriter.Close()
+            With BoxLog(GetType(ClassIniOpr).Assembly).DefaultFileLogWriter
+                .Close()
+                File.Delete(.FullLogFileName)
+            End With
+        End Try
+    End Function
+
+    ''' <summary>
+    ''' The one My.Application.Log of an assembly of the box (the library's or the service's; each
+    ''' AppDomain has its own, and its file stays open until closed).
+    ''' </summary>
+    Public Shared Function BoxLog(ByVal asm As Assembly) As Logging.Log
+        Dim myApplication As Type = asm.GetTypes().Single(Function(t) t.FullName.EndsWith(".My.MyApplication"))
+        Return CType(myApplication.GetField("sharedLog", BindingFlags.NonPublic Or BindingFlags.Static).GetValue(Nothing), Logging.Log)
+    End Function
 
     Private Sub Start(ByVal port As String, ByVal ParamArray calls As String())
         rig = VoiceBoxRig.Create(port, calls)
-        ' The service's MainService client, at the stand-in's address of this run.
-        Dim client = CType(GetType(VoiceBoxService.VoiceBoxService).GetProperty("mainService", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(service), VoiceBoxService.MainService.MainServiceSoapClient)
-        client.Endpoint.Address = New EndpointAddress(rig.MainServiceAddress)
+        service = New VoiceBoxService.VoiceBoxService()
         GetType(VoiceBoxService.VoiceBoxService).GetMethod("OnStart", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(service, {New String() {}})
     End Sub
 
@@ -231,15 +296,12 @@ Public Class VoiceBoxServiceTests
         GetType(VoiceBoxService.VoiceBoxService).GetMethod("OnStop", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(service, Nothing)
     End Sub
 
-    Public Sub Dispose() Implements IDisposable.Dispose
-        If rig Is Nothing Then Return
-        [Stop]()
-        VoiceBoxRig.StopBox(service)
-        rig.Dispose()
-    End Sub
-
     <Fact>
     Public Sub StartOpensTheBoxAndLogsIn()
+        InOwnDomain(NameOf(StartOpensTheBoxAndLogsIn_))
+    End Sub
+
+    Private Sub StartOpensTheBoxAndLogsIn_()
         Start(Nothing)
         Assert.True(rig.Logged("收到服务器发来的命令:登陆确认,结果:成功"), rig.LogText())
         Assert.Contains("打开设备成功", rig.LogText())
@@ -248,6 +310,10 @@ Public Class VoiceBoxServiceTests
 
     <Fact>
     Public Sub MissingPortIsLoggedAndTheServiceKeepsRunning()
+        InOwnDomain(NameOf(MissingPortIsLoggedAndTheServiceKeepsRunning_))
+    End Sub
+
+    Private Sub MissingPortIsLoggedAndTheServiceKeepsRunning_()
         Start("")
         Assert.True(rig.Logged("Form1_Load"), rig.LogText())
         Assert.Contains("打开设备成功", rig.LogText())
@@ -256,6 +322,10 @@ Public Class VoiceBoxServiceTests
 
     <Fact>
     Public Sub HeartbeatIsAnswered()
+        InOwnDomain(NameOf(HeartbeatIsAnswered_))
+    End Sub
+
+    Private Sub HeartbeatIsAnswered_()
         Start(Nothing)
         Assert.True(rig.Logged("登陆确认,结果:成功"))
         GetType(VoiceBoxService.VoiceBoxService).GetMethod("batchSendHeart_Elapsed", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(service, {Nothing, Nothing})
@@ -264,6 +334,10 @@ Public Class VoiceBoxServiceTests
 
     <Fact>
     Public Sub CallIsAnsweredRecordedAndItsTextStored()
+        InOwnDomain(NameOf(CallIsAnsweredRecordedAndItsTextStored_))
+    End Sub
+
+    Private Sub CallIsAnsweredRecordedAndItsTextStored_()
         Dim before As Long = ConvertDateToUtcMs(Now)
         Start(Nothing, "13800138001")
         Assert.True(SpinWait.SpinUntil(Function() rig.Records().Length = 1, 15000), rig.LogText())
@@ -279,6 +353,10 @@ Public Class VoiceBoxServiceTests
 
     <Fact>
     Public Sub RecordingsAreUploadedChunkByChunkOneAfterTheOther()
+        InOwnDomain(NameOf(RecordingsAreUploadedChunkByChunkOneAfterTheOther_))
+    End Sub
+
+    Private Sub RecordingsAreUploadedChunkByChunkOneAfterTheOther_()
         Start(Nothing, "13800138001", "13900139002")
         Assert.True(SpinWait.SpinUntil(Function() rig.Received.Count = 2, 20000), rig.LogText())
         Dim records As String()() = rig.Records()
@@ -298,6 +376,10 @@ Public Class VoiceBoxServiceTests
 
     <Fact>
     Public Sub StopLogsOutAndClosesTheBox()
+        InOwnDomain(NameOf(StopLogsOutAndClosesTheBox_))
+    End Sub
+
+    Private Sub StopLogsOutAndClosesTheBox_()
         Start(Nothing)
         Assert.True(rig.Logged("登陆确认,结果:成功"))
         [Stop]()
