@@ -1,9 +1,9 @@
 ' Stand-in for GaoDe's (AMap) reverse geocoding web service, v3/geocode/regeo (the outside service behind
-' the library's GaoDe.ClassGetGaoDeAddrSync). It answers GET ...?key=...&location=LNG,LAT[&radius=M]
+' the library's GaoDe.ClassGetGaoDeAddrSync). It answers GET ...?key=...&location=LNG,LAT
 ' on 127.0.0.1 in the service's JSON form from the table of places and roads in places.txt beside it:
 '   {"status":"1","info":"OK","infocode":"10000","regeocode":{"formatted_address":<nearest place>,
 '    "roads":[{"id","name","direction","distance","location"}, ...]}}
-' with the roads within the radius (1000 m unless given), nearest first, each with its distance in metres
+' with the roads within 1000 m, nearest first, each with its distance in metres
 ' and the direction (北, 东北, 东 ...) in which it lies from the point. A location that is not two numbers
 ' gets {"status":"0","info":"INVALID_PARAMS","infocode":"20000"}.
 Imports System.Globalization
@@ -50,7 +50,7 @@ Public Class GaoDeStub
                 Return
             End Try
             Try
-                Dim reply = Regeo(context.Request.QueryString("location"), context.Request.QueryString("radius"))
+                Dim reply = Regeo(context.Request.QueryString("location"))
                 Dim bytes = Encoding.UTF8.GetBytes(reply.ToString(Newtonsoft.Json.Formatting.None))
                 context.Response.ContentType = "application/json;charset=UTF-8"
                 context.Response.OutputStream.Write(bytes, 0, bytes.Length)
@@ -63,17 +63,16 @@ Public Class GaoDeStub
         Loop
     End Sub
 
-    Private Function Regeo(location As String, radius As String) As JObject
+    Private Function Regeo(location As String) As JObject
         Dim lngLat = If(location, "").Split(","c)
         Dim lng, lat As Double
         If lngLat.Length <> 2 OrElse Not Double.TryParse(lngLat(0), NumberStyles.Float, CultureInfo.InvariantCulture, lng) OrElse
                 Not Double.TryParse(lngLat(1), NumberStyles.Float, CultureInfo.InvariantCulture, lat) Then
             Return New JObject From {{"status", "0"}, {"info", "INVALID_PARAMS"}, {"infocode", "20000"}}
         End If
-        Dim maxDistance = If(radius Is Nothing, 1000, Double.Parse(radius, CultureInfo.InvariantCulture))
         Dim place = rows.Where(Function(r) r.Kind = "place").OrderBy(Function(r) Distance(lng, lat, r)).First()
         Dim roads As New JArray()
-        For Each road In rows.Where(Function(r) r.Kind = "road" AndAlso Distance(lng, lat, r) <= maxDistance).OrderBy(Function(r) Distance(lng, lat, r))
+        For Each road In rows.Where(Function(r) r.Kind = "road" AndAlso Distance(lng, lat, r) <= 1000).OrderBy(Function(r) Distance(lng, lat, r))
             roads.Add(New JObject From {
                 {"id", "road" & rows.IndexOf(road)},
                 {"name", road.Name},

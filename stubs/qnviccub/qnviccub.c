@@ -54,7 +54,6 @@ struct channel {
     event_cb cb;
     unsigned int user;
     int ctrl[256];
-    int param[256];
     int play_handle;          /* running playback, 0 if none */
     int rec_handle;           /* running recording, 0 if none */
     char rec_path[4096];
@@ -389,14 +388,11 @@ int QNV_SetDevCtrl(short ch, int ctrl, int value)
     return 1;
 }
 
+/* The line's parameters play no part in a scripted call: accepted, not kept. */
 int QNV_SetParam(short ch, int param, int value)
 {
-    if (!opened || !valid(ch) || param < 0 || param > 255)
-        return 0;
-    pthread_mutex_lock(&lock);
-    chans[ch].param[param] = value;
-    pthread_mutex_unlock(&lock);
-    return 1;
+    (void)param; (void)value;
+    return opened && valid(ch);
 }
 
 int QNV_Event(short ch, int type, int value, void *inValue, void *outValue, int bufSize)
