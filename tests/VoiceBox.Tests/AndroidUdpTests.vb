@@ -1,4 +1,3 @@
-Imports System.Data.SqlClient
 Imports System.IO
 Imports SqlServerStub
 Imports VoiceServerExample
@@ -34,12 +33,12 @@ Public Class AndroidUdpTests
         server = New TdsServer(0, Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "TaxiSchema.sql"))
         server.Start()
         dbStr = String.Format("Data Source=127.0.0.1,{0};Initial Catalog=taxi;User ID=sa;Password=sa", server.Port)
-        Exec("INSERT INTO TaxiCompanyInfo (companyID, companyName, addr, servicePhone, isSendSms) VALUES (@p0, @p1, @p2, @p3, @p4)", company, "Taxi One", "Main St", "96100", False)
+        Exec(dbStr, "INSERT INTO TaxiCompanyInfo (companyID, companyName, addr, servicePhone, isSendSms) VALUES (@p0, @p1, @p2, @p3, @p4)", company, "Taxi One", "Main St", "96100", False)
         Dim vsn As Integer = 1
         For Each phone In {driver1, driver2, driverFar, driverBusy, driverUnreviewed}
-            Exec("INSERT INTO TaxiCallUserinfo (phone, companyID, reviewStatus) VALUES (@p0, @p1, @p2)", phone, company, CInt(If(phone = driverUnreviewed, EnumReviewStatus.未审核, EnumReviewStatus.审核通过)))
-            Exec("INSERT INTO VehicleInfo (Vsn, VehicleNO, TId, OwnerMobileTelephone) VALUES (@p0, @p1, @p2, @p3)", vsn, "SU-A" & vsn, phone, phone)
-            Exec("INSERT INTO TaxiFeeSet (TId, nightStartTime, nightEndTime, nightPrice, nightStartPrice, dayPrice, dayStartPrice, startDistance) VALUES (@p0, @p1, @p2, @p3, @p4, @p5, @p6, @p7)", phone, "2300", "0600", 2D, 8D, 2D, 8D, 3D)
+            Exec(dbStr, "INSERT INTO TaxiCallUserinfo (phone, companyID, reviewStatus) VALUES (@p0, @p1, @p2)", phone, company, CInt(If(phone = driverUnreviewed, EnumReviewStatus.未审核, EnumReviewStatus.审核通过)))
+            Exec(dbStr, "INSERT INTO VehicleInfo (Vsn, VehicleNO, TId, OwnerMobileTelephone) VALUES (@p0, @p1, @p2, @p3)", vsn, "SU-A" & vsn, phone, phone)
+            Exec(dbStr, "INSERT INTO TaxiFeeSet (TId, nightStartTime, nightEndTime, nightPrice, nightStartPrice, dayPrice, dayStartPrice, startDistance) VALUES (@p0, @p1, @p2, @p3, @p4, @p5, @p6, @p7)", phone, "2300", "0600", 2D, 8D, 2D, 8D, 3D)
             vsn += 1
         Next
         DeleteMemFiles()
@@ -82,27 +81,6 @@ Public Class AndroidUdpTests
         Dim t = GetType(ClassAndroidUdpClient)
         Dim cmdFile = CStr(t.GetField("cmdHashFile", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(New ClassAndroidUdpClient(False, "")))
         Return {cmdFile, cmdFile.Replace("udpCmd.mem", "companyHashFile.mem")}
-    End Function
-
-    Private Sub Exec(sql As String, ParamArray values As Object())
-        Using conn As New SqlConnection(dbStr)
-            conn.Open()
-            Using cmd As New SqlCommand(sql, conn)
-                For i = 0 To values.Length - 1
-                    cmd.Parameters.AddWithValue("@p" & i, values(i))
-                Next
-                cmd.ExecuteNonQuery()
-            End Using
-        End Using
-    End Sub
-
-    Private Function Scalar(sql As String) As Object
-        Using conn As New SqlConnection(dbStr)
-            conn.Open()
-            Using cmd As New SqlCommand(sql, conn)
-                Return cmd.ExecuteScalar()
-            End Using
-        End Using
     End Function
 
     Private Function App(tid As String, userType As EnumClientUserType, Optional appLng As Double = lng, Optional appLat As Double = lat) As AndroidUdpApp
@@ -265,7 +243,7 @@ Public Class AndroidUdpTests
         ' The trip started 10 minutes ago; vehicle 1's track has four points 0.01 degree of latitude apart.
         CallOf(callIndex).startTime = Now.AddMinutes(-10)
         For k = 0 To 3
-            Exec("INSERT INTO PlanetData (Vsn, MyTerminalID, MyRecDate, MyRecLongtitude, MyRecLatitude, MyRecSpeed, MyRecAngel, IsValideGpsInfo) VALUES (@p0, @p1, @p2, @p3, @p4, @p5, @p6, @p7)",
+            Exec(dbStr, "INSERT INTO PlanetData (Vsn, MyTerminalID, MyRecDate, MyRecLongtitude, MyRecLatitude, MyRecSpeed, MyRecAngel, IsValideGpsInfo) VALUES (@p0, @p1, @p2, @p3, @p4, @p5, @p6, @p7)",
                  1, driver1, Now.AddMinutes(-8 + k), lng, lat + 0.01 * k, 40, 0, CInt(EnumIsValideGps.高精度))
         Next
         s = d1.SendWithPosition(EnumAndroidUdpCmd.通知司机订单结束并提示付款, AndroidUdpApp.U16(callIndex), New Byte() {EnumTaxiPayMode.现金})
@@ -274,12 +252,12 @@ Public Class AndroidUdpTests
         Assert.Equal(333L, AndroidUdpApp.FromBcd(ack.content, 4, 3))  ' 3 x 1.112 km, in 10 m
         Assert.Equal(1367L, AndroidUdpApp.FromBcd(ack.content, 7, 3)) ' 8 + 2 x (3.336 - 3) + 5 tip, in fen
         Assert.Equal(ack.content.Skip(2).ToArray(), p.WaitFor(EnumAndroidUdpCmd.通知乘客订单结束并提示付款).content)
-        Assert.Equal(13.67D, Math.Round(CDec(Scalar("SELECT tradeFei FROM TaxiRunningInfo WHERE dianZhaoID = " & callIndex)), 2))
+        Assert.Equal(13.67D, Math.Round(CDec(Scalar(dbStr, "SELECT tradeFei FROM TaxiRunningInfo WHERE dianZhaoID = " & callIndex)), 2))
         Assert.True(Eventually(Function() New ClassHistoryRoadInfoManager().GetClassByRoadNameTidVehicleno(dbStr, CStr(callIndex), passengerPhone, "SU-A1") IsNot Nothing))
 
         s = p.Send(EnumAndroidUdpCmd.用户评价, AndroidUdpApp.U16(callIndex).Concat({CByte(EnumPingJiaQi.满意)}).Concat(AndroidUdpApp.Str("ok")).Concat(AndroidUdpApp.Str(company)).ToArray())
         Assert.Equal(CByte(EnumTaxiCallAckResult.已应答_成功确认), p.WaitFor(EnumAndroidUdpCmd.用户评价应答, Function(f) Serial(f) = s).content(2))
-        Assert.Equal(CInt(EnumPingJiaQi.满意), CInt(Scalar("SELECT pingJia FROM TaxiRunningInfo WHERE dianZhaoID = " & callIndex)))
+        Assert.Equal(CInt(EnumPingJiaQi.满意), CInt(Scalar(dbStr, "SELECT pingJia FROM TaxiRunningInfo WHERE dianZhaoID = " & callIndex)))
     End Sub
 
     <Fact>

@@ -1,7 +1,5 @@
 Imports System.Data.SqlClient
 Imports System.IO
-Imports System.Net
-Imports System.Net.Sockets
 Imports SqlServerStub
 Imports WindowsControlLibrary.Voice
 
@@ -25,31 +23,10 @@ Public Class DatabaseManagerTests
         server.Stop()
     End Sub
 
-    Private Sub Exec(ByVal sql As String, ParamArray values As Object())
-        Using conn As New SqlConnection(dbStr)
-            conn.Open()
-            Using cmd As New SqlCommand(sql, conn)
-                For i As Integer = 0 To values.Length - 1
-                    cmd.Parameters.AddWithValue("@p" & i, values(i))
-                Next
-                cmd.ExecuteNonQuery()
-            End Using
-        End Using
-    End Sub
-
-    Private Function Scalar(ByVal sql As String) As Object
-        Using conn As New SqlConnection(dbStr)
-            conn.Open()
-            Using cmd As New SqlCommand(sql, conn)
-                Return cmd.ExecuteScalar()
-            End Using
-        End Using
-    End Function
-
     Private Shared ReadOnly callDate As New DateTime(2026, 12, 15, 9, 30, 15, 120)
 
     Private Sub InsertCall(ByVal sn As Integer, ByVal phone As String, ByVal callID As Integer)
-        Exec("INSERT INTO TaxiCallMsg (sn, callPhone, depAddr, destAddr, depLng, depLat, destLng, destLat, callSrc, callType, callDate, callContent, oprState, isAcked, companyID, personCount, yuYueDate, xiaoFei, navDistance, ackVno, callID) VALUES (@p0, @p1, @p2, @p3, @p4, @p5, @p6, @p7, @p8, @p9, @p10, @p11, @p12, @p13, @p14, @p15, @p16, @p17, @p18, @p19, @p20)",
+        Exec(dbStr, "INSERT INTO TaxiCallMsg (sn, callPhone, depAddr, destAddr, depLng, depLat, destLng, destLat, callSrc, callType, callDate, callContent, oprState, isAcked, companyID, personCount, yuYueDate, xiaoFei, navDistance, ackVno, callID) VALUES (@p0, @p1, @p2, @p3, @p4, @p5, @p6, @p7, @p8, @p9, @p10, @p11, @p12, @p13, @p14, @p15, @p16, @p17, @p18, @p19, @p20)",
              sn, phone, "江苏省南京市鼓楼区中山路1号", "南京站", 118.78, 32.04, 118.8, 32.09, CInt(EnumAccessDeviceType.中科软安卓客户端), CInt(EnumTaxiCallType.预约叫车), callDate, "两件行李", CInt(EnumDatabaseOprState.添加), CInt(EnumTaxiCallAckResult.用户取消订单), "C1", 2, callDate.AddHours(1), 5, 3.25D, "", callID)
     End Sub
 
@@ -85,7 +62,7 @@ Public Class DatabaseManagerTests
             Dim daf As New ClassTaxiDriverAckInfo With {.ackDriverPhone = "", .ackTid = "", .ackVno = "", .callId = 9, .companyID = "C1", .createDate = callDate, .callPhoneNum = "13900000003", .callSrc = EnumAccessDeviceType.中科软安卓客户端, .ackLat = 0, .ackLng = 0}
             Assert.Equal(1, New ClassTaxiDriverAckInfoManager().Insert(conn, daf))
         End Using
-        Assert.Equal("C1", Scalar("SELECT companyID FROM TaxiDriverAckInfo WHERE callId = 9 AND callPhoneNum = '13900000003'"))
+        Assert.Equal("C1", Scalar(dbStr, "SELECT companyID FROM TaxiDriverAckInfo WHERE callId = 9 AND callPhoneNum = '13900000003'"))
     End Sub
 
     <Fact>
@@ -101,7 +78,7 @@ Public Class DatabaseManagerTests
         Assert.Equal(1, manager.Update(dbStr, 7UI, "13900000001", callDate, created.AddMinutes(1), "C1", 3000000000UI, CType(2, EnumPingJiaQi)))
         Assert.Equal(0, manager.Update(dbStr, 7UI, "13900000009", callDate, created.AddMinutes(1), "C1", 3000000000UI, CType(2, EnumPingJiaQi)))
         Assert.Equal(0, manager.Update(dbStr, 7UI, "13900000001", created.AddMinutes(2), created.AddMinutes(3), "C1", 3000000000UI, CType(2, EnumPingJiaQi)))
-        Assert.Equal(2, CInt(Scalar("SELECT pingJia FROM TaxiRunningInfo WHERE dianZhaoID = 7")))
+        Assert.Equal(2, CInt(Scalar(dbStr, "SELECT pingJia FROM TaxiRunningInfo WHERE dianZhaoID = 7")))
     End Sub
 
     <Fact>
@@ -124,16 +101,16 @@ Public Class DatabaseManagerTests
     End Sub
 
     Private Sub InsertCompany(ByVal companyID As String, ByVal name As String, ByVal addr As String, ByVal servicePhone As String, ByVal isSendSms As Boolean)
-        Exec("INSERT INTO TaxiCompanyInfo (companyID, companyName, addr, servicePhone, isSendSms) VALUES (@p0, @p1, @p2, @p3, @p4)", companyID, name, addr, servicePhone, isSendSms)
+        Exec(dbStr, "INSERT INTO TaxiCompanyInfo (companyID, companyName, addr, servicePhone, isSendSms) VALUES (@p0, @p1, @p2, @p3, @p4)", companyID, name, addr, servicePhone, isSendSms)
     End Sub
 
     <Fact>
     Public Sub INitZipCodeRaisesDBInitOkWithManagersThatFindTheRows()
         InsertCompany("C1", "鼓楼出租", "南京市鼓楼区", "025-1", True)
         InsertCompany("C2", "苏州出租", "苏州市", "0512-1", False)
-        Exec("INSERT INTO ZipCode (regionName, cityName) VALUES (@p0, @p1)", "鼓楼区", "南京市")
-        Exec("INSERT INTO ZipCode (regionName, cityName) VALUES (@p0, @p1)", "玄武区", "南京市")
-        Exec("INSERT INTO ZipCode (regionName, cityName) VALUES (@p0, @p1)", "姑苏区", "苏州市")
+        Exec(dbStr, "INSERT INTO ZipCode (regionName, cityName) VALUES (@p0, @p1)", "鼓楼区", "南京市")
+        Exec(dbStr, "INSERT INTO ZipCode (regionName, cityName) VALUES (@p0, @p1)", "玄武区", "南京市")
+        Exec(dbStr, "INSERT INTO ZipCode (regionName, cityName) VALUES (@p0, @p1)", "姑苏区", "苏州市")
 
         Dim vm As New ClassTaxiVoiceManager(False)
         Dim raised As Integer = 0
@@ -165,7 +142,7 @@ Public Class DatabaseManagerTests
     Public Sub CompanyByIdAndRegisteredDriversAreReadFromTheDatabase()
         ' 语音呼叫 looks the company up in the database; the host fills the drivers for the apps' server.
         InsertCompany("C2", "苏州出租", "苏州市", "0512-1", False)
-        Exec("INSERT INTO TaxiCallUserinfo (phone, companyID, reviewStatus) VALUES (@p0, @p1, @p2)", "13800000001", "C2", CInt(EnumReviewStatus.审核通过))
+        Exec(dbStr, "INSERT INTO TaxiCallUserinfo (phone, companyID, reviewStatus) VALUES (@p0, @p1, @p2)", "13800000001", "C2", CInt(EnumReviewStatus.审核通过))
 
         Dim companies As New ClassTaxiCompanyInfoManager
         Assert.Equal("苏州出租", companies.GetClassByCompanyID(dbStr, "C2").companyName)
@@ -181,10 +158,10 @@ Public Class DatabaseManagerTests
     <Fact>
     Public Sub TripEndLookupsVehicleTrackAndFares()
         ' What 通知司机订单结束并提示付款 reads: the vehicle by plate, its track, its terminal's fares.
-        Exec("INSERT INTO VehicleInfo (Vsn, VehicleNO, TId, OwnerMobileTelephone) VALUES (@p0, @p1, @p2, @p3)", 42, "苏A12345", "013800000001", "13800000001")
-        Exec("INSERT INTO TaxiFeeSet (TId, nightStartTime, nightEndTime, nightPrice, nightStartPrice, dayPrice, dayStartPrice, startDistance) VALUES (@p0, @p1, @p2, @p3, @p4, @p5, @p6, @p7)", "013800000001", "2300", "0500", 3.1D, 11D, 2.4D, 9D, 3D)
+        Exec(dbStr, "INSERT INTO VehicleInfo (Vsn, VehicleNO, TId, OwnerMobileTelephone) VALUES (@p0, @p1, @p2, @p3)", 42, "苏A12345", "013800000001", "13800000001")
+        Exec(dbStr, "INSERT INTO TaxiFeeSet (TId, nightStartTime, nightEndTime, nightPrice, nightStartPrice, dayPrice, dayStartPrice, startDistance) VALUES (@p0, @p1, @p2, @p3, @p4, @p5, @p6, @p7)", "013800000001", "2300", "0500", 3.1D, 11D, 2.4D, 9D, 3D)
         For i As Integer = 0 To 3
-            Exec("INSERT INTO PlanetData (Vsn, MyTerminalID, MyRecDate, MyRecLongtitude, MyRecLatitude, MyRecSpeed, MyRecAngel, IsValideGpsInfo) VALUES (@p0, @p1, @p2, @p3, @p4, @p5, @p6, @p7)",
+            Exec(dbStr, "INSERT INTO PlanetData (Vsn, MyTerminalID, MyRecDate, MyRecLongtitude, MyRecLatitude, MyRecSpeed, MyRecAngel, IsValideGpsInfo) VALUES (@p0, @p1, @p2, @p3, @p4, @p5, @p6, @p7)",
                  42, "013800000001", callDate.AddMinutes(10 - 3 * i), 118.78 + i / 100.0, 32.04, 30, 90, CInt(EnumIsValideGps.高精度))
         Next
 
@@ -210,11 +187,7 @@ Public Class DatabaseManagerTests
 
     <Fact>
     Public Sub ManagersLogAndGoOnWhenTheDatabaseIsUnreachable()
-        Dim l As New TcpListener(IPAddress.Loopback, 0)
-        l.Start()
-        Dim deadPort As Integer = CType(l.LocalEndpoint, IPEndPoint).Port
-        l.Stop()
-        Dim deadDb As String = String.Format("Data Source=127.0.0.1,{0};Initial Catalog=taxi;User ID=sa;Password=sa;Connect Timeout=3", deadPort)
+        Dim deadDb As String = String.Format("Data Source=127.0.0.1,{0};Initial Catalog=taxi;User ID=sa;Password=sa;Connect Timeout=3", FreePort())
 
         ' The voice server still starts: DBInitOk comes, with managers that find nothing.
         Dim vm As New ClassTaxiVoiceManager(False)

@@ -1,6 +1,4 @@
 Imports System.IO
-Imports System.Net
-Imports System.Net.Sockets
 Imports System.ServiceModel
 Imports System.Threading
 Imports System.Threading.Tasks
@@ -10,11 +8,7 @@ Imports VoiceBoxService.MainService
 Public Class MainServiceClientTests
 
     Private Shared Function FreeAddress() As String
-        Dim l As New TcpListener(IPAddress.Loopback, 0)
-        l.Start()
-        Dim port = CType(l.LocalEndpoint, IPEndPoint).Port
-        l.Stop()
-        Return String.Format("http://127.0.0.1:{0}/MainService.asmx", port)
+        Return String.Format("http://127.0.0.1:{0}/MainService.asmx", FreePort())
     End Function
 
     ' The Async form's Completed event, on a thread without a synchronization context as in the service.

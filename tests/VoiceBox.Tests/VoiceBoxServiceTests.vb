@@ -1,7 +1,5 @@
 Imports System.Configuration
 Imports System.IO
-Imports System.Net
-Imports System.Net.Sockets
 Imports System.Reflection
 Imports System.ServiceModel
 Imports System.Threading
@@ -168,14 +166,6 @@ Public Class VoiceBoxRig
         End SyncLock
     End Function
 
-    Public Shared Function FreePort() As Integer
-        Dim l As New TcpListener(IPAddress.Loopback, 0)
-        l.Start()
-        Dim port As Integer = CType(l.LocalEndpoint, IPEndPoint).Port
-        l.Stop()
-        Return port
-    End Function
-
     ''' <summary>Ends what the box left running: its TCP client, its timers and the service's WCF host.</summary>
     Public Shared Sub StopBox(ByVal box As Object)
         Dim wcfHost As FieldInfo = box.GetType().GetField("wcfHost", BindingFlags.NonPublic Or BindingFlags.Instance)
@@ -230,8 +220,8 @@ Public Class VoiceBoxServiceTests
 
     Private Shared Sub InOwnDomain(ByVal body As String)
         Dim config As String = Path.Combine(Path.GetTempPath(), "VoiceBoxService-" & Guid.NewGuid().ToString("N") & ".config")
-        Dim speech As String = "http://127.0.0.1:" & VoiceBoxRig.FreePort()
-        Dim mainService As String = String.Format("http://127.0.0.1:{0}/MainService.asmx", VoiceBoxRig.FreePort())
+        Dim speech As String = "http://127.0.0.1:" & FreePort()
+        Dim mainService As String = String.Format("http://127.0.0.1:{0}/MainService.asmx", FreePort())
         File.WriteAllText(config,
             "<?xml version=""1.0"" encoding=""utf-8""?><configuration><appSettings>" &
             "<add key=""BaiduTokenUrl"" value=""" & speech & "/oauth/2.0/token"" />" &
@@ -239,7 +229,7 @@ Public Class VoiceBoxServiceTests
             "<add key=""MainServiceAddress"" value=""" & mainService & """ /></appSettings><system.serviceModel><client>" &
             "<endpoint address=""" & mainService & """ binding=""basicHttpBinding"" contract=""MainService.MainServiceSoap"" name=""MainServiceSoap"" />" &
             "</client><services><service name=""VoiceBoxService.WCFService"">" &
-            "<endpoint address=""http://127.0.0.1:" & VoiceBoxRig.FreePort() & "/WCFService"" binding=""basicHttpBinding"" contract=""VoiceBoxService.MainService.IMainService"" />" &
+            "<endpoint address=""http://127.0.0.1:" & FreePort() & "/WCFService"" binding=""basicHttpBinding"" contract=""VoiceBoxService.MainService.IMainService"" />" &
             "</service></services><behaviors><serviceBehaviors><behavior /></serviceBehaviors></behaviors></system.serviceModel></configuration>")
         Dim domain As AppDomain = AppDomain.CreateDomain(body, Nothing,
             New AppDomainSetup With {.ApplicationBase = AppDomain.CurrentDomain.BaseDirectory, .ConfigurationFile = config})

@@ -1,4 +1,3 @@
-Imports System.Data.SqlClient
 Imports System.IO
 Imports System.Net
 Imports System.Net.Sockets
@@ -87,22 +86,10 @@ Public Class VoiceServerTests
         Return t
     End Function
 
-    Private Sub Exec(ByVal sql As String, ParamArray values As Object())
-        Using conn As New SqlConnection(dbStr)
-            conn.Open()
-            Using cmd As New SqlCommand(sql, conn)
-                For i As Integer = 0 To values.Length - 1
-                    cmd.Parameters.AddWithValue("@p" & i, values(i))
-                Next
-                cmd.ExecuteNonQuery()
-            End Using
-        End Using
-    End Sub
-
     ''' <summary>This test's company in 西安市雁塔区, with SMS on, and its service area.</summary>
     Private Sub InsertCompany()
-        Exec("INSERT INTO TaxiCompanyInfo (companyID, companyName, addr, servicePhone, isSendSms) VALUES (@p0, @p1, @p2, @p3, @p4)", userID, "雁塔出租", "陕西省西安市雁塔区小寨东路1号", "029-88880000", True)
-        Exec("INSERT INTO ZipCode (regionName, cityName) VALUES (@p0, @p1)", "雁塔区", "西安市")
+        Exec(dbStr, "INSERT INTO TaxiCompanyInfo (companyID, companyName, addr, servicePhone, isSendSms) VALUES (@p0, @p1, @p2, @p3, @p4)", userID, "雁塔出租", "陕西省西安市雁塔区小寨东路1号", "029-88880000", True)
+        Exec(dbStr, "INSERT INTO ZipCode (regionName, cityName) VALUES (@p0, @p1)", "雁塔区", "西安市")
     End Sub
 
     Private Shared Function Gps(ByVal lng As Double, ByVal lat As Double) As Byte()
@@ -238,14 +225,6 @@ Public Class VoiceServerTests
         Assert.Equal(EnumVoiceCmdResult.失败_电话号码不能为空, box.WaitFor(EnumVoiceCmd.申请上传叫车语音确认).Result)
     End Sub
 
-    Private Shared Function FreePort() As Integer
-        Dim l As New TcpListener(IPAddress.Loopback, 0)
-        l.Start()
-        Dim port As Integer = CType(l.LocalEndpoint, IPEndPoint).Port
-        l.Stop()
-        Return port
-    End Function
-
     Private Shared Function Grab(ByVal callId As UInt16, ByVal lng As Double, ByVal lat As Double) As Byte()
         Return ConvertShortToArray(callId).Concat(ConvertInt32ToArray(CUInt(lng * 100000))).Concat(ConvertInt32ToArray(CUInt(lat * 100000))).Concat({CByte(1)}).ToArray()
     End Function
@@ -264,8 +243,8 @@ Public Class VoiceServerTests
         disposables.Add(sms)
         smsUrl = String.Format("http://127.0.0.1:{0}/sms.aspx", smsPort)
         InsertCompany()
-        Exec("INSERT INTO VehicleInfo (Vsn, VehicleNO, TId, OwnerMobileTelephone) VALUES (1, '陕A11111', '015160422001', '13900000001')")
-        Exec("INSERT INTO VehicleInfo (Vsn, VehicleNO, TId, OwnerMobileTelephone) VALUES (2, '陕A22222', '015160422002', '13900000002')")
+        Exec(dbStr, "INSERT INTO VehicleInfo (Vsn, VehicleNO, TId, OwnerMobileTelephone) VALUES (1, '陕A11111', '015160422001', '13900000001')")
+        Exec(dbStr, "INSERT INTO VehicleInfo (Vsn, VehicleNO, TId, OwnerMobileTelephone) VALUES (2, '陕A22222', '015160422002', '13900000002')")
 
         Dim host As VoiceServerHost = StartHost()
         Dim d1 As VoiceTerminal = LoggedIn(host, "015160422001", 1)
@@ -315,7 +294,7 @@ Public Class VoiceServerTests
         InsertCompany()
         Dim phones As String() = {"13700000001", "13700000002", "13700000003"}
         For i As Integer = 0 To 2
-            Exec("INSERT INTO TaxiCallMsg (sn, callPhone, depAddr, destAddr, depLng, depLat, destLng, destLat, callSrc, callType, callDate, callContent, oprState, isAcked, companyID, personCount, yuYueDate, xiaoFei, navDistance, ackVno, callID) VALUES (@p0, @p1, @p2, @p3, @p4, @p5, 108.96, 34.278, @p6, @p7, @p8, '', @p9, @p10, '', 1, @p8, 0, 0, '', 0)",
+            Exec(dbStr, "INSERT INTO TaxiCallMsg (sn, callPhone, depAddr, destAddr, depLng, depLat, destLng, destLat, callSrc, callType, callDate, callContent, oprState, isAcked, companyID, personCount, yuYueDate, xiaoFei, navDistance, ackVno, callID) VALUES (@p0, @p1, @p2, @p3, @p4, @p5, 108.96, 34.278, @p6, @p7, @p8, '', @p9, @p10, '', 1, @p8, 0, 0, '', 0)",
                  i + 1, phones(i), "陕西省西安市雁塔区小寨东路" & i & "号", "西安火车站", 108.9515, 34.2226, CInt(EnumAccessDeviceType.交班表), CInt(EnumTaxiCallType.即时叫车), Now, CInt(EnumDatabaseOprState.添加), CInt(EnumTaxiCallAckResult.未知_失败))
         Next
         Dim host As VoiceServerHost = StartHost()

@@ -1,6 +1,4 @@
 Imports System.IO
-Imports System.Net
-Imports System.Net.Sockets
 Imports System.ServiceModel
 Imports VoiceBoxService
 Imports VoiceBoxService.MainService
@@ -27,10 +25,7 @@ Public Class WCFServiceHostFixture
         AppConfig.WebRoot = root
         VoiceBoxCache.Load()
 
-        Dim l As New TcpListener(IPAddress.Loopback, 0)
-        l.Start()
-        Dim address = String.Format("http://127.0.0.1:{0}/WCFService", CType(l.LocalEndpoint, IPEndPoint).Port)
-        l.Stop()
+        Dim address = String.Format("http://127.0.0.1:{0}/WCFService", FreePort())
         host = New ServiceHost(GetType(WCFService))
         host.AddServiceEndpoint(GetType(IMainService), New BasicHttpBinding(), address)
         host.Open()

@@ -1,6 +1,4 @@
 Imports System.IO
-Imports System.Net
-Imports System.Net.Sockets
 Imports WindowsControlLibrary.BaiduApi
 Imports WindowsControlLibrary.GaoDe
 Imports WindowsControlLibrary.LcqxtSms
@@ -14,14 +12,6 @@ End Class
 ' The library's wrappers of the outside web services, each against its stand-in on 127.0.0.1.
 <Collection("WebServices")>
 Public Class WebServiceTests
-
-    Private Shared Function FreePort() As Integer
-        Dim l As New TcpListener(IPAddress.Loopback, 0)
-        l.Start()
-        Dim port = CType(l.LocalEndpoint, IPEndPoint).Port
-        l.Stop()
-        Return port
-    End Function
 
     Private Shared Function StartBaidu() As BaiduVoiceStub.BaiduVoiceStub
         Dim port = FreePort()
