@@ -14,9 +14,6 @@ Public Class AndroidUdpApp
     Public Class Frame
         Public serial As UShort
         Public cmd As EnumAndroidUdpCmd
-        Public userType As Byte
-        Public deviceType As Byte
-        Public tid As String
         Public content As Byte()
     End Class
 
@@ -50,10 +47,7 @@ Public Class AndroidUdpApp
                 Dim f As New Frame
                 f.serial = CUShort(data(2) * 256 + data(3))
                 f.cmd = CType(data(4), EnumAndroidUdpCmd)
-                f.userType = data(5)
-                f.deviceType = data(6)
                 Dim n = data(7)
-                f.tid = Text.Encoding.ASCII.GetString(data, 8, n)
                 Dim m = data(8 + n) * 256 + data(9 + n)
                 f.content = data.Skip(10 + n).Take(m).ToArray()
                 SyncLock frames

@@ -166,6 +166,7 @@ Public Class AndroidUdpTests
         Assert.DoesNotContain(host.AndroidUdp.companyManager.GetAndroidUdpComany(company).GetCompanyPositionList(), Function(x) x.MyTerminalID = passengerPhone)
         Assert.Contains(passengerPhone & ",", host.AndroidUdp.GetLoginTerminalList())
     End Sub
+
     <Fact>
     Public Sub PassengerCallReachesNearbyDriversAndTimesOutUnanswered()
         Dim d1 = Driver(driver1), d2 = Driver(driver2, lng + 0.003, lat - 0.002)
@@ -230,6 +231,7 @@ Public Class AndroidUdpTests
         s = d2.SendWithPosition(EnumAndroidUdpCmd.司机抢单, AndroidUdpApp.U16(callIndex))
         Assert.Equal(CByte(EnumTaxiCallAckResult.失败_订单已被抢), d2.WaitFor(EnumAndroidUdpCmd.司机抢单应答, Function(f) Serial(f) = s).content(2))
     End Sub
+
     <Fact>
     Public Sub TripEndComputesDistanceAndFareFromTheTrackAndTheRatingIsStored()
         Dim d1 = Driver(driver1)
