@@ -53,7 +53,7 @@ typedef int (*event_cb)(short ch, unsigned int userData, int type, int handle, i
 struct channel {
     event_cb cb;
     unsigned int user;
-    int ctrl[256];
+    int off_hook;             /* answered: QNV_SetDevCtrl(ch, 2, 1) */
     int play_handle;          /* running playback, 0 if none */
     int rec_handle;           /* running recording, 0 if none */
     char rec_path[4096];
@@ -378,13 +378,14 @@ int QNV_DevInfo(short ch, int type)
 
 int QNV_SetDevCtrl(short ch, int ctrl, int value)
 {
-    if (!opened || !valid(ch) || ctrl < 0 || ctrl > 255)
+    if (!opened || !valid(ch))
         return 0;
+    if (ctrl != QNV_CTRL_DOHOOK)    /* the other controls play no part in a scripted call */
+        return 1;
     pthread_mutex_lock(&lock);
-    chans[ch].ctrl[ctrl] = value;
+    chans[ch].off_hook = value;
     pthread_mutex_unlock(&lock);
-    if (ctrl == QNV_CTRL_DOHOOK)
-        trace("ch%d: %s", ch, value ? "off hook (answered)" : "on hook");
+    trace("ch%d: %s", ch, value ? "off hook (answered)" : "on hook");
     return 1;
 }
 
@@ -422,7 +423,7 @@ int QNV_PlayFile(short ch, int type, int value, int valueEx, const char *file)
     if (type == QNV_PLAY_FILE_START) {
         unix_path(file ? file : "", path, sizeof path);
         f = fopen(path, "rb");
-        if (!chans[ch].ctrl[QNV_CTRL_DOHOOK]) {
+        if (!chans[ch].off_hook) {
             trace("ch%d: play %s refused, line not answered", ch, path);
         } else if (!f) {
             trace("ch%d: play %s failed, no such file", ch, path);
@@ -454,7 +455,7 @@ int QNV_RecordFile(short ch, int type, int value, int valueEx, const char *file)
     if (type == QNV_RECORD_FILE_START) {
         unix_path(file ? file : "", c->rec_path, sizeof c->rec_path);
         f = fopen(c->rec_path, "wb");
-        if (!c->ctrl[QNV_CTRL_DOHOOK] || !f) {
+        if (!c->off_hook || !f) {
             trace("ch%d: record %s failed", ch, c->rec_path);
         } else {
             ret = c->rec_handle = next_handle++;
