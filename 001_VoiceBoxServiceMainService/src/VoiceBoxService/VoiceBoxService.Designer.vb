@@ -23,11 +23,7 @@ Partial Class VoiceBoxService
         Dim ServicesToRun() As System.ServiceProcess.ServiceBase
 
         ' /form runs the same work in Form2, a window, instead of the service.
-        If args.Contains("/form") Then
-            System.Windows.Forms.Application.Run(New Form2())
-            Return
-        End If
-
+        If args.Contains("/form") Then System.Windows.Forms.Application.Run(New Form2()) : Return
         ServicesToRun = New System.ServiceProcess.ServiceBase() {New VoiceBoxService()}
 
         System.ServiceProcess.ServiceBase.Run(ServicesToRun)
