@@ -18,17 +18,10 @@ Namespace Voice
     ''' 终端的运价设置，表TaxiFeeSet的一行
     ''' </summary>
     Public Class ClassTaxiFeeSetReport
-        Public Property TId As String = ""
-        Public Property nightStartTime As String = "2300"
-        Public Property nightEndTime As String = "0500"
-        Public Property nightPrice As Decimal
-        Public Property nightStartPrice As Decimal
-        Public Property dayPrice As Decimal
-        Public Property dayStartPrice As Decimal
-        Public Property startDistance As Decimal
+        Inherits ClassTaxiFeeSet
 
         Public Function ToTaxiFeeSet() As ClassTaxiFeeSet
-            Return New ClassTaxiFeeSet() With {.nightStartTime = nightStartTime, .nightEndTime = nightEndTime, .nightPrice = nightPrice, .nightStartPrice = nightStartPrice, .dayPrice = dayPrice, .dayStartPrice = dayStartPrice, .startDistance = startDistance}
+            Return Me
         End Function
     End Class
 End Namespace

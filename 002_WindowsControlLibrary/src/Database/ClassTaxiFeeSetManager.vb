@@ -9,13 +9,12 @@ Namespace Voice
             Try
                 Using conn As New SqlConnection(dbStr)
                     conn.Open()
-                    Using cmd As New SqlCommand("SELECT TId, nightStartTime, nightEndTime, nightPrice, nightStartPrice, dayPrice, dayStartPrice, startDistance FROM TaxiFeeSet WHERE TId = @TId", conn)
+                    Using cmd As New SqlCommand("SELECT nightStartTime, nightEndTime, nightPrice, nightStartPrice, dayPrice, dayStartPrice, startDistance FROM TaxiFeeSet WHERE TId = @TId", conn)
                         cmd.Parameters.AddWithValue("@TId", tid)
                         Using dr As SqlDataReader = cmd.ExecuteReader()
                             If dr.Read() Then
                                 Dim tfsr As New ClassTaxiFeeSetReport
                                 With tfsr
-                                    .TId = dr("TId").ToString()
                                     .nightStartTime = dr("nightStartTime").ToString()
                                     .nightEndTime = dr("nightEndTime").ToString()
                                     .nightPrice = CDec(dr("nightPrice"))
