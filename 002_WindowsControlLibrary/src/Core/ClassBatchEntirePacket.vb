@@ -46,7 +46,7 @@ Public Class ClassBatchEntirePacket
                 If packetLen < 0 OrElse remainBytes.Count < packetLen Then
                     Exit Do
                 End If
-                If IsTailAt(packetLen - endBytes.Length) Then
+                If IsMatchAt(endBytes, packetLen - endBytes.Length) Then
                     packets.Add(remainBytes.GetRange(0, packetLen).ToArray())
                     remainBytes.RemoveRange(0, packetLen)
                 Else
@@ -70,10 +70,6 @@ Public Class ClassBatchEntirePacket
             If IsMatchAt(headBytes, i) Then Return i
         Next
         Return -1
-    End Function
-
-    Private Function IsTailAt(ByVal index As Integer) As Boolean
-        Return IsMatchAt(endBytes, index)
     End Function
 
     Private Function IsMatchAt(ByVal flag As Byte(), ByVal index As Integer) As Boolean

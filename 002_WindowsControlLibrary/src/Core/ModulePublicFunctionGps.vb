@@ -59,17 +59,8 @@ Public Module ModuleFuctions
         Dim distance As Double = 0
         If points Is Nothing Then Return distance
         For i As Integer = 1 To points.Count - 1
-            distance += GetKm(points(i - 1).MyRecLongtitude, points(i - 1).MyRecLatitude, points(i).MyRecLongtitude, points(i).MyRecLatitude)
+            distance += Mapx.ModuleMapx.GetDistance(points(i - 1).MyRecLongtitude, points(i - 1).MyRecLatitude, points(i).MyRecLongtitude, points(i).MyRecLatitude)
         Next
         Return distance
-    End Function
-
-    ''' <summary>Great-circle distance in kilometres.</summary>
-    Private Function GetKm(ByVal lng1 As Double, ByVal lat1 As Double, ByVal lng2 As Double, ByVal lat2 As Double) As Double
-        Dim rad As Double = Math.PI / 180
-        Dim dLat As Double = (lat2 - lat1) * rad
-        Dim dLng As Double = (lng2 - lng1) * rad
-        Dim a As Double = Math.Sin(dLat / 2) ^ 2 + Math.Cos(lat1 * rad) * Math.Cos(lat2 * rad) * Math.Sin(dLng / 2) ^ 2
-        Return 6371.004 * 2 * Math.Atan2(Math.Sqrt(a), Math.Sqrt(1 - a))
     End Function
 End Module
