@@ -1,8 +1,7 @@
 Namespace My
     ''' <summary>
-    ''' My.Application is one object per thread, and so is its Log. On Mono each Log opens its own
-    ''' FileLogTraceListener on the same file, and the second thread that logs gets a sharing
-    ''' violation (an IOException out of WriteEntry or WriteException). All threads share one Log here.
+    ''' One Log for all threads: My.Application is one object per thread, and on Mono a second
+    ''' Log cannot open the same log file.
     ''' </summary>
     Partial Friend Class MyApplication
         Private Shared ReadOnly sharedLog As New Logging.Log()

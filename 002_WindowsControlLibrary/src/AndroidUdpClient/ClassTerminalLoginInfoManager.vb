@@ -22,8 +22,7 @@ Namespace Voice
         End Function
 
         ''' <summary>
-        ''' Registers the terminal or moves it to the address it sent from. Only the address is kept:
-        ''' the GPS state, login mode and position are not read back by any caller.
+        ''' Registers the terminal or moves it to the address it sent from.
         ''' </summary>
         Public Sub UpDateVehicle(ByVal tid As String, ByVal ip As String, ByVal port As Integer, ByVal tag As Object, ByVal isValideGps As EnumIsValideGps, ByVal loginMode As EnumTerminalLoginMode, ByVal lng As Double, ByVal lat As Double, ByVal angle As Integer)
             Try
