@@ -1,4 +1,4 @@
-''' <summary>The example's window: the address the voice server listens on.</summary>
+''' <summary>The example's window: the address and the ports the voice server listens on.</summary>
 Public Class FormVoiceServer
     Inherits Form
 
@@ -7,7 +7,7 @@ Public Class FormVoiceServer
     Public Sub New(ByVal host As VoiceServerHost)
         Text = "语音服务 " & host.ListenEndPoint.ToString()
         ClientSize = New Size(320, 80)
-        Dim portLabel As New Label With {.Text = "TCP " & host.ListenEndPoint.Port, .Location = New Point(12, 44), .AutoSize = True}
+        Dim portLabel As New Label With {.Text = "TCP " & host.ListenEndPoint.Port & "  UDP " & host.UdpEndPoint.Port, .Location = New Point(12, 44), .AutoSize = True}
         ipAddr.Location = New Point(12, 12)
         ipAddr.IP = host.ListenEndPoint.Address.ToString()
         Controls.Add(ipAddr)
