@@ -17,15 +17,12 @@ Public Class ClassTcpClientAsync
 
     Private Const reconnectInterval As Integer = 1000
 
-    Private closeModel As EnumConnectCloseModel
     Private client As TcpClient
     Private sendLock As New Object
-    Private workThread As Thread
     Private isClosed As Boolean = False
     Private _isConnected As Boolean = False
 
     Public Sub New(ByVal model As EnumConnectCloseModel)
-        closeModel = model
     End Sub
 
     Public ReadOnly Property IsConnected As Boolean
@@ -36,7 +33,7 @@ Public Class ClassTcpClientAsync
 
     Public Sub Connect(ByVal ip As String, ByVal port As Integer, ByVal isReconnect As Boolean)
         isClosed = False
-        workThread = New Thread(Sub() RunConnection(ip, port, isReconnect))
+        Dim workThread As New Thread(Sub() RunConnection(ip, port, isReconnect))
         workThread.IsBackground = True
         workThread.Start()
     End Sub

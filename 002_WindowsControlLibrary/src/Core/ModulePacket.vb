@@ -47,10 +47,6 @@ Public Module ModulePacket
         Return (CUInt(bytes(offset)) << 24) Or (CUInt(bytes(offset + 1)) << 16) Or (CUInt(bytes(offset + 2)) << 8) Or bytes(offset + 3)
     End Function
 
-    Public Function GetUInt32FromByteArray(ByVal bytes As Byte(), ByVal offset As Integer) As UInt32
-        Return GetDWordFromByte(bytes, offset)
-    End Function
-
     ''' <summary>The decimal digits of byteCount BCD bytes, two per byte.</summary>
     Public Function GetBCDStr(ByVal bytes As Byte(), ByVal byteCount As Integer, ByVal offset As Integer) As String
         Dim sb As New StringBuilder(byteCount * 2)

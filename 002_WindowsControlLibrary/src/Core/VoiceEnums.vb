@@ -177,25 +177,19 @@ Namespace Voice
     Public Enum EnumReviewStatus
         未审核 = 0
         审核通过 = 1
-        审核未通过 = 2
     End Enum
 
     Public Enum EnumDatabaseOprState
         添加 = 1
-        修改 = 2
-        删除 = 3
     End Enum
 
     Public Enum EnumTaxiPayMode As Byte
         现金 = 0
-        在线支付 = 1
     End Enum
 
     ''' <summary>Rating of a trip.</summary>
     Public Enum EnumPingJiaQi As Byte
         未评价 = 0
         满意 = 1
-        一般 = 2
-        不满意 = 3
     End Enum
 End Namespace

@@ -1,12 +1,8 @@
 Namespace Mapx
     ''' <summary>A map point: X is the longitude, Y the latitude, in degrees.</summary>
-    <Serializable()> _
     Public Class MMapPoint
         Public Property X As Double
         Public Property Y As Double
-
-        Public Sub New()
-        End Sub
 
         Public Sub New(ByVal x As Double, ByVal y As Double)
             Me.X = x
@@ -45,9 +41,9 @@ Namespace Mapx
             Return New MMapPoint() {New MMapPoint(lng - dLng, lat + dLat), New MMapPoint(lng + dLng, lat + dLat), New MMapPoint(lng + dLng, lat - dLat), New MMapPoint(lng - dLng, lat - dLat)}
         End Function
 
-        ''' <summary>Takes a point of the given datum back to GPS (WGS-84) coordinates, in place. Points outside China have no offset.</summary>
+        ''' <summary>Takes a GCJ-02 point back to GPS (WGS-84) coordinates, in place. Points outside China have no offset.</summary>
         Public Sub DeCorrectLngLat(ByVal isGoogleMap As EnumIsGoogleMap, ByRef lng As Double, ByRef lat As Double)
-            If isGoogleMap <> EnumIsGoogleMap.notGoogleSate OrElse IsOutOfChina(lng, lat) Then
+            If IsOutOfChina(lng, lat) Then
                 Return
             End If
             Dim offLng As Double

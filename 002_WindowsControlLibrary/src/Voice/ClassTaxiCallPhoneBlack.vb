@@ -1,6 +1,5 @@
 Namespace Voice
     ''' <summary>A blacklisted caller (叫车电话黑名单), keyed by tel.</summary>
-    <Serializable()> _
     Public Class ClassTaxiCallPhoneBlack
         Public Property tel As String = ""
 

@@ -12,7 +12,6 @@ Namespace Voice
         Private Const idleSeconds As Integer = 30
 
         Private terminalHash As New Dictionary(Of String, TITCP)
-        Private isWriteLog As Boolean
         Private speakStart As DateTime
         Private lastSpeakVoice As DateTime
         Private lastForceVoice As DateTime
@@ -30,7 +29,6 @@ Namespace Voice
 
         Public Sub New(ByVal channelId As Byte, ByVal firstTid As String, ByVal itcp As TITCP, ByVal isWriteLog As Boolean)
             Me.ChannelID = channelId
-            Me.isWriteLog = isWriteLog
             AddTerminal(firstTid, itcp)
             idleTimer.Start()
         End Sub
