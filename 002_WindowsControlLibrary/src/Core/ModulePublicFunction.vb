@@ -11,12 +11,7 @@ Partial Public Module ModulePublicFunction
                 Dim selector As New SurrogateSelector
                 selector.AddSurrogate(Hashtable.Synchronized(New Hashtable).GetType(), New StreamingContext(StreamingContextStates.All), New SyncHashtableSurrogate)
                 Dim bf As New BinaryFormatter() With {.SurrogateSelector = selector}
-                '同步包装的Hashtable不能序列化,保存其内容的副本
-                Dim copy As Hashtable
-                SyncLock table.SyncRoot
-                    copy = New Hashtable(table)
-                End SyncLock
-                bf.Serialize(fs, copy)
+                bf.Serialize(fs, table)
             End Using
         Catch ex As Exception
             My.Application.Log.WriteException(ex, TraceEventType.Critical, logTag)
@@ -24,8 +19,8 @@ Partial Public Module ModulePublicFunction
     End Sub
 
     ''' <summary>
-    ''' Writes a synchronized Hashtable (one inside the saved objects) as the plain Hashtable of its
-    ''' contents: Mono cannot serialize the wrapper itself (PlatformNotSupportedException).
+    ''' Writes a synchronized Hashtable as the plain Hashtable of its contents: Mono cannot serialize
+    ''' the wrapper itself (PlatformNotSupportedException).
     ''' </summary>
     Private Class SyncHashtableSurrogate
         Implements ISerializationSurrogate
