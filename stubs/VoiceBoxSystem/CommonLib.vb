@@ -46,7 +46,7 @@ Namespace CommonLib
         ''' <summary>
         ''' Folder of the stand-in's data: Terminals.txt, Commands.log and the request traces.
         ''' </summary>
-        Public Shared WebRoot As String = AppDomain.CurrentDomain.BaseDirectory & "VoiceBoxSystem/"
+        Public Shared WebRoot As String = IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "VoiceBoxSystem/")
     End Class
 
     ''' <summary>
