@@ -78,6 +78,11 @@ Public Class VoiceServerHost
         AndroidUdp.RemoveCmdBySerialNo(recAUB.tidImei, ackSerialNo)
     End Sub
 
+    ''' <summary>Data one app sends to another is relayed to the addressee.</summary>
+    Private Sub AndroidUdp_RecDataTrans(ByVal sender As Object, ByVal dataTransType As EnumDataTransType, ByVal dstObj As String, ByVal transData() As Byte, ByVal transEntireData() As Byte, ByVal deviceType As EnumAccessDeviceType, ByVal userType As EnumClientUserType) Handles AndroidUdp.RecDataTrans
+        AndroidUdp.SendTransData(dstObj, deviceType, userType, transEntireData)
+    End Sub
+
     Private Sub AcceptLoop()
         Try
             Do

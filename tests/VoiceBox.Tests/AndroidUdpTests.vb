@@ -285,13 +285,13 @@ Public Class AndroidUdpTests
         Assert.NotNull(d1.WaitFor(EnumAndroidUdpCmd.通知订单已取消, isNotice(second)))
         Assert.Null(d2.WaitFor(EnumAndroidUdpCmd.通知订单已取消, isNotice(second), 300))
 
-        ' The driver cancels: the passenger is told the reason.
+        ' The driver cancels: the passenger is told the call and the reason.
         Dim cancelled As ClassAndroidUdpClientCallMsg = Nothing
         AddHandler host.AndroidUdp.RecDriverCancelOrder, Sub(o, idx, reason, cid, cm, r, dev) cancelled = cm
         Dim third = PlaceCall(p)
         s = d2.Send(EnumAndroidUdpCmd.司机取消叫车, AndroidUdpApp.U16(third).Concat({CByte(EnumCancelReason.司机取消订单)}).ToArray())
         Assert.Equal(CByte(EnumTaxiCallAckResult.已应答_成功确认), d2.WaitFor(EnumAndroidUdpCmd.司机取消叫车应答, Function(f) Serial(f) = s).content(2))
-        Assert.NotNull(p.WaitFor(EnumAndroidUdpCmd.通知订单已取消, Function(f) f.content(2) = EnumTaxiCallAckResult.司机取消订单))
+        Assert.NotNull(p.WaitFor(EnumAndroidUdpCmd.通知订单已取消, Function(f) U16At(f, 0) = third AndAlso f.content(2) = EnumTaxiCallAckResult.司机取消订单))
         Assert.True(Eventually(Function() cancelled IsNot Nothing AndAlso cancelled.callID = third))
     End Sub
 
@@ -302,11 +302,7 @@ Public Class AndroidUdpTests
         Dim d2 = App(driver2, EnumClientUserType.汇联出租车)
         d2.Send(EnumAndroidUdpCmd.终端登录, {})
         Assert.NotNull(d2.WaitFor(EnumAndroidUdpCmd.终端登录应答))
-        AddHandler host.AndroidUdp.RecDataTrans,
-            Sub(o, t, dst, data, whole, dev, ut)
-                got.Add("trans:" & dst & ":" & Text.Encoding.ASCII.GetString(data))
-                host.AndroidUdp.SendTransData(dst, dev, ut, whole)
-            End Sub
+        AddHandler host.AndroidUdp.RecDataTrans, Sub(o, t, dst, data, whole, dev, ut) got.Add("trans:" & dst & ":" & Text.Encoding.ASCII.GetString(data))
         AddHandler host.AndroidUdp.RecMultimedia, Sub(o, pos, path, mt, aub) got.Add("media:" & path & ":" & mt.ToString())
         AddHandler host.AndroidUdp.RecMultimediaGroup, Sub(o, pos, path, mt, g, aub) got.Add("group:" & path & ":" & g)
         AddHandler host.AndroidUdp.RecMultimediaUser, Sub(o, pos, path, mt, u, aub) got.Add("user:" & path & ":" & u)

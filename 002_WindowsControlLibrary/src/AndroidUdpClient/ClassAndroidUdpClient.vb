@@ -611,7 +611,7 @@ Public Class ClassAndroidUdpClient
 
                         Dim tmpACUCM As ClassAndroidUdpClientCallMsg = tmpACUM.GetCallHash(callIndex)
                         If Not tmpACUCM Is Nothing Then
-                            Dim sendbytes() As Byte = GetNormalAckBytes(serialNO, CType(cancelReason, EnumTaxiCallAckResult))
+                            Dim sendbytes() As Byte = GetNormalAckBytes(callIndex, CType(cancelReason, EnumTaxiCallAckResult))
                             SendCommandToTer(EnumAndroidUdpCmd.通知订单已取消, sendbytes, tmpACUCM.callPhone, deviceType, callType)
                             SendCommandAckToTer(CType(EnumAndroidUdpCmd.司机取消叫车应答, EnumAndroidUdpCmd), ip, port, tidImei, deviceType, callType, GetNormalAckBytes(serialNO, EnumTaxiCallAckResult.已应答_成功确认), serialNO)
                             RaiseEvent RecDriverCancelOrder(Me, callIndex, cancelReason, driverInfo.companyID, tmpACUCM, EnumTaxiCallAckResult.已应答_成功确认, deviceType)
