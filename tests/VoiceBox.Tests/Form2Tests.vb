@@ -15,13 +15,7 @@ Public Class Form2Tests
 
     <Fact>
     Public Sub CallsAreRecordedAndUploadedAndClosingLogsOut()
-        Dim madeTip As Boolean = Not File.Exists(tipFile)
-        If madeTip Then File.Copy(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "tip.wav"), tipFile)
-        Dim before As String() = Directory.GetFiles(Application.StartupPath, "*.wav")
-        Dim rig As VoiceBoxRig = VoiceBoxRig.Create(Nothing, "13800138001", "13900139002")
-        Dim form As New VoiceBoxService.Form2()
-        Try
-            form.Show()
+        WithForm(Nothing, Sub(rig, form, before)
             Assert.True(SpinWait.SpinUntil(Function() rig.BoxLoggedIn(), 10000), rig.LogText())
             Assert.True(SpinWait.SpinUntil(Function() rig.Received.Count = 2, 25000), rig.LogText())
             ' Form2 records into its start folder, one file per channel; the upload is that recording
@@ -37,6 +31,29 @@ Public Class Form2Tests
             form.Close()
             Assert.True(SpinWait.SpinUntil(Function() Not rig.BoxLoggedIn(), 5000))
             Assert.True(rig.Logged("关闭设备成功"), rig.LogText())
+        End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub CallerWhoHangsUpDuringTheTipIsNotQueued()
+        WithForm("played 0", Sub(rig, form, before)
+            Assert.True(SpinWait.SpinUntil(Function() rig.Received.Count = 1, 25000), rig.LogText())
+            Assert.Equal("13900139002", rig.Received(0).Key)
+        End Sub)
+    End Sub
+
+    ''' <summary>Form2 shown against a rig with two calls, the script less the given step; then all is ended.</summary>
+    Private Sub WithForm(ByVal droppedStep As String, ByVal body As Action(Of VoiceBoxRig, VoiceBoxService.Form2, String()))
+        Dim madeTip As Boolean = Not File.Exists(tipFile)
+        If madeTip Then File.Copy(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "tip.wav"), tipFile)
+        Dim before As String() = Directory.GetFiles(Application.StartupPath, "*.wav")
+        Dim rig As VoiceBoxRig = VoiceBoxRig.Create(Nothing, "13800138001", "13900139002")
+        Dim script As String = Path.Combine(rig.Dir, "calls.txt")
+        File.WriteAllLines(script, File.ReadAllLines(script).Where(Function(l) l <> droppedStep))
+        Dim form As New VoiceBoxService.Form2()
+        Try
+            form.Show()
+            body(rig, form, before)
         Finally
             VoiceBoxRig.StopBox(form)
             form.Dispose()

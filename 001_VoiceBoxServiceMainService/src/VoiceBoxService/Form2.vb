@@ -188,7 +188,7 @@ Public Class Form2
             Else
                 My.Application.Log.WriteEntry("打开设备成功")
                 Dim deviceTotalCount As Int16 = BriSdkLib.QNV_DevInfo(-1, 7)
-                For deviceIndex = 0 To deviceTotalCount
+                For deviceIndex = 0 To deviceTotalCount - 1
 
 
                     '关闭设备回声抑制
@@ -319,7 +319,7 @@ Public Class Form2
                     Dim ret As Integer = BriSdkLib.QNV_SetDevCtrl(uChannelID, 2, 0)
                     Dim record As ClassRecordFile = recordHash.Item(uChannelID)
 
-                    If Not record Is Nothing Then
+                    If Not record Is Nothing AndAlso record.recordStatus = EnumRecordStatus.开始录音 Then
                         Dim recordFileStopRet As Long = BriSdkLib.QNV_RecordFile(uChannelID, 9, record.recordFileHandle, 0, "")
                         record.recordStatus = EnumRecordStatus.结束录音
                         strValue = String.Format("停止文件录音 Ret:{0},recordFileName:{1}", recordFileStopRet, record.recordFileName)
@@ -340,7 +340,9 @@ Public Class Form2
                         End With
                         ' Recordings are sent one at a time in arrival order. Only callQueue(0) is
                         ' ever requested, transferred or removed.
-                        callQueue.Add(newRecord)
+                        SyncLock callQueue
+                            callQueue.Add(newRecord)
+                        End SyncLock
                         batchSendReqTimer.Start()
 
                         Dim baiduResult As ClassBaiduVoiceConvertResult = voiceManager.BatchVoiceConvert(EnumBaiduVoiceFormat.wav, EnumBaiduVoiceSampleRate._8K, My.Computer.FileSystem.ReadAllBytes(record.recordFileName))
@@ -481,6 +483,7 @@ Public Class Form2
             Dim checkSum As Byte = dataReceiveBytes(bytePositon)
             bytePositon += 1
 
+            SyncLock callQueue
             Select Case voiceCmd
                 Case WindowsControlLibrary.Voice.EnumVoiceCmd.SendTelData
                 ' The server confirms the end of a transfer. Only then is the head of callQueue
@@ -528,6 +531,7 @@ Public Class Form2
                     If Not record Is Nothing Then
                         record.callIndex = codeID
                         callQueue(0) = record
+                        sendBytesList.Clear()
                         Dim AmbeBytes As Byte() = BatchEncodeWav2AMBE(record.recordFileName, EnumAMBERate.BCMR_58bps)
                         Dim ambeCompactBytes As Byte() = BatchAMBECompact(AmbeBytes)
 
@@ -568,6 +572,7 @@ Public Class Form2
                 Case WindowsControlLibrary.Voice.EnumVoiceCmd.LogOut
 
             End Select
+            End SyncLock
 
         Catch ex As Exception
             My.Application.Log.WriteException(ex, TraceEventType.Critical, "batchEntirePacket_RecEntirePacket")
@@ -581,6 +586,7 @@ Public Class Form2
     ''' </summary>
     Private Sub batchSendReqTimer_Elapsed(sender As Object, e As ElapsedEventArgs) Handles batchSendReqTimer.Elapsed
         Try
+            SyncLock callQueue
             If callQueue.Count > 0 Then
                 Dim record As ClassRecordFile = callQueue(0)
 
@@ -595,6 +601,7 @@ Public Class Form2
             Else
                 Me.batchSendReqTimer.Stop()
             End If
+            End SyncLock
         Catch ex As Exception
             My.Application.Log.WriteException(ex, TraceEventType.Critical, "batchSendReqTimer_Elapsed")
         End Try
