@@ -353,15 +353,31 @@ Public Class VoiceBoxServiceTests
         For i As Integer = 0 To 1
             Dim phone As String = rig.Received(i).Key
             Assert.Equal({"13800138001", "13900139002"}(i), phone)
-            ' What the service made of its recording: AMBE, cut by 3000 bytes, compacted.
+            ' What the service made of its recording: AMBE, its first 3000 bytes cut, compacted.
             Dim ambe As Byte() = BatchEncodeWav2AMBE(records.Single(Function(r) r(2) = phone)(7), EnumAMBERate.BCMR_58bps)
-            Array.Resize(ambe, ambe.Length - 3000)
-            Assert.Equal(BatchAMBECompact(ambe), rig.Received(i).Value)
+            Assert.Equal(BatchAMBECompact(ambe.Skip(3000).ToArray()), rig.Received(i).Value)
         Next
         Dim log As String = rig.LogText()
         Assert.Equal(2, Split(log, "VoiceCmdEndSendCallVoiceAck,结果:成功").Length - 1)
         Assert.Equal(2, Split(log, "ReqEndCallVoice,结果:成功_正在转发语音中").Length - 1)
         Assert.Equal(rig.Received.Sum(Function(r) (r.Value.Length + 509) \ 510), Split(log, "VoiceCmdSendCallVoiceAck,结果:成功").Length - 1)
+    End Sub
+
+    <Fact>
+    Public Sub CallerWhoHangsUpDuringTheTipIsNotQueued()
+        InOwnDomain(NameOf(CallerWhoHangsUpDuringTheTipIsNotQueued_))
+    End Sub
+
+    Private Sub CallerWhoHangsUpDuringTheTipIsNotQueued_()
+        rig = VoiceBoxRig.Create(Nothing, "13800138001", "13900139002")
+        ' The first caller hangs up before the tip ends, so no recording starts on channel 0.
+        Dim script As String = Path.Combine(rig.Dir, "calls.txt")
+        File.WriteAllLines(script, File.ReadAllLines(script).Where(Function(l) l <> "played 0"))
+        service = New VoiceBoxService.VoiceBoxService()
+        GetType(VoiceBoxService.VoiceBoxService).GetMethod("OnStart", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(service, {New String() {}})
+        Assert.True(SpinWait.SpinUntil(Function() rig.Received.Count = 1, 20000), rig.LogText())
+        Assert.Equal("13900139002", rig.Received(0).Key)
+        Assert.Equal("13900139002", rig.Records().Single()(2))
     End Sub
 
     <Fact>

@@ -336,7 +336,7 @@ Public Class VoiceBoxService
             If BriSdkLib.QNV_OpenDevice(0, 0, "") > 0 And BriSdkLib.QNV_DevInfo(0, &H7) > 0 Then
                 My.Application.Log.WriteEntry("打开设备成功")
                 Dim maxchannelid As Short = BriSdkLib.QNV_DevInfo(-1, &H7)
-                For ii As Short = 0 To maxchannelid
+                For ii As Short = 0 To maxchannelid - 1
 
                     Call BriSdkLib.QNV_SetDevCtrl(ii, &H4, 1)
                     Call BriSdkLib.QNV_SetParam(ii, 1, 3)
@@ -486,7 +486,7 @@ Public Class VoiceBoxService
                     '-----录音文件操作
                     '挂机后，保存录音文件，开始向服务器发送录音文件
                     Dim anyChannelFile = CType(recordHash.Item(uChannelID), ClassRecordFile)
-                    If anyChannelFile IsNot Nothing Then
+                    If anyChannelFile IsNot Nothing AndAlso anyChannelFile.recordStatus = EnumRecordStatus.开始录音 Then
                         Dim stopRecordRet As Long = BriSdkLib.QNV_RecordFile(uChannelID, &H9, anyChannelFile.recordFileHandle, 0, "")
                         anyChannelFile.recordStatus = EnumRecordStatus.结束录音
                         strValue = String.Format("停止文件录音 Ret:{0},recordFileName:{1}", stopRecordRet, anyChannelFile.recordFileName)
@@ -505,7 +505,9 @@ Public Class VoiceBoxService
                         ' The record is queued and the timer started before the speech conversion.
                         ' A missing file or a conversion exception below still leaves the
                         ' recording scheduled for upload.
-                        callQueue.Add(sendQueueRecord)
+                        SyncLock callQueue
+                            callQueue.Add(sendQueueRecord)
+                        End SyncLock
 
                         batchSendReqTimer.Start()
 
@@ -540,6 +542,8 @@ Public Class VoiceBoxService
                                     errMsg &= .err_msg & vbCrLf
                                 End If
                                 '转换错误
+                                My.Application.Log.WriteEntry(String.Format("err_no:{0}, err_msg:{1}, recordfile:{2}", .err_no,
+                                    errMsg, anyChannelFile.recordFileName))
                             End If
                         End With
                     End If
@@ -682,15 +686,20 @@ Public Class VoiceBoxService
 
                 Case Voice.EnumVoiceCmd.VoiceCmdAgreeSendCallVoiceAck
                     '同意开始发送通话录音
+                    SyncLock callQueue
                     If callQueue.Count > 0 Then
                         ' On agreement the head record is removed and the timer restarted, so the
                         ' next queued recording is offered 3 seconds later.
                         callQueue.RemoveAt(0)
                         batchSendReqTimer.Start()
                     End If
+                    End SyncLock
                 Case Voice.EnumVoiceCmd.VoiceCmdSendCallVoiceAck
                     '传输通话录音
-                    Dim firstSendRecord = callQueue.Item(0)
+                    Dim firstSendRecord As ClassRecordFile
+                    SyncLock callQueue
+                        firstSendRecord = callQueue.Item(0)
+                    End SyncLock
                     If firstSendRecord IsNot Nothing Then
                         '每发被服务器确定一次，就继续分段发送传输通话录音数据
                         If sendBytesList.Count > 0 Then
@@ -729,18 +738,26 @@ Public Class VoiceBoxService
                     ' The server answers with a call index in the first two data bytes. Every
                     ' chunk of this upload is then sent with that index instead of the local one.
                     Dim newCallIndex = ModulePacket.GetShortFromByteArray(realData, 0)
-                    Dim firstSendRecord = callQueue.Item(0)
+                    Dim firstSendRecord As ClassRecordFile
+                    SyncLock callQueue
+                        firstSendRecord = callQueue.Item(0)
+                    End SyncLock
                     If firstSendRecord IsNot Nothing Then
                         firstSendRecord.callIndex = newCallIndex
-                        callQueue.Item(0) = firstSendRecord
+                        SyncLock callQueue
+                            callQueue.Item(0) = firstSendRecord
+                        End SyncLock
                         '将MP3的录音文件，转换为amr文件，然后，转换为6K的码率，分段发送
                         Dim bytesAmrFile As Byte() = BatchEncodeWav2AMBE(firstSendRecord.recordFileName, 58)
                         '去头信息
                         If bytesAmrFile.Length > 3000 Then
-                            Array.Resize(bytesAmrFile, bytesAmrFile.Length - 3000)
+                            Dim bytesAmrBody As Byte() = New Byte(bytesAmrFile.Length - 3001) {}
+                            Array.Copy(bytesAmrFile, 3000, bytesAmrBody, 0, bytesAmrBody.Length)
+                            bytesAmrFile = bytesAmrBody
                         End If
 
                         Dim bytsAmrCompact As Byte() = BatchAMBECompact(bytesAmrFile)
+                        sendBytesList.Clear()
 
                         ' When no compacted data comes back, no chunks are queued and nothing is
                         ' sent at the check below.
@@ -803,6 +820,7 @@ Public Class VoiceBoxService
     Private Sub batchSendReqTimer_Elapsed(sender As Object, e As System.Timers.ElapsedEventArgs) _
         Handles batchSendReqTimer.Elapsed
         Try
+            SyncLock callQueue
             If callQueue.Count > 0 Then
                 Dim firstSendRecord = callQueue.Item(0)
                 If firstSendRecord IsNot Nothing Then
@@ -826,6 +844,7 @@ Public Class VoiceBoxService
                 ' it again.
                 batchSendReqTimer.Stop()
             End If
+            End SyncLock
 
 
         Catch ex As Exception
