@@ -135,6 +135,9 @@ Public Class WCFServiceTests
     <InlineData(AdvType.工控机远程升级模式切换, "SOS-12")>
     <InlineData(AdvType.工控机恢复默认设置, "SOS-12")>
     <InlineData(AdvType.主板功能下载, "XY-12")>
+    <InlineData(AdvType.主板功能下载, Nothing)>
+    <InlineData(AdvType.主板功能下载, "SOS")>
+    <InlineData(AdvType.主板功能下载, "CH-x")>
     Public Sub CmdVoiceAdvRefusesTheseKindsAndOtherPrefixes(kind As AdvType, advProperty As String)
         Assert.Equal("不支持主板功能下载", client.CmdVoiceAdv(7, "T1", EnumUserLoginMode.安卓, kind, "内容", advProperty))
         Assert.Empty(Sent())

@@ -64,19 +64,29 @@ Namespace Global.VoiceBoxService
 
             If voiceAdvType = AdvType.主板功能下载 Then
                 ' advProperty must look like PREFIX-number, and the prefix is matched
-                ' case-insensitively. Nothing here throws on ToUpper, and the field arrives as
-                ' Nothing when the client omits it.
-                Select Case advProperty.ToUpper.Split("-".ToCharArray)(0)
+                ' case-insensitively. The field arrives as Nothing when the client omits it,
+                ' and is then read as empty and rejected.
+                Select Case If(advProperty, "").ToUpper.Split("-".ToCharArray)(0)
                     Case "SOS"
                         ' Replaces the request csn with the number after the first dash, e.g.
-                        ' "sos-12" gives 12. With no dash, index 1 throws
-                        ' IndexOutOfRangeException, and a non-numeric part makes CInt throw.
-                        csn = CInt(advProperty.ToUpper.Split("-".ToCharArray)(1))
+                        ' "sos-12" gives 12. With no dash, or a non-numeric part, the request
+                        ' is rejected.
+                        Try
+                            csn = CInt(advProperty.ToUpper.Split("-".ToCharArray)(1))
+                        Catch ex As Exception When TypeOf ex Is IndexOutOfRangeException OrElse TypeOf ex Is InvalidCastException
+                            rs = LangCommon.KeyLang("不支持主板功能下载")
+                            GoTo BreakOut
+                        End Try
                         ' Stores the raw request list, not the filtered one, before the unlock
                         ' filter below runs.
                         SendMultiSOSTidList = request.Body.tidList
                     Case "CH"
-                        csn = CInt(advProperty.ToUpper.Split("-".ToCharArray)(1))
+                        Try
+                            csn = CInt(advProperty.ToUpper.Split("-".ToCharArray)(1))
+                        Catch ex As Exception When TypeOf ex Is IndexOutOfRangeException OrElse TypeOf ex Is InvalidCastException
+                            rs = LangCommon.KeyLang("不支持主板功能下载")
+                            GoTo BreakOut
+                        End Try
                         SendMultiCHTidList = request.Body.tidList
                     ' Any other prefix rejects the request without contacting a terminal.
                     Case Else
