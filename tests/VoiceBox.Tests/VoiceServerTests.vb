@@ -252,11 +252,14 @@ Public Class VoiceServerTests
         Dim box As VoiceTerminal = LoggedIn(host, "00066" & userID, &HFF)
         Dim callId As UInt16 = UploadCall(box, chunks)
 
-        d1.Send(EnumVoiceCmd.司机抢单, Grab(callId, 108.947, 34.224))
+        ' Of two drivers who have not had an order yet, the earlier grab wins.
         d2.Send(EnumVoiceCmd.司机抢单, Grab(callId, 108.952, 34.224))
+        Thread.Sleep(200)
+        d1.Send(EnumVoiceCmd.司机抢单, Grab(callId, 108.947, 34.224))
         Dim r1 As VoiceReply = d1.WaitFor(EnumVoiceCmd.司机抢单确认, 10000)
         Dim r2 As VoiceReply = d2.WaitFor(EnumVoiceCmd.司机抢单确认, 10000)
         Dim winner As VoiceTerminal = If(r1.Result = EnumVoiceCmdResult.成功, d1, d2)
+        Assert.Same(d2, winner)
         Dim loser As VoiceTerminal = If(winner Is d1, d2, d1)
         Dim won As VoiceReply = If(winner Is d1, r1, r2)
         Dim lost As VoiceReply = If(winner Is d1, r2, r1)

@@ -174,6 +174,7 @@ Namespace Voice
                     .depLng = depLng
                     .companyInfoManager = companyInfoManager
                 End With
+                SyncLock sendQueue
                 If sendQueue.Count = 0 Then
                     sendQueue.Enqueue(sp)
                     Return True
@@ -227,6 +228,7 @@ Namespace Voice
                     sendQueue.Enqueue(sp)
                     delaySendTimer.Start()
                 End If
+                End SyncLock
                 Return False
             Catch ex As Exception
                 My.Application.Log.WriteException(ex, TraceEventType.Critical, String.Format("BatchEndUpLoadVoice,srcIndex:{0}, tid:{1}, channelID:{2}, voiceData:{3}, phoneNum:{4}, callSrc:{5}, callChannel:{6},stackTrace:{7}", _
@@ -251,6 +253,7 @@ Namespace Voice
         ''' </summary>
         Private Sub delaySendTimer_Elapsed(ByVal sender As Object, ByVal e As System.Timers.ElapsedEventArgs) Handles delaySendTimer.Elapsed
             Try
+                SyncLock sendQueue
                 If sendQueue.Count > 0 Then
                     Dim sp As ClassDelaySendPara
                     sp = sendQueue.Peek
@@ -296,6 +299,7 @@ Namespace Voice
                     ' starts it again.
                     delaySendTimer.Stop()
                 End If
+                End SyncLock
             Catch ex As Exception
                 My.Application.Log.WriteException(ex, TraceEventType.Critical, "delaySendTimer_Elapsed " + ex.StackTrace)
             End Try
@@ -322,6 +326,7 @@ Namespace Voice
         Public Sub BatchSendQueueOnAckTimer()
             Try
                 ackQueueTimer.Stop()
+                SyncLock sendQueue
                 If sendQueue.Count > 0 Then
                     Dim sp As ClassDelaySendPara
                     sp = sendQueue.Peek
@@ -347,6 +352,7 @@ Namespace Voice
                     ' Stops the delay timer too, since it has nothing left to drain.
                     delaySendTimer.Stop()
                 End If
+                End SyncLock
             Catch ex As Exception
                 My.Application.Log.WriteException(ex, TraceEventType.Critical, "BatchSendQueueOnAck " + ex.StackTrace)
             End Try
@@ -423,13 +429,15 @@ Namespace Voice
                             ' moves straight on to the next entry. Peek on an empty queue throws
                             ' InvalidOperationException. By then the broadcast and the event have
                             ' already happened, and the outer Catch only logs it.
-                            Dim cq As ClassDelaySendPara = sendQueue.Peek
-                            If cq IsNot Nothing Then
-                                If cq.srcIndex = srcIndex Then
-                                    sendQueue.Dequeue()
-                                    My.Application.Log.WriteEntry(String.Format("从缓存中移去srcIndex:{0},成功:0", srcIndex))
+                            SyncLock sendQueue
+                                Dim cq As ClassDelaySendPara = sendQueue.Peek
+                                If cq IsNot Nothing Then
+                                    If cq.srcIndex = srcIndex Then
+                                        sendQueue.Dequeue()
+                                        My.Application.Log.WriteEntry(String.Format("从缓存中移去srcIndex:{0},成功:0", srcIndex))
+                                    End If
                                 End If
-                            End If
+                            End SyncLock
                     End Select
                 Else
                     SendAckCmd(EnumVoiceCmd.结束上传接车语音确认, EnumVoiceCmdResult.失败_叫车语音不存在, emptyData, itcp, writeFile, tid)
@@ -654,7 +662,7 @@ Namespace Voice
                     If dahcvds.Count > 0 Then
                         My.Application.Log.WriteEntry(String.Format("有没有抢过单的司机抢单:{0}", dahcvds.Count))
                         '有没有抢过单的司机抢单
-                        dahcvds.Sort(Function(a As ClassCallAckVehicle, b As ClassCallAckVehicle) DateTime.Compare(a.ackDate, b.ackDate) > 0)
+                        dahcvds.Sort(Function(a As ClassCallAckVehicle, b As ClassCallAckVehicle) DateTime.Compare(a.ackDate, b.ackDate))
                         Try
                             Dim ackTid As String = dahcvds(0).tid
                             My.Application.Log.WriteEntry(String.Format("单号{0}没有找到司机的应答记录111，先给{1}发", callID, ackTid))
@@ -702,17 +710,22 @@ Namespace Voice
                                                 tsendQueue.Enqueue(sp)
                                             End If
                                         Next
-                                        sendQueue = tsendQueue
+                                        sendQueue.Clear()
+                                        For Each sp As ClassDelaySendPara In tsendQueue
+                                            sendQueue.Enqueue(sp)
+                                        Next
                                     End If
                                 End SyncLock
 
                                 ' Stamping the winner with Now puts that driver behind drivers
                                 ' with older records or none in later rounds.
-                                If driverAckRecordHash.ContainsKey(ackTid) Then
-                                    driverAckRecordHash(ackTid) = Now
-                                Else
-                                    driverAckRecordHash.Add(ackTid, Now)
-                                End If
+                                SyncLock callAckVehicleTmpHash.SyncRoot
+                                    If driverAckRecordHash.ContainsKey(ackTid) Then
+                                        driverAckRecordHash(ackTid) = Now
+                                    Else
+                                        driverAckRecordHash.Add(ackTid, Now)
+                                    End If
+                                End SyncLock
                             Else
                                 My.Application.Log.WriteEntry(String.Format("单号{0}的叫车语音不存在", callID))
                             End If
@@ -734,7 +747,7 @@ Namespace Voice
 
                         If tmpDrivers.Count > 0 Then
                             Try
-                                tmpDrivers.Sort(Function(a As KeyValuePair(Of String, DateTime), b As KeyValuePair(Of String, DateTime)) DateTime.Compare(a.Value, b.Value) < 0)
+                                tmpDrivers.Sort(Function(a As KeyValuePair(Of String, DateTime), b As KeyValuePair(Of String, DateTime)) DateTime.Compare(a.Value, b.Value))
                                 For i As Integer = 0 To tmpDrivers.Count - 1
                                     Dim skv As KeyValuePair(Of String, DateTime) = tmpDrivers(i)
                                     My.Application.Log.WriteEntry(String.Format("tid:{0},抢单时间:{1}", skv.Key, skv.Value))
@@ -777,15 +790,20 @@ Namespace Voice
                                                     tsendQueue.Enqueue(sp)
                                                 End If
                                             Next
-                                            sendQueue = tsendQueue
+                                            sendQueue.Clear()
+                                            For Each sp As ClassDelaySendPara In tsendQueue
+                                                sendQueue.Enqueue(sp)
+                                            Next
                                         End If
                                     End SyncLock
 
-                                    If driverAckRecordHash.ContainsKey(ackTid) Then
-                                        driverAckRecordHash(ackTid) = Now
-                                    Else
-                                        driverAckRecordHash.Add(ackTid, Now)
-                                    End If
+                                    SyncLock callAckVehicleTmpHash.SyncRoot
+                                        If driverAckRecordHash.ContainsKey(ackTid) Then
+                                            driverAckRecordHash(ackTid) = Now
+                                        Else
+                                            driverAckRecordHash.Add(ackTid, Now)
+                                        End If
+                                    End SyncLock
                                 Else
                                     My.Application.Log.WriteEntry(String.Format("没有找到单号对应的GetCallVoice:{0}", callID))
                                 End If
@@ -833,15 +851,20 @@ Namespace Voice
                                                     tsendQueue.Enqueue(sp)
                                                 End If
                                             Next
-                                            sendQueue = tsendQueue
+                                            sendQueue.Clear()
+                                            For Each sp As ClassDelaySendPara In tsendQueue
+                                                sendQueue.Enqueue(sp)
+                                            Next
                                         End If
                                     End SyncLock
 
-                                    If driverAckRecordHash.ContainsKey(ackTid) Then
-                                        driverAckRecordHash(ackTid) = Now
-                                    Else
-                                        driverAckRecordHash.Add(ackTid, Now)
-                                    End If
+                                    SyncLock callAckVehicleTmpHash.SyncRoot
+                                        If driverAckRecordHash.ContainsKey(ackTid) Then
+                                            driverAckRecordHash(ackTid) = Now
+                                        Else
+                                            driverAckRecordHash.Add(ackTid, Now)
+                                        End If
+                                    End SyncLock
                                 End If
                             Catch ex As Exception
                                 My.Application.Log.WriteException(ex, TraceEventType.Critical, "DoCallDelay11111" + ex.StackTrace)
@@ -868,6 +891,7 @@ Namespace Voice
         Public Function SetCallVoiceAcked(ByVal callIndex As UInt16, ByVal tid As String, ByVal ackVno As String, ByVal sendObj As Object, ByVal flag As Integer, ByVal lng As Decimal, ByVal lat As Decimal, ByVal itcp As TITCP, ByVal oriData() As Byte, ByVal callPhoneNum As String, ByVal driverPhone As String, ByVal userId As String) As Boolean
             Try
                 My.Application.Log.WriteEntry(String.Format("收到叫车语音抢答，callIndex:{0}, tid:{1}, ackVno:{2}, flag:{3},userId:{4}", callIndex, tid, ackVno, flag, userId))
+                SyncLock callAckVehicleTmpHash.SyncRoot
                 Dim cvds As SortedList(Of String, ClassCallAckVehicle) = callAckVehicleTmpHash(callIndex)
                 If cvds Is Nothing Then
                     '第一个抢单的，3秒后发送
@@ -886,15 +910,15 @@ Namespace Voice
 
                     RemoveHandler dt.Elapsed, AddressOf DoCallDelay
                     AddHandler dt.Elapsed, AddressOf DoCallDelay
+                    Return True
                 Else
                     '此单号存在，有一个在规定时间接单成功
                     Dim ttCav As SortedList(Of String, ClassCallAckVehicle) = callAckVehicleTmpHash(callIndex)
-                    ' Can come back Nothing if DoCallDelay removed the round between the two
-                    ' reads; the timer runs on another thread.
                     If ttCav IsNot Nothing Then
                         If Not ttCav.ContainsKey(tid) Then
                             Dim cav As New ClassCallAckVehicle With {.vno = ackVno, .ackDate = Now, .tid = tid, .lng = lng, .lat = lat, .itcp = itcp, .oriData = oriData, .callIndex = callIndex, .driverPhoneNum = driverPhone, .callPhoneNum = callPhoneNum}
                             ttCav.Add(tid, cav)
+                            Return True
                         Else
                             My.Application.Log.WriteEntry(String.Format("{0}存在，目前数量:{1},tid已存在:{2}", callIndex, ttCav.Count, tid))
                         End If
@@ -902,6 +926,7 @@ Namespace Voice
                         My.Application.Log.WriteEntry(String.Format("{0}不存在，不创建", callIndex))
                     End If
                 End If
+                End SyncLock
             Catch ex As Exception
                 My.Application.Log.WriteException(ex, TraceEventType.Critical, "SetCallVoiceAcked" + ex.StackTrace)
             End Try
@@ -1504,7 +1529,7 @@ Namespace Voice
                                     Else
                                         If writeFile Then
                                             My.Application.Log.WriteEntry(String.Format("给监听人,发送数据,通道0不存在1, srcChannelID:{0} = tc.TargetChannel:{1},srcTid:{2},vcn:{3}", _
-                                                                                 srcChannelID, tc.TargetChannel, srcTid, vc.ToString))
+                                                                                 srcChannelID, tc.TargetChannel, srcTid, channelID))
                                         End If
                                     End If
                                 Else
