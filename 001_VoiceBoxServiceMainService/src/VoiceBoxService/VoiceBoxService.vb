@@ -335,8 +335,8 @@ Public Class VoiceBoxService
         Try
             If BriSdkLib.QNV_OpenDevice(0, 0, "") > 0 And BriSdkLib.QNV_DevInfo(0, &H7) > 0 Then
                 My.Application.Log.WriteEntry("打开设备成功")
-                Dim maxchannelid As Short = BriSdkLib.QNV_DevInfo(-1, &H7)
-                For ii As Short = 0 To maxchannelid - 1
+                Dim channelCount As Short = BriSdkLib.QNV_DevInfo(-1, &H7)
+                For ii As Short = 0 To channelCount - 1
 
                     Call BriSdkLib.QNV_SetDevCtrl(ii, &H4, 1)
                     Call BriSdkLib.QNV_SetParam(ii, 1, 3)
