@@ -278,6 +278,10 @@ Public Class VoiceBoxServiceTests
 
     Private Sub Start(ByVal port As String, ByVal ParamArray calls As String())
         rig = VoiceBoxRig.Create(port, calls)
+        StartService()
+    End Sub
+
+    Private Sub StartService()
         service = New VoiceBoxService.VoiceBoxService()
         GetType(VoiceBoxService.VoiceBoxService).GetMethod("OnStart", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(service, {New String() {}})
     End Sub
@@ -373,8 +377,7 @@ Public Class VoiceBoxServiceTests
         ' The first caller hangs up before the tip ends, so no recording starts on channel 0.
         Dim script As String = Path.Combine(rig.Dir, "calls.txt")
         File.WriteAllLines(script, File.ReadAllLines(script).Where(Function(l) l <> "played 0"))
-        service = New VoiceBoxService.VoiceBoxService()
-        GetType(VoiceBoxService.VoiceBoxService).GetMethod("OnStart", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(service, {New String() {}})
+        StartService()
         Assert.True(SpinWait.SpinUntil(Function() rig.Received.Count = 1, 20000), rig.LogText())
         Assert.Equal("13900139002", rig.Received(0).Key)
         Assert.Equal("13900139002", rig.Records().Single()(2))
