@@ -225,11 +225,15 @@ Public Class AndroidUdpTests
         Dim result = p.WaitFor(EnumAndroidUdpCmd.通知乘客抢单结果)
         Assert.Equal(callIndex, U16At(result, 0))
         Assert.Equal("SU-A1", Text.Encoding.ASCII.GetString(result.content, 3, result.content(2)))
-        Assert.NotNull(d2.WaitFor(EnumAndroidUdpCmd.通知司机抢单结果))
+        ' The other driver is told the order is taken.
+        Assert.Equal(AndroidUdpApp.U16(callIndex).Concat({CByte(EnumTaxiCallAckResult.失败_订单已被抢)}), d2.WaitFor(EnumAndroidUdpCmd.通知司机抢单结果).content)
         Assert.True(Eventually(Function() won = "SU-A1/" & EnumTaxiCallAckResult.已应答_成功确认.ToString()))
 
         s = d2.SendWithPosition(EnumAndroidUdpCmd.司机抢单, AndroidUdpApp.U16(callIndex))
         Assert.Equal(CByte(EnumTaxiCallAckResult.失败_订单已被抢), d2.WaitFor(EnumAndroidUdpCmd.司机抢单应答, Function(f) Serial(f) = s).content(2))
+        ' A call index the company never gave out is answered too.
+        s = d2.SendWithPosition(EnumAndroidUdpCmd.司机抢单, AndroidUdpApp.U16(callIndex + 100))
+        Assert.Equal(CByte(EnumTaxiCallAckResult.失败_未找到订单), d2.WaitFor(EnumAndroidUdpCmd.司机抢单应答, Function(f) Serial(f) = s).content(2))
     End Sub
 
     <Fact>
@@ -263,15 +267,35 @@ Public Class AndroidUdpTests
     End Sub
 
     <Fact>
+    Public Sub ATripShorterThanTheStartDistanceCostsTheStartPriceAndANightThatBeganYesterdayIsNight()
+        ' Driver 2's night runs from two hours from now until one hour from now: it began yesterday.
+        Exec(dbStr, "UPDATE TaxiFeeSet SET nightStartTime = @p0, nightEndTime = @p1, nightStartPrice = 20 WHERE TId = @p2", Now.AddHours(2).ToString("HHmm"), Now.AddHours(1).ToString("HHmm"), driver2)
+        Dim p = App(passengerPhone, EnumClientUserType.汇联乘客)
+        For Each t In {New With {.d = Driver(driver1), .fee = 1300L}, New With {.d = Driver(driver2), .fee = 2500L}}
+            ' No track: the trip is 0 km, under the 3 km start distance. Start price plus the 5 tip.
+            Dim callIndex = PlaceCall(p)
+            t.d.SendWithPosition(EnumAndroidUdpCmd.司机抢单, AndroidUdpApp.U16(callIndex))
+            Assert.NotNull(p.WaitFor(EnumAndroidUdpCmd.通知乘客抢单结果, Function(f) U16At(f, 0) = callIndex))
+            t.d.SendWithPosition(EnumAndroidUdpCmd.通知司机乘客上车, AndroidUdpApp.U16(callIndex))
+            Dim s = t.d.SendWithPosition(EnumAndroidUdpCmd.通知司机订单结束并提示付款, AndroidUdpApp.U16(callIndex), New Byte() {EnumTaxiPayMode.现金})
+            Assert.Equal(t.fee, AndroidUdpApp.FromBcd(t.d.WaitFor(EnumAndroidUdpCmd.通知司机订单结束应答, Function(f) Serial(f) = s).content, 7, 3))
+        Next
+    End Sub
+
+    <Fact>
     Public Sub CancellationByPassengerOrDriverReachesTheOtherSide()
         Dim d1 = Driver(driver1), d2 = Driver(driver2)
         Dim p = App(passengerPhone, EnumClientUserType.汇联乘客)
         Dim passengerCancel = Function(idx As Integer) p.Send(EnumAndroidUdpCmd.乘客取消叫车, AndroidUdpApp.U16(idx).Concat({CByte(EnumCancelReason.用户取消订单)}).Concat(AndroidUdpApp.Str(company)).ToArray())
         Dim isNotice = Function(idx As Integer) New Func(Of AndroidUdpApp.Frame, Boolean)(Function(f) U16At(f, 0) = idx AndAlso f.content(2) = EnumTaxiCallAckResult.用户取消订单)
 
-        ' Unanswered: every driver the call went to is told.
+        ' Unanswered: every driver the call went to is told. Another passenger cannot cancel it.
         Dim first = PlaceCall(p)
-        Dim s = passengerCancel(first)
+        Dim stranger = App("13900000002", EnumClientUserType.汇联乘客)
+        Dim s = stranger.Send(EnumAndroidUdpCmd.乘客取消叫车, AndroidUdpApp.U16(first).Concat({CByte(EnumCancelReason.用户取消订单)}).Concat(AndroidUdpApp.Str(company)).ToArray())
+        Assert.Equal(CByte(EnumTaxiCallAckResult.失败_未找到订单), stranger.WaitFor(EnumAndroidUdpCmd.乘客取消叫车应答, Function(f) Serial(f) = s).content(2))
+        Assert.Null(d1.WaitFor(EnumAndroidUdpCmd.通知订单已取消, isNotice(first), 300))
+        s = passengerCancel(first)
         Assert.Equal(CByte(EnumTaxiCallAckResult.已应答_成功确认), p.WaitFor(EnumAndroidUdpCmd.乘客取消叫车应答, Function(f) Serial(f) = s).content(2))
         Assert.NotNull(d1.WaitFor(EnumAndroidUdpCmd.通知订单已取消, isNotice(first)))
         Assert.NotNull(d2.WaitFor(EnumAndroidUdpCmd.通知订单已取消, isNotice(first)))

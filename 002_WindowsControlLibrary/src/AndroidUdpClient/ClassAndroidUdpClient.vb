@@ -396,6 +396,10 @@ Public Class ClassAndroidUdpClient
                         End If
 
                         Dim auccm As ClassAndroidUdpClientCallMsg = tmpACUM.GetCallHash(callIndex)
+                        If auccm Is Nothing Then
+                            SendCommandAckToTer(EnumAndroidUdpCmd.司机抢单应答, ip, port, tidImei, deviceType, callType, GetQiangDanDriverAckBytes(EnumTaxiCallAckResult.失败_未找到订单, callIndex, serialNO, "", 0, 0, ""), serialNO)
+                            Exit Select
+                        End If
                         Dim isAcked As EnumTaxiCallAckResult = auccm.isAcked
                         If isAcked = EnumIsAcked.未应答 Then
                             auccm.SetAcked(EnumIsAcked.已应答)
@@ -416,7 +420,7 @@ Public Class ClassAndroidUdpClient
                             Dim tidList As List(Of String) = auccm.GetTidListSendCalInfoToDriver(callIndex)
                             Dim ignorAccept_bytes As Byte() = GetQiangDanAckToOther(callIndex, EnumTaxiCallAckResult.失败_订单已被抢)
                             For Each tid As String In tidList
-                                SendCommandToTer(EnumAndroidUdpCmd.通知司机抢单结果, sendBytes, tid, deviceType, callType)
+                                SendCommandToTer(EnumAndroidUdpCmd.通知司机抢单结果, If(tid = tidImei, sendBytes, ignorAccept_bytes), tid, deviceType, callType)
                             Next
                             RaiseEvent RecDriverAckOrder(Me, recPacket, callIndex, EnumTaxiCallAckResult.已应答_成功确认, tmpVno, auccm, deviceType)
                         Else
@@ -479,13 +483,17 @@ Public Class ClassAndroidUdpClient
                                 Dim nightEndHour As Int32 = CInt(Left(tmpTFS.nightEndTime, 2))
                                 Dim nightEndMinute As Int32 = CInt(Right(tmpTFS.nightEndTime, 2))
                                 Dim nightEndTime As New DateTime(Now.Year, Now.Month, Now.Day, nightEndHour, nightEndMinute, 0)
-                                nightEndTime = DateAdd(DateInterval.Day, 1, nightEndTime)
+                                If Now < nightEndTime Then
+                                    nightStartTime = DateAdd(DateInterval.Day, -1, nightStartTime)
+                                Else
+                                    nightEndTime = DateAdd(DateInterval.Day, 1, nightEndTime)
+                                End If
                                 If Now > nightStartTime And Now < nightEndTime Then
                                     '夜间
-                                    fee = CType(tmpTFS.nightPrice * (distance - tmpTFS.startDistance) + tmpTFS.nightStartPrice + tmpACUCM.xiaoFei, Decimal)
+                                    fee = CType(tmpTFS.nightPrice * Math.Max(distance - tmpTFS.startDistance, 0) + tmpTFS.nightStartPrice + tmpACUCM.xiaoFei, Decimal)
                                 Else
                                     '非夜间
-                                    fee = CType(tmpTFS.dayStartPrice + tmpTFS.dayPrice * (distance - tmpTFS.startDistance) + tmpACUCM.xiaoFei, Decimal)
+                                    fee = CType(tmpTFS.dayStartPrice + tmpTFS.dayPrice * Math.Max(distance - tmpTFS.startDistance, 0) + tmpACUCM.xiaoFei, Decimal)
                                 End If
                             End If
                         End If
@@ -635,6 +643,7 @@ Public Class ClassAndroidUdpClient
                         Dim companyId As String = GetStringFromByteArray(entirePacket, companyIdLen, i)
                         Dim tmpACUM As ClassAndroidUdpCompany = companyManager.GetAndroidUdpComany(companyId)
                         Dim tmpACUCM As ClassAndroidUdpClientCallMsg = tmpACUM.GetCallHash(callIndex)
+                        If tmpACUCM IsNot Nothing AndAlso tmpACUCM.callPhone <> tidImei Then tmpACUCM = Nothing
                         If Not tmpACUCM Is Nothing Then
                             If tmpACUCM.isAcked = EnumIsAcked.未应答 Then
                                 Dim tmpTidList As List(Of String) = tmpACUCM.GetTidListSendCalInfoToDriver(callIndex)
