@@ -288,17 +288,25 @@ Public Class VoiceServerTests
         Assert.Contains(winnerVno, line)
         Assert.Contains("雁塔出租", line)
 
+        Dim failed As Object() = Nothing
+        AddHandler host.Manager.SendTaxiCallSms, Sub(o, phone, ackTid, vno, dphone, addr, comp, result, id, companyID, sendSms, src, lng, lat) failed = {result, id}
         d1.Send(EnumVoiceCmd.司机抢单, Grab(CUShort(callId + 100), 108.947, 34.224))
         Assert.Equal(EnumVoiceCmdResult.失败_叫车语音不存在, d1.WaitFor(EnumVoiceCmd.司机抢单确认).Result)
+        Assert.True(SpinWait.SpinUntil(Function() failed IsNot Nothing, 5000))
+        Assert.Equal(New Object() {EnumVoiceCmdResult.失败_叫车语音不存在, CUShort(callId + 100)}, failed)
     End Sub
 
     <Fact>
     Public Sub TextOrdersReachTheNearbyDriversAndSkipABlacklistedPhone()
         InsertCompany()
-        Dim phones As String() = {"13700000001", "13700000002", "13700000003"}
-        For i As Integer = 0 To 2
+        ' A blacklisted phone, an address without a zip code, a region without a company and an order already
+        ' cancelled come before the last order, which still goes out.
+        Exec(dbStr, "INSERT INTO ZipCode (regionName, cityName) VALUES (@p0, @p1)", "朝阳区", "北京市")
+        Dim phones As String() = {"13700000001", "13700000002", "13700000004", "13700000005", "13700000006", "13700000003"}
+        Dim addresses As String() = {"陕西省西安市雁塔区小寨东路0号", "陕西省西安市雁塔区小寨东路1号", "上海市浦东新区世纪大道1号", "北京市朝阳区建国路1号", "陕西省西安市雁塔区小寨东路4号", "陕西省西安市雁塔区小寨东路2号"}
+        For i As Integer = 0 To phones.Length - 1
             Exec(dbStr, "INSERT INTO TaxiCallMsg (sn, callPhone, depAddr, destAddr, depLng, depLat, destLng, destLat, callSrc, callType, callDate, callContent, oprState, isAcked, companyID, personCount, yuYueDate, xiaoFei, navDistance, ackVno, callID) VALUES (@p0, @p1, @p2, @p3, @p4, @p5, 108.96, 34.278, @p6, @p7, @p8, '', @p9, @p10, '', 1, @p8, 0, 0, '', 0)",
-                 i + 1, phones(i), "陕西省西安市雁塔区小寨东路" & i & "号", "西安火车站", 108.9515, 34.2226, CInt(EnumAccessDeviceType.交班表), CInt(EnumTaxiCallType.即时叫车), Now, CInt(EnumDatabaseOprState.添加), CInt(EnumTaxiCallAckResult.未知_失败))
+                 i + 1, phones(i), addresses(i), "西安火车站", 108.9515, 34.2226, CInt(EnumAccessDeviceType.交班表), CInt(EnumTaxiCallType.即时叫车), Now, CInt(EnumDatabaseOprState.添加), CInt(If(i = 4, EnumTaxiCallAckResult.用户取消订单, EnumTaxiCallAckResult.未知_失败)))
         Next
         Dim host As VoiceServerHost = StartHost()
         host.Manager.SetBlackPhoneList(New List(Of ClassTaxiCallPhoneBlack) From {New ClassTaxiCallPhoneBlack With {.tel = phones(1)}})
@@ -318,6 +326,7 @@ Public Class VoiceServerTests
             orders.Add(callMsgManager.GetClassByCallIDCallPhone(dbStr, CUShort(0), phone))
         Next
         host.Manager.BatchTaxiCallMsgTmpAdd(orders, False, False)
+        Dim firstCallId As UInt16
 
         For Each t As VoiceTerminal In {near1, near2}
             Dim first As VoiceReply = t.WaitFor(EnumVoiceCmd.非语音叫车下发)
@@ -328,8 +337,24 @@ Public Class VoiceServerTests
             Assert.Contains("从雁塔区小寨东路2号", GetStringFromByteArray(second.Data, GetShortFromByteArray(second.Data, 3), 5))
             ' The order's call ID is written back to the database.
             Assert.NotNull(callMsgManager.GetClassByCallIDCallPhone(dbStr, GetShortFromByteArray(first.Data, 1), phones(0)))
+            If t Is near1 Then firstCallId = GetShortFromByteArray(first.Data, 1)
         Next
         Assert.False(far.Has(EnumVoiceCmd.非语音叫车下发))
+
+        ' The first passenger cancels: the driver who grabs the order is told so. An unknown order fails with its event.
+        Dim failed As Object() = Nothing
+        AddHandler host.Manager.SendTaxiCallSms, Sub(o, phone, ackTid, vno, dphone, addr, comp, result, id, companyID, sendSms, src, lng, lat) failed = {result, id}
+        Exec(dbStr, "UPDATE TaxiCallMsg SET isAcked = @p0 WHERE callPhone = @p1", CInt(EnumTaxiCallAckResult.用户取消订单), phones(0))
+        Dim textGrab As Func(Of UInt16, Byte()) = Function(id) ConvertShortToArray(id).Concat(ConvertInt32ToArray(CUInt(108.947 * 100000))).Concat(ConvertInt32ToArray(CUInt(34.224 * 100000))).Concat({CByte(0), CByte(0), CByte(EnumAccessDeviceType.大蓝点平板)}).ToArray()
+        near1.Send(EnumVoiceCmd.司机抢单, textGrab(firstCallId))
+        Assert.Equal(ConvertShortToArray(firstCallId), near1.WaitFor(EnumVoiceCmd.乘客取消订单).Data.Take(2))
+        Assert.True(SpinWait.SpinUntil(Function() failed IsNot Nothing, 5000))
+        Assert.Equal(New Object() {EnumVoiceCmdResult.失败_乘客取消订单, firstCallId}, failed)
+        failed = Nothing
+        near1.Send(EnumVoiceCmd.司机抢单, textGrab(999))
+        Assert.Equal(EnumVoiceCmdResult.失败_叫车语音不存在, near1.WaitFor(EnumVoiceCmd.司机抢单确认).Result)
+        Assert.True(SpinWait.SpinUntil(Function() failed IsNot Nothing, 5000))
+        Assert.Equal(New Object() {EnumVoiceCmdResult.失败_叫车语音不存在, CUShort(999)}, failed)
     End Sub
 
     <Fact>
@@ -351,6 +376,8 @@ Public Class VoiceServerTests
         For i As Integer = 1 To 2
             box.Send(ModuleFunction.ReqSendCallVoice(userID, box.Tid, &HFF, EnumAccessDeviceType.CTI, 2, CShort(i), callerPhone))
             ids.Add(GetShortFromByteArray(box.WaitFor(EnumVoiceCmd.申请上传叫车语音确认).Data, 0))
+            ' Saved after each call: the last save holds the last counter.
+            host.Manager.SaveVoiceHash()
         Next
         host.Stop()
         hosts.Remove(host)

@@ -84,8 +84,10 @@ Namespace Voice
                             userIDCallID = New ClassTaxiUserIDCallID(userVoice.UserId, userVoice.GetCallIndex())
                             lastUserIdCallIdHash.Add(userVoice.UserId, userIDCallID)
                             My.Application.Log.WriteEntry(String.Format("保存,userID:{0},callIndex:{1}", userIDCallID.UserID, userIDCallID.CallID))
+                        Else
+                            userIDCallID.CallID = userVoice.GetCallIndex()
                         End If
-                        lastDriverAckHash.Add(userVoice.UserId, userVoice.GetdriverAckRecordHash())
+                        lastDriverAckHash(userVoice.UserId) = userVoice.GetdriverAckRecordHash()
                     Catch ex As Exception
                         My.Application.Log.WriteException(ex, TraceEventType.Critical, "SaveVoiceHash111")
                     End Try
@@ -660,6 +662,7 @@ Namespace Voice
                         Me.taxiDriverAckInfoManager.Insert(dbConn, daf)
                         voiceUserId.RemoveCallVoice(callID)
                         My.Application.Log.WriteEntry(String.Format("收到用户取消叫车，srcIndex:{0}, callID:{1}, companyID:{2}, callPhone:{3}, callSrc:{4}, sn:{5},bsrc:{6}", callID, callID, companyID, callPhone, callSrc, tcmSn, bSrc))
+                        Return True
                     End If
                 End Using
             Catch ex As Exception
@@ -725,7 +728,7 @@ Namespace Voice
 
                                 System.Threading.Thread.Sleep(3000)
                                 Dim cc As Integer = taxiCallMsgManager.Update(Me.databaseStr, -2, tcm.sn, depAddr)
-                                Exit Sub
+                                Continue For
 
                             Else
 
@@ -807,7 +810,7 @@ Namespace Voice
 
                         Else
                             My.Application.Log.WriteEntry(String.Format("{0}在系统中没有找到对应的邮编1,depLng:{1}, depLat:{2}, phoneNum:{3}", tcm.depAddr, tcm.depLng, tcm.depLat, phoneNum))
-                            Exit For
+                            Continue For
                         End If
 
                     Else
@@ -918,7 +921,7 @@ Namespace Voice
                 Else
                     ModuleFunction.SendAckCmd(EnumVoiceCmd.司机抢单确认, EnumVoiceCmdResult.失败_叫车语音不存在, emptyData, itcp, writeFile, tid)
 
-                    RaiseEvent SendTaxiCallSms(data, callVoice.callPhoneNum, tid, "", "", "", "", EnumVoiceCmdResult.失败_叫车语音不存在, callVoice.CallIndex, userID, "", callSrc, lng, lat)
+                    RaiseEvent SendTaxiCallSms(data, "", tid, "", "", "", "", EnumVoiceCmdResult.失败_叫车语音不存在, srcIndex, userID, "", callSrc, lng, lat)
                 End If
 
             Catch ex As Exception
@@ -995,7 +998,7 @@ Namespace Voice
                     My.Application.Log.WriteEntry("失败_叫车语音不存在2")
 
                     ModuleFunction.SendAckCmd(EnumVoiceCmd.司机抢单确认, EnumVoiceCmdResult.失败_叫车语音不存在, emptyData, itcp, writeFile, tid)
-                    RaiseEvent SendTaxiCallSms(oridata, callVoice.callPhoneNum, tid, "", "", "", "", EnumVoiceCmdResult.失败_叫车语音不存在, callVoice.CallIndex, userID, "", callSrc, lng, lat)
+                    RaiseEvent SendTaxiCallSms(oridata, "", tid, "", "", "", "", EnumVoiceCmdResult.失败_叫车语音不存在, srcIndex, userID, "", callSrc, lng, lat)
                 End If
 
 
