@@ -345,7 +345,7 @@ Public Class VoiceServerTests
         Dim failed As Object() = Nothing
         AddHandler host.Manager.SendTaxiCallSms, Sub(o, phone, ackTid, vno, dphone, addr, comp, result, id, companyID, sendSms, src, lng, lat) failed = {result, id}
         Exec(dbStr, "UPDATE TaxiCallMsg SET isAcked = @p0 WHERE callPhone = @p1", CInt(EnumTaxiCallAckResult.用户取消订单), phones(0))
-        Dim textGrab As Func(Of UInt16, Byte()) = Function(id) ConvertShortToArray(id).Concat(ConvertInt32ToArray(CUInt(108.947 * 100000))).Concat(ConvertInt32ToArray(CUInt(34.224 * 100000))).Concat({CByte(0), CByte(0), CByte(EnumAccessDeviceType.大蓝点平板)}).ToArray()
+        Dim textGrab As Func(Of UInt16, Byte()) = Function(id) Grab(id, 108.947, 34.224).Concat({CByte(0), CByte(EnumAccessDeviceType.大蓝点平板)}).ToArray()
         near1.Send(EnumVoiceCmd.司机抢单, textGrab(firstCallId))
         Assert.Equal(ConvertShortToArray(firstCallId), near1.WaitFor(EnumVoiceCmd.乘客取消订单).Data.Take(2))
         Assert.True(SpinWait.SpinUntil(Function() failed IsNot Nothing, 5000))
